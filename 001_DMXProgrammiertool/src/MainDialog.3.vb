@@ -1,0 +1,4 @@
+Partial Public Class MainDialog
+    Inherits System.Windows.Forms.Form
+
+End Class

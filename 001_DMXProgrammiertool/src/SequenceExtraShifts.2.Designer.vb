@@ -1,0 +1,4 @@
+Partial Class SequenceExtraShifts
+    Inherits System.Windows.Forms.Form
+
+End Class

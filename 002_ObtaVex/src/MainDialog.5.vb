@@ -1,0 +1,8 @@
+Imports System
+Imports System.Drawing.Bitmap
+Imports ObtaVex.ZenraVik
+
+Partial Public Class MainDialog
+    Inherits System.Windows.Forms.Form
+
+End Class

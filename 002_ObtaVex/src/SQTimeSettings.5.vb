@@ -1,0 +1,188 @@
+Partial Public Class SQTimeSettings
+    Inherits System.Windows.Forms.Form
+
+#Region "Variablen"
+#End Region
+
+#Region "Steuerelemente"
+#End Region
+
+
+#Region "Bedienung"
+
+    ''' <summary>
+    ''' Refills the fade or hold controls of all nine steps from ActualSequence each time their tab
+    ''' is selected, and marks the main step in red.
+    ''' </summary>
+    Private Sub TabControl_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl.SelectedIndexChanged
+
+        ' Tab index 1 holds the fade times and index 2 the hold times. Selecting any other tab
+        ' leaves this handler without effect.
+        If TabControl.SelectedIndex = 1 Then
+
+            ' Only steps 1, 5 and 9 can be highlighted. Any MainTime other than 1 or 5, including
+            ' 0, turns step 9 red. The other two boxes are reset every time because their colours
+            ' persist between tab visits.
+            Select Case ActualSequence.MainTime
+                Case 1
+                    Me.GroupBoxFade1.ForeColor = Color.Red
+                    Me.GroupBoxFade5.ForeColor = Control.DefaultForeColor
+                    Me.GroupBoxFade9.ForeColor = Control.DefaultForeColor
+                Case 5
+                    Me.GroupBoxFade5.ForeColor = Color.Red
+                    Me.GroupBoxFade1.ForeColor = Control.DefaultForeColor
+                    Me.GroupBoxFade9.ForeColor = Control.DefaultForeColor
+                Case Else
+                    Me.GroupBoxFade9.ForeColor = Color.Red
+                    Me.GroupBoxFade1.ForeColor = Control.DefaultForeColor
+                    Me.GroupBoxFade5.ForeColor = Control.DefaultForeColor
+            End Select
+
+            ' In normal mode ConvertTime runs on ActualSequence before the controls are filled, so
+            ' they show the times as that call leaves them.
+            If Expert = False Then Converts.ConvertTime(ActualSequence)
+
+            ' Assigning Value throws ArgumentOutOfRangeException if the number lies outside the
+            ' control's Minimum and Maximum, so every Minutes, Seconds and Millis value must fit
+            ' its control. Time(n) feeds step n+1: Time(0) goes to step 1 and Time(8) to step 9.
+            Me.NumericUpDownFade1Min.Value = ActualSequence.FadeingTime.Time(0).Minutes
+            Me.NumericUpDownFade1Sec.Value = ActualSequence.FadeingTime.Time(0).Seconds
+            Me.NumericUpDownFade1Ms.Value = ActualSequence.FadeingTime.Time(0).Millis
+            Me.NumericUpDownFade2Min.Value = ActualSequence.FadeingTime.Time(1).Minutes
+            Me.NumericUpDownFade2Sec.Value = ActualSequence.FadeingTime.Time(1).Seconds
+            Me.NumericUpDownFade2Ms.Value = ActualSequence.FadeingTime.Time(1).Millis
+            Me.NumericUpDownFade3Min.Value = ActualSequence.FadeingTime.Time(2).Minutes
+            Me.NumericUpDownFade3Sec.Value = ActualSequence.FadeingTime.Time(2).Seconds
+            Me.NumericUpDownFade3Ms.Value = ActualSequence.FadeingTime.Time(2).Millis
+            Me.NumericUpDownFade4Min.Value = ActualSequence.FadeingTime.Time(3).Minutes
+            Me.NumericUpDownFade4Sec.Value = ActualSequence.FadeingTime.Time(3).Seconds
+            Me.NumericUpDownFade4Ms.Value = ActualSequence.FadeingTime.Time(3).Millis
+            Me.NumericUpDownFade5Min.Value = ActualSequence.FadeingTime.Time(4).Minutes
+            Me.NumericUpDownFade5Sec.Value = ActualSequence.FadeingTime.Time(4).Seconds
+            Me.NumericUpDownFade5Ms.Value = ActualSequence.FadeingTime.Time(4).Millis
+            Me.NumericUpDownFade6Min.Value = ActualSequence.FadeingTime.Time(5).Minutes
+            Me.NumericUpDownFade6Sec.Value = ActualSequence.FadeingTime.Time(5).Seconds
+            Me.NumericUpDownFade6Ms.Value = ActualSequence.FadeingTime.Time(5).Millis
+            Me.NumericUpDownFade7Min.Value = ActualSequence.FadeingTime.Time(6).Minutes
+            Me.NumericUpDownFade7Sec.Value = ActualSequence.FadeingTime.Time(6).Seconds
+            Me.NumericUpDownFade7Ms.Value = ActualSequence.FadeingTime.Time(6).Millis
+            Me.NumericUpDownFade8Min.Value = ActualSequence.FadeingTime.Time(7).Minutes
+            Me.NumericUpDownFade8Sec.Value = ActualSequence.FadeingTime.Time(7).Seconds
+            Me.NumericUpDownFade8Ms.Value = ActualSequence.FadeingTime.Time(7).Millis
+            Me.NumericUpDownFade9Min.Value = ActualSequence.FadeingTime.Time(8).Minutes
+            Me.NumericUpDownFade9Sec.Value = ActualSequence.FadeingTime.Time(8).Seconds
+            Me.NumericUpDownFade9Ms.Value = ActualSequence.FadeingTime.Time(8).Millis
+
+            ' Expert is set only after the controls are filled, so on the first visit to this tab
+            ' ConvertTime has already run even when ProfMode is True. Later visits skip it.
+            If ActualSequence.ProfMode = True Then Expert = True
+
+        ElseIf TabControl.SelectedIndex = 2 Then
+
+            ' Same steps as the fade tab. Here the conversion comes before the highlighting, and
+            ' the highlighting reads only MainTime.
+            If Expert = False Then Converts.ConvertTime(ActualSequence)
+
+            Select Case ActualSequence.MainTime
+                Case 1
+                    Me.GroupBoxHold1.ForeColor = Color.Red
+                    Me.GroupBoxHold5.ForeColor = Control.DefaultForeColor
+                    Me.GroupBoxHold9.ForeColor = Control.DefaultForeColor
+                Case 5
+                    Me.GroupBoxHold5.ForeColor = Color.Red
+                    Me.GroupBoxHold1.ForeColor = Control.DefaultForeColor
+                    Me.GroupBoxHold9.ForeColor = Control.DefaultForeColor
+                Case Else
+                    Me.GroupBoxHold9.ForeColor = Color.Red
+                    Me.GroupBoxHold1.ForeColor = Control.DefaultForeColor
+                    Me.GroupBoxHold5.ForeColor = Control.DefaultForeColor
+            End Select
+
+            Me.NumericUpDownHold1Min.Value = ActualSequence.HoldingTime.Time(0).Minutes
+            Me.NumericUpDownHold1Sec.Value = ActualSequence.HoldingTime.Time(0).Seconds
+            Me.NumericUpDownHold1Ms.Value = ActualSequence.HoldingTime.Time(0).Millis
+            Me.NumericUpDownHold2Min.Value = ActualSequence.HoldingTime.Time(1).Minutes
+            Me.NumericUpDownHold2Sec.Value = ActualSequence.HoldingTime.Time(1).Seconds
+            Me.NumericUpDownHold2Ms.Value = ActualSequence.HoldingTime.Time(1).Millis
+            Me.NumericUpDownHold3Min.Value = ActualSequence.HoldingTime.Time(2).Minutes
+            Me.NumericUpDownHold3Sec.Value = ActualSequence.HoldingTime.Time(2).Seconds
+            Me.NumericUpDownHold3Ms.Value = ActualSequence.HoldingTime.Time(2).Millis
+            Me.NumericUpDownHold4Min.Value = ActualSequence.HoldingTime.Time(3).Minutes
+            Me.NumericUpDownHold4Sec.Value = ActualSequence.HoldingTime.Time(3).Seconds
+            Me.NumericUpDownHold4Ms.Value = ActualSequence.HoldingTime.Time(3).Millis
+            Me.NumericUpDownHold5Min.Value = ActualSequence.HoldingTime.Time(4).Minutes
+            Me.NumericUpDownHold5Sec.Value = ActualSequence.HoldingTime.Time(4).Seconds
+            Me.NumericUpDownHold5Ms.Value = ActualSequence.HoldingTime.Time(4).Millis
+            Me.NumericUpDownHold6Min.Value = ActualSequence.HoldingTime.Time(5).Minutes
+            Me.NumericUpDownHold6Sec.Value = ActualSequence.HoldingTime.Time(5).Seconds
+            Me.NumericUpDownHold6Ms.Value = ActualSequence.HoldingTime.Time(5).Millis
+            Me.NumericUpDownHold7Min.Value = ActualSequence.HoldingTime.Time(6).Minutes
+            Me.NumericUpDownHold7Sec.Value = ActualSequence.HoldingTime.Time(6).Seconds
+            Me.NumericUpDownHold7Ms.Value = ActualSequence.HoldingTime.Time(6).Millis
+            Me.NumericUpDownHold8Min.Value = ActualSequence.HoldingTime.Time(7).Minutes
+            Me.NumericUpDownHold8Sec.Value = ActualSequence.HoldingTime.Time(7).Seconds
+            Me.NumericUpDownHold8Ms.Value = ActualSequence.HoldingTime.Time(7).Millis
+            Me.NumericUpDownHold9Min.Value = ActualSequence.HoldingTime.Time(8).Minutes
+            Me.NumericUpDownHold9Sec.Value = ActualSequence.HoldingTime.Time(8).Seconds
+            Me.NumericUpDownHold9Ms.Value = ActualSequence.HoldingTime.Time(8).Millis
+
+            ' Same rule as the fade tab. Whichever time tab is shown first turns Expert on.
+            If ActualSequence.ProfMode = True Then Expert = True
+
+        End If
+    End Sub
+
+    Private Sub CheckBoxExpert_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxExpert.CheckedChanged
+        'Eigene Einstellungen
+
+        If CheckBoxExpert.Checked Then
+
+            ' In expert mode the factor group is locked and the two time tabs become editable. A
+            ' disabled tab page can still be selected, but its controls cannot be changed.
+            Me.GroupBoxFactor.Enabled = False
+            Me.TabControl.TabPages(1).Enabled = True
+            Me.TabControl.TabPages(2).Enabled = True
+
+            ' ProfMode is stored on the sequence, so expert mode outlasts this dialog and is read
+            ' back into Expert when a time tab is shown.
+            ActualSequence.ProfMode = True
+
+
+        Else
+            ' Language must be assigned before the box can be unchecked, or GetString fails on
+            ' Nothing. Only Yes leaves expert mode; any other answer restores the check.
+            Select Case MessageBox.Show(Language.GetString("GoneData"), Language.GetString("Titel"), MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
+                Case DialogResult.Yes
+                    Me.GroupBoxFactor.Enabled = True
+                    Me.TabControl.TabPages(1).Enabled = False
+                    Me.TabControl.TabPages(2).Enabled = False
+                    ActualSequence.ProfMode = False
+                Case Else
+                    ' Setting Checked here raises CheckedChanged again, so the expert branch above
+                    ' runs once more before this line returns. Exit Sub then ends the outer call.
+                    CheckBoxExpert.Checked = True
+                    Exit Sub
+            End Select
+        End If
+    End Sub
+
+    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
+
+        Me.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' Runs before the form closes, so the factor values are validated on every way out of the
+    ''' dialog.
+    ''' </summary>
+    Private Sub BeforeClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+
+        ' The Validating handler is called with Nothing for both sender and e, so it must not use
+        ' either. This runs on every close, whether through ButtonClose or the window frame.
+        GroupBoxFactor_Validating(Nothing, Nothing)
+
+    End Sub
+#End Region
+
+End Class
