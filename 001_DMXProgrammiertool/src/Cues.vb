@@ -148,7 +148,7 @@ End Class
             SuperCueSingle = Value
         End Set
     End Property
-    Public Property BasicNumber(ByVal Index As Integer) As Object
+    Default Public Property BasicNumber(ByVal Index As Integer) As Object
         Get
             If Index >= 512 Then
                 Index = 511
@@ -569,7 +569,7 @@ End Class
             CueListBlack = Value
         End Set
     End Property
-    Public Property CueNumber(ByVal Index As Integer) As Object
+    Default Public Property CueNumber(ByVal Index As Integer) As Object
         Get
             If Index >= 512 Then
                 Index = 511

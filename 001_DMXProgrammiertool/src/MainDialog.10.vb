@@ -149,6 +149,32 @@ Partial Public Class MainDialog
         End If
     End Sub
 
+    ''' <summary>
+    ''' Values come in fader scale (0..255, or percent when not Absolute). Every selected lamp
+    ''' takes the colour, and its bytes in ActualCue are found by the same walk as ActualizeCue.
+    ''' </summary>
+    Private Sub ChangeColor(ByVal Red As Integer, ByVal Green As Integer, ByVal Blue As Integer)
+        Dim i, j As Integer
+        If Not GlobalVariables.Absolute Then
+            Red = Red * 2.55
+            Green = Green * 2.55
+            Blue = Blue * 2.55
+        End If
+        For i = 0 To GlobalVariables.DeviceMatrixHeight * GlobalVariables.DeviceMatrixLength - 1
+            If DeviceArray(i).BorderStyle = BorderStyle.FixedSingle Then
+                DeviceArray(i).BackColor = Color.FromArgb(Red, Green, Blue)
+                ' A mono lamp keeps one byte, the red value (its faders send the same value thrice).
+                GlobalVariables.ActualCue.Data(j) = Red
+                If GlobalVariables.DeviceRGB(i) Then
+                    GlobalVariables.ActualCue.Data(j + 1) = Green
+                    GlobalVariables.ActualCue.Data(j + 2) = Blue
+                End If
+            End If
+            If GlobalVariables.DeviceRGB(i) Then j += 3 Else j += 1
+        Next
+        GlobalVariables.Valuechanged.Cue = True
+    End Sub
+
 
     ' WENN PROGRAMM GESTARTET WIRD
     Public Sub Change_Settings()
@@ -205,10 +231,10 @@ Partial Public Class MainDialog
                 ' and a single-channel device uses one, which is shown as grey. The index j must
                 ' advance the same way as the address count in Device_Click, or every later device
                 ' reads the wrong bytes.
-                DeviceArray(i).BackColor = Color.FromArgb(GlobalVariables.ActualCue.Device(j), GlobalVariables.ActualCue.Device(j + 1), GlobalVariables.ActualCue.Device(j + 2))
+                DeviceArray(i).BackColor = Color.FromArgb(GlobalVariables.ActualCue.Data(j), GlobalVariables.ActualCue.Data(j + 1), GlobalVariables.ActualCue.Data(j + 2))
                 j = j + 3
             Else
-                DeviceArray(i).BackColor = Color.FromArgb(GlobalVariables.ActualCue.Device(j), GlobalVariables.ActualCue.Device(j), GlobalVariables.ActualCue.Device(j))
+                DeviceArray(i).BackColor = Color.FromArgb(GlobalVariables.ActualCue.Data(j), GlobalVariables.ActualCue.Data(j), GlobalVariables.ActualCue.Data(j))
                 j += 1
             End If
             DeviceArray(i).BorderStyle = BorderStyle.Fixed3D
@@ -306,6 +332,53 @@ Partial Public Class MainDialog
     Private Sub Form1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
         Rubberbox.RubberBoxLeave()
         PanelDevice.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' The open editor decides what the clicked cue is for: the cue editor loads it (after
+    ''' offering to keep the edited cue), the cue-list editor puts it into the selected steps, the
+    ''' sequence editor makes it the sequence's cue.
+    ''' </summary>
+    Private Sub ListViewCue_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewCue.Click
+        Dim i As Integer
+        If ToolBarButtonCue.Pushed Then
+            SetCopyPaste()
+            ' Unsaved cue changes: Yes keeps them in the cue being edited (also when warnings are
+            ' off), No discards, and Cancel stays on the current cue.
+            If GlobalVariables.Valuechanged.Cue Then
+                If GlobalVariables.Warning Then
+                    GlobalVariables.Result = MessageBox.Show(Language.GetString("WarningSaveCue"), Language.GetString("Titel"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+                Else
+                    GlobalVariables.Result = MsgBoxResult.Yes
+                End If
+
+                If GlobalVariables.Result = MsgBoxResult.Yes Then
+                    GlobalVariables.ActualCue.Active = True
+                    GlobalVariables.CueArray(GlobalVariables.CueNumber).Copy(GlobalVariables.ActualCue)
+                    Me.ListViewCue.Items(GlobalVariables.CueNumber).SubItems(1).Text = GlobalVariables.ActualCue.Name
+                    Me.ListViewCue.Items(GlobalVariables.CueNumber).ForeColor = Color.Black
+                ElseIf GlobalVariables.Result = MsgBoxResult.Cancel Then
+                    Exit Sub
+                End If
+            End If
+
+            ' ActualizeCue also sets Label4 and marks the cue changed, so the flag is cleared last.
+            GlobalVariables.CueNumber = Me.ListViewCue.FocusedItem.Index
+            GlobalVariables.ActualCue.Copy(GlobalVariables.CueArray(GlobalVariables.CueNumber))
+            ActualizeCue()
+            GlobalVariables.Valuechanged.Cue = False
+        ElseIf ToolBarButtonCueList.Pushed Then
+            For i = CLStart To CLStop
+                GlobalVariables.ActualCuelist(i) = Me.ListViewCue.FocusedItem.Index
+                ListViewCueListAdd.Items(i).SubItems(1).Text = Me.ListViewCue.FocusedItem.Index + 1
+                ListViewCueListAdd.Items(i).SubItems(2).Text = GlobalVariables.CueArray(Me.ListViewCue.FocusedItem.Index).Name
+            Next
+            GlobalVariables.Valuechanged.CueList = True
+        ElseIf ToolBarButtonSequence.Pushed Then
+            GlobalVariables.ActualSequence.CueNumber = Me.ListViewCue.FocusedItem.Index
+            TextBoxSequenceCue.Text = (GlobalVariables.ActualSequence.CueNumber + 1).ToString + "  " + GlobalVariables.CueArray(GlobalVariables.ActualSequence.CueNumber).Name
+            GlobalVariables.Valuechanged.Sequence = True
+        End If
     End Sub
 
     Private Sub ListViewCueList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewCueList.Click

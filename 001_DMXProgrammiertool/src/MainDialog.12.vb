@@ -10,11 +10,13 @@ Partial Public Class MainDialog
     ' ******************************* Upload / Download RS232 Handling ************************************
 
     Private Sub UploadingDone() Handles DLThreat.ULDone
+        ' Raised on the worker thread (StartThreat): the form is reached on its own thread.
+        If InvokeRequired Then Invoke(New MethodInvoker(AddressOf UploadingDone)) : Return
         If DLThreat.Type = RS232Communication.Control.RemoteCue _
         Or DLThreat.Type = RS232Communication.Control.RemoteCuelist _
         Or DLThreat.Type = RS232Communication.Control.RemoteSequence _
         Or DLThreat.Type = RS232Communication.Control.RemoteSuperCue _
-        Or 63 Then
+        Or DLThreat.Type = RS232Communication.Control.RemoteConfig Then
             System.Threading.Thread.Sleep(2000) ' Wait for timers to end
             StopWait()
         Else
@@ -24,6 +26,7 @@ Partial Public Class MainDialog
     End Sub
 
     Private Sub ErrorOccured() Handles DLThreat.ErrorOccured
+        If InvokeRequired Then Invoke(New MethodInvoker(AddressOf ErrorOccured)) : Return
         MessageBox.Show(Language.GetString("ErrorDL"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         StopWait()
     End Sub
@@ -214,6 +217,7 @@ Partial Public Class MainDialog
                 Counter.Visible = True
             Next
             ResetFocus()
+            ResumeLayout()
             Return True
         Catch ex As Exception
             MessageBox.Show(Language.GetString("WrongFile"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -519,11 +519,52 @@ Partial Public Class MainDialog
         Label6.Text = ""
 
         ' The title bar shows the default name until the project is saved under another name.
-        ActiveForm.Text = Language.GetString("Titel") & " - " & FileName
+        Text = Language.GetString("Titel") & " - " & FileName
 
         ResetFocus()
 
         ResumeLayout()
+
+    End Sub
+
+    Private Sub MenuItemOpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemOpenFile.Click
+
+        Dim i As Integer
+
+        ' Same save prompt as MenuItemNew_Click; Cancel keeps the current project.
+        If Valuechanged.All = True Then
+
+            Result = MessageBox.Show(Language.GetString("WarningOpen"), Language.GetString("Titel"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+
+            If Result = MsgBoxResult.Yes Then
+
+                MenuItemSave_Click(Nothing, Nothing)
+
+            ElseIf Result = MsgBoxResult.Cancel Then
+
+                Exit Sub
+
+            End If
+
+        End If
+
+        OpenFileDialog.Filter = "*.eds|*.eds"
+        OpenFileDialog.InitialDirectory = FolderName
+        OpenFileDialog.RestoreDirectory = True
+
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
+
+            ' OpenFile installs the devices of the file, so the current ones go first, as in
+            ' MenuItemNew_Click; a file that fails to open leaves an empty project, as at start.
+            For i = 0 To (DeviceMatrixLength * DeviceMatrixHeight) - 1
+
+                DeviceArray(i).Dispose()
+
+            Next
+
+            If Not OpenFile(OpenFileDialog.FileName) Then InitValues()
+
+        End If
 
     End Sub
 

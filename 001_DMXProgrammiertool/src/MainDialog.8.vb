@@ -23,7 +23,7 @@ Partial Public Class MainDialog
                 Dim ActualFile As New FileInfo(SaveFileDialog.FileName)
                 FileName = ActualFile.Name
                 FolderName = ActualFile.DirectoryName
-                ActiveForm.Text = Language.GetString("Titel") + " - " + FileName
+                Text = Language.GetString("Titel") + " - " + FileName
 
                 StatusBar.Panels(1).Text = Language.GetString("StatusBarTextSave") + " " + FileName + "..."
                 ProgressBarSave.Value = 0

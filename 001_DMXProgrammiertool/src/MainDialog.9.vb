@@ -335,6 +335,116 @@ Partial Public Class MainDialog
         MenuItemPaste.Enabled = True
     End Sub
 
+    'Paste, the counterpart of Copy
+    Private Sub MenuItemPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemPaste.Click
+        ' The focused control picks the target, and only a clipboard of the matching kind is
+        ' pasted into the working copy, which is then marked changed.
+        Dim i As Integer
+        If ListViewCue.Focused And Clipboards.Cue Then
+            ActualCue.Copy(CopyCue)
+            ActualizeCue()
+
+        ElseIf PanelDevice.Focused And Clipboards.Color Then
+            ' The copied colour goes to every selected lamp, scaled to the faders as Device_Click does.
+            Dim Factor As Double = IIf(Absolute, 1, 2.55)
+            SynchronizeFader(CopyColor.R / Factor, CopyColor.G / Factor, CopyColor.B / Factor, DeviceRGB(DeviceNumber))
+            ChangeColor(CopyColor.R / Factor, CopyColor.G / Factor, CopyColor.B / Factor)
+
+        ElseIf ListViewCueList.Focused And Clipboards.CueList Then
+            ActualCuelist.Copy(CopyCueList)
+            ActualizeCueList()
+            Valuechanged.CueList = True
+
+        ElseIf ListViewSequence.Focused And Clipboards.Sequence Then
+            ActualSequence.Copy(CopySequence)
+            ActualizeSequence()
+            Valuechanged.Sequence = True
+
+        ElseIf ListViewSuperCue.Focused And Clipboards.SuperCue Then
+            ActualSuperCue.Copy(CopySuperCue)
+            ActualizeSupercue()
+            Valuechanged.SuperCue = True
+
+        ElseIf ListViewCueListAdd.Focused And Clipboards.CueListEntry Then
+            ' The copied steps overwrite the steps from CLStart on, up to the last row.
+            For i = CLStart To Math.Min(CLStart + CLCopyStop - CLCopyStart, 172)
+                ActualCuelist(i) = CopyCuelistSteps(CLCopyStart + i - CLStart)
+                ActualCuelist.FadeingTime(i) = CopyCuelistSteps.FadeingTime(CLCopyStart + i - CLStart)
+                ActualCuelist.HoldingTime(i) = CopyCuelistSteps.HoldingTime(CLCopyStart + i - CLStart)
+            Next
+            ActualizeCueList()
+            Valuechanged.CueList = True
+
+        ElseIf ListViewSuperCueSteps.Focused And Clipboards.SuperCueEntry Then
+            For i = SCStart To Math.Min(SCStart + SCCopyStop - SCCopyStart, 511)
+                ActualSuperCue(i) = CopySuperCueSteps(SCCopyStart + i - SCStart)
+                ActualSuperCue.BasicType(i) = CopySuperCueSteps.BasicType(SCCopyStart + i - SCStart)
+                ActualSuperCue.Repeats(i) = CopySuperCueSteps.Repeats(SCCopyStart + i - SCStart)
+            Next
+            ActualizeSupercue()
+            Valuechanged.SuperCue = True
+
+        Else
+            ' Mode 2 pastes into a focused text box.
+            ProcessControls(Me.Controls, 2)
+        End If
+    End Sub
+
+    'Delete, the counterpart of Copy
+    Private Sub MenuItemDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDelete.Click
+        ' The focused control picks what is emptied in the working copy, which is then marked
+        ' changed (ActualizeCue marks the cue itself).
+        Dim i As Integer
+        If ListViewCue.Focused Then
+            ActualCue.Copy(New Cue)
+            ActualizeCue()
+
+        ElseIf PanelDevice.Focused Then
+            ' The selected lamps go dark.
+            SynchronizeFader(0, 0, 0, DeviceRGB(DeviceNumber))
+            ChangeColor(0, 0, 0)
+
+        ElseIf ListViewCueList.Focused Then
+            ActualCuelist.Copy(New CueList)
+            ActualizeCueList()
+            Valuechanged.CueList = True
+
+        ElseIf ListViewSequence.Focused Then
+            ActualSequence.Copy(New Sequence)
+            ActualizeSequence()
+            Valuechanged.Sequence = True
+
+        ElseIf ListViewSuperCue.Focused Then
+            ActualSuperCue.Copy(New SuperCue)
+            ActualizeSupercue()
+            Valuechanged.SuperCue = True
+
+        ElseIf ListViewCueListAdd.Focused Then
+            ' The selected steps get the values of a new cue list's steps.
+            Dim NewList As New CueList
+            For i = CLStart To CLStop
+                ActualCuelist(i) = NewList(i)
+                ActualCuelist.FadeingTime(i) = NewList.FadeingTime(i)
+                ActualCuelist.HoldingTime(i) = NewList.HoldingTime(i)
+            Next
+            ActualizeCueList()
+            Valuechanged.CueList = True
+
+        ElseIf ListViewSuperCueSteps.Focused Then
+            For i = SCStart To SCStop
+                ActualSuperCue(i) = 0
+                ActualSuperCue.BasicType(i) = 0
+                ActualSuperCue.Repeats(i) = 0
+            Next
+            ActualizeSupercue()
+            Valuechanged.SuperCue = True
+
+        Else
+            ' Mode 3 clears a focused text box.
+            ProcessControls(Me.Controls, 3)
+        End If
+    End Sub
+
     'copy, cut und paste von Controls wie z.B. Textfelder
     Private Sub ProcessControls(ByVal ctrls As Control.ControlCollection, ByVal CutCopyPasteDel As Integer)
         Dim ctrl As Control
@@ -472,6 +582,24 @@ Partial Public Class MainDialog
         Dim Mapping As New MappingTable
         Dim result As DialogResult = Mapping.ShowDialog
         Mapping.Dispose()
+    End Sub
+
+    'Lets the device play the element of the open editor
+    Private Sub MenuItemRemoteControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemRemoteControl.Click
+        ' The pushed toolbar button names the open editor; without one there is nothing to play.
+        If ToolBarButtonCue.Pushed Then
+            DLThreat.Type = RS232Communication.Control.RemoteCue
+        ElseIf ToolBarButtonCueList.Pushed Then
+            DLThreat.Type = RS232Communication.Control.RemoteCuelist
+        ElseIf ToolBarButtonSequence.Pushed Then
+            DLThreat.Type = RS232Communication.Control.RemoteSequence
+        ElseIf ToolBarButtonSuperCue.Pushed Then
+            DLThreat.Type = RS232Communication.Control.RemoteSuperCue
+        Else
+            Return
+        End If
+        ' UploadingDone or ErrorOccured ends the wait.
+        StartThreat(AddressOf DLThreat.Upload)
     End Sub
 
 #End Region

@@ -18,8 +18,8 @@ Partial Public Class MainDialog
         MenuItemCopy.Enabled = True
         MenuItemCut.Enabled = True
         MenuItemDelete.Enabled = True
-        ' Paste is offered only while Sequence is set.
-        If Sequence Then
+        ' Paste is offered only while the clipboard holds a sequence.
+        If Clipboards.Sequence Then
             ToolBarButtonPaste.Enabled = True
             MenuItemPaste.Enabled = True
         Else
@@ -230,3 +230,26 @@ Partial Public Class MainDialog
 #End Region
 
 End Class
+
+''' <summary>
+''' Rebuilds ActualSequence.Table from the identity table and the active shifts: per step each
+''' channel from start to stop moves width channels up, or down with LeftFlag. A channel that would
+''' leave its range has no target (-1, sent as &HFF &HFF); channels outside every range stay put.
+''' </summary>
+Module SequenceShift
+    Friend Sub GetSequenceTable()
+        Dim Shifts() As Sequence.Shifts
+        Dim Number, Channel, Target As Integer
+        With ActualSequence
+            Shifts = New Sequence.Shifts() {.Shift_1, .Shift_2, .Shift_3, .Shift_4, .Shift_5, .Shift_6, .Shift_7, .Shift_8, .Shift_9, .Shift_10}
+            .Table = New Sequence().Table
+            For Number = 0 To .ActiveShifts - 1
+                For Channel = Shifts(Number).ShiftStartAddress To Shifts(Number).ShiftStopAddress
+                    Target = Channel + IIf(Shifts(Number).LeftFlag, -Shifts(Number).ShiftWidth, Shifts(Number).ShiftWidth)
+                    If Target < Shifts(Number).ShiftStartAddress Or Target > Shifts(Number).ShiftStopAddress Then Target = -1
+                    .Table(Channel) = Target
+                Next
+            Next
+        End With
+    End Sub
+End Module

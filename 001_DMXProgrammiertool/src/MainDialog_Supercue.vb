@@ -95,13 +95,13 @@ Partial Public Class MainDialog
                 ComboBoxCueList.Enabled = True
                 ComboBoxSequence.Enabled = False
 
-                ComboBoxCueList.SelectedIndex = ActualSuperCue.Value(SCStart)
+                ComboBoxCueList.SelectedIndex = ActualSuperCue.BasicNumber(SCStart)
                 RadioButtonCueList.Checked = True
             Else
                 ComboBoxCueList.Enabled = False
                 ComboBoxSequence.Enabled = True
 
-                ComboBoxSequence.SelectedIndex = ActualSuperCue.Value(SCStart)
+                ComboBoxSequence.SelectedIndex = ActualSuperCue.BasicNumber(SCStart)
                 RadioButtonSequence.Checked = True
             End If
 
@@ -233,10 +233,10 @@ Partial Public Class MainDialog
 
                 If ActualSuperCue.BasicType(i) = 0 Then
                     .SubItems(1).Text = "Cuelist"
-                    .SubItems(2).Text = Convert.ToString(ActualSuperCue.Value(i) + 1) & "  " & CueListArray(ActualSuperCue.Value(i)).Name
+                    .SubItems(2).Text = Convert.ToString(ActualSuperCue.BasicNumber(i) + 1) & "  " & CueListArray(ActualSuperCue.BasicNumber(i)).Name
                 Else
                     .SubItems(1).Text = Language.GetString("Sequence")
-                    .SubItems(2).Text = Convert.ToString(ActualSuperCue.Value(i) + 1) & "  " & SequenceArray(ActualSuperCue.Value(i)).Name
+                    .SubItems(2).Text = Convert.ToString(ActualSuperCue.BasicNumber(i) + 1) & "  " & SequenceArray(ActualSuperCue.BasicNumber(i)).Name
                 End If
 
                 .SubItems(3).Text = Convert.ToString(ActualSuperCue.Repeats(i))

@@ -9,6 +9,8 @@ Partial Public Class MainDialog
     ''' Lists are reinitialised after every download type except ReadTime and ReadMapping.
     ''' </summary>
     Private Sub DownloadingDone() Handles DLThreat.DLDone
+        ' Raised on the worker thread (StartThreat): the form is reached on its own thread.
+        If InvokeRequired Then Invoke(New MethodInvoker(AddressOf DownloadingDone)) : Return
         'Manage what happens if the threat is ready...
         If Not (DLThreat.Type = RS232Communication.Control.ReadTime Or DLThreat.Type = RS232Communication.Control.ReadMapping) Then
             InitLists()
@@ -20,10 +22,118 @@ Partial Public Class MainDialog
     End Sub
 
     Private Sub ProgressbarValues(ByVal MaxSteps As Integer, ByVal Value As Integer, ByVal Text As String) Handles DLThreat.ProgressbarAdd
+        If InvokeRequired Then Invoke(New RS232Communication.ProgressbarAddEventHandler(AddressOf ProgressbarValues), MaxSteps, Value, Text) : Return
         ' Maximum is set first because a Value above Maximum throws.
         ProgressBarSave.Maximum = MaxSteps
         ProgressBarSave.Value = Value
         StatusBar.Panels(1).Text = Text
+    End Sub
+
+    ''' <summary>
+    ''' Runs one transfer of DLThreat on a worker thread, so the window repaints meanwhile. Its
+    ''' events (DLDone, ULDone, ErrorOccured) end the wait.
+    ''' </summary>
+    Private Sub StartThreat(ByVal Transfer As Threading.ThreadStart)
+        StartWait()
+        Dim Worker As New Threading.Thread(Transfer)
+        Worker.IsBackground = True
+        Worker.Start()
+    End Sub
+
+    ''' <summary>
+    ''' A download overwrites the project, so unsaved changes are offered for saving first, as in
+    ''' MenuItemOpenFile_Click. False on Cancel.
+    ''' </summary>
+    Private Function AskBeforeDownload() As Boolean
+        If Valuechanged.All = True Then
+            Result = MessageBox.Show(Language.GetString("WarningDL"), Language.GetString("Titel"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+            If Result = MsgBoxResult.Yes Then
+                MenuItemSave_Click(Nothing, Nothing)
+            ElseIf Result = MsgBoxResult.Cancel Then
+                Return False
+            End If
+        End If
+        Return True
+    End Function
+
+    Private Sub MenuItemDLAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDLAll.Click
+        If Not AskBeforeDownload() Then Return
+        ' DownloadAll does not read Type, but DownloadingDone does: ReadCue rebuilds the lists.
+        DLThreat.Type = RS232Communication.Control.ReadCue
+        StartThreat(AddressOf DLThreat.DownloadAll)
+    End Sub
+
+    Private Sub MenuItemDL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDLCues.Click, MenuItemDLCuelists.Click, MenuItemDLSequences.Click, MenuItemDLSupercues.Click, MenuItemDLMapping.Click
+        If Not AskBeforeDownload() Then Return
+        If sender Is MenuItemDLCues Then
+            DLThreat.Type = RS232Communication.Control.ReadCue
+        ElseIf sender Is MenuItemDLCuelists Then
+            DLThreat.Type = RS232Communication.Control.ReadCueList
+        ElseIf sender Is MenuItemDLSequences Then
+            DLThreat.Type = RS232Communication.Control.ReadSequence
+        ElseIf sender Is MenuItemDLSupercues Then
+            DLThreat.Type = RS232Communication.Control.ReadSuperCue
+        Else
+            DLThreat.Type = RS232Communication.Control.ReadMapping
+        End If
+        StartThreat(AddressOf DLThreat.Download)
+    End Sub
+
+#End Region
+
+#Region "Uploading the programms"
+
+    Private Sub MenuItemULAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemULAll.Click, MenuItemULActive.Click
+        ' UploadAll does not read Type, but UploadingDone does: a write code shows "finished".
+        DLThreat.Type = RS232Communication.Control.WriteCue
+        DLThreat.Actives = sender Is MenuItemULActive
+        StartThreat(AddressOf DLThreat.UploadAll)
+    End Sub
+
+    ''' <summary>
+    ''' The Actual items send the working copy under its number, the All items the stored array.
+    ''' The working copy first gets the checks and the table build of MenuItemSimulation_Click.
+    ''' </summary>
+    Private Sub MenuItemUL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemULActualCue.Click, MenuItemULAllCues.Click, _
+            MenuItemULActualCuelist.Click, MenuItemULAllCuelists.Click, MenuItemULActualSequence.Click, MenuItemULAllSequences.Click, _
+            MenuItemULActualSupercue.Click, MenuItemULAllSupercues.Click, MenuItemULMapping.Click
+        ToolBar.Focus()
+        If CancelEvent = True Then Return
+        DLThreat.SingleElement = sender Is MenuItemULActualCue Or sender Is MenuItemULActualCuelist Or sender Is MenuItemULActualSequence Or sender Is MenuItemULActualSupercue
+        If sender Is MenuItemULActualCue Or sender Is MenuItemULAllCues Then
+            DLThreat.Type = RS232Communication.Control.WriteCue
+        ElseIf sender Is MenuItemULActualCuelist Or sender Is MenuItemULAllCuelists Then
+            If DLThreat.SingleElement AndAlso Not CheckCuelistValues() Then Return
+            DLThreat.Type = RS232Communication.Control.WriteCueList
+        ElseIf sender Is MenuItemULActualSequence Or sender Is MenuItemULAllSequences Then
+            If DLThreat.SingleElement And ActualSequence.ProfMode = False Then GetSequenceTable()
+            DLThreat.Type = RS232Communication.Control.WriteSequence
+        ElseIf sender Is MenuItemULActualSupercue Or sender Is MenuItemULAllSupercues Then
+            If DLThreat.SingleElement AndAlso Not CheckSupercueValues() Then Return
+            DLThreat.Type = RS232Communication.Control.WriteSuperCue
+        Else
+            DLThreat.Type = RS232Communication.Control.WriteMapping
+        End If
+        StartThreat(AddressOf DLThreat.Upload)
+    End Sub
+
+    ' Sends the cue being edited live.
+    Private Sub ButtonPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPreview.Click
+        DLThreat.Preview = True
+        DLThreat.Type = RS232Communication.Control.RemoteConfig
+        StartThreat(AddressOf DLThreat.Upload)
+    End Sub
+
+    ' Sends a config file as it is (its first byte becomes Slot_0).
+    Private Sub MenuItemRemoteConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemRemoteConfig.Click
+        OpenFileDialog.Filter = "*.*|*.*"
+        OpenFileDialog.InitialDirectory = FolderName
+        OpenFileDialog.RestoreDirectory = True
+        If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Return
+        RemoteConfigFile = OpenFileDialog.FileName
+        DLThreat.Preview = False
+        DLThreat.Type = RS232Communication.Control.RemoteConfig
+        StartThreat(AddressOf DLThreat.Upload)
     End Sub
 
 #End Region

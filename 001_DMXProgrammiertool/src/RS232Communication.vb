@@ -306,13 +306,13 @@ Public Class RS232Communication
                 ' Preview sends Slot_0 = 0 and 512 channel bytes taken from ActualCue.
                 If Preview Then ' Preview
                     'Redim and fill with standard format
-                    ReDim buffer(3 + 512)
+                    ReDim buffer(4 + 512)
                     buffer(0) = &H3F
                     Slot_0 = 0 : buffer(1) = Slot_0
                     buffer_number = Converts.IntToBytes(512)
                     buffer(2) = buffer_number(0) : buffer(3) = buffer_number(1)
                     For i = 0 To 512 - 1
-                        buffer(i + 4) = ActualCue(Converts.Search(i, Mapping))
+                        buffer(i + 4) = ActualCue.Data(Converts.Search(i, Mapping))
                     Next
                 Else ' File
                     'Read file
@@ -488,6 +488,197 @@ Public Class RS232Communication
             Throw ex
         End Try
     End Sub
+
+    Private Sub DLCues()
+        Dim reply() As Byte
+        Dim retry, i, j As Integer
+        Dim DLCue As Cue
+        RaiseEvent ProgressbarAdd(511, 0, "Downloading Cues...")
+        Try
+            For i = 0 To 511
+                ' The reply is 517 bytes: the 516-byte WriteCue frame after the leading 0.
+                reply = DLElement(Control.ReadCue, i, 517, 0, retry)
+                DLCue = New Cue
+                For j = 0 To 511
+                    ' Reply byte 4 + j holds the channel that the upload took through Mapping.
+                    DLCue.Data(Converts.Search(j, Mapping)) = reply(4 + j)
+                Next j
+                DLCue.Active = Not IsNewElement(reply, GetSendingBuffer(Control.WriteCue, i, New Cue))
+                If DLCue.Active = True Then DLCue.Name = "no name"
+                DLCue.Number = i
+                CueArray(i) = DLCue
+                RaiseEvent ProgressbarAdd(511, i, "Downloading Cues...")
+            Next i
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Sub
+
+    Private Sub DLCuelists()
+        Dim reply() As Byte, time() As Integer
+        Dim retry, i, j As Integer
+        Dim DLCuelist As CueList
+        RaiseEvent ProgressbarAdd(62, 0, "Downloading Cuelists...")
+        Try
+            For i = 0 To 62
+                ' The reply is Steps*6+7 bytes, 6 per step from byte 6.
+                reply = DLElement(Control.ReadCueList, i, 6, 6, retry)
+                DLCuelist = New CueList
+                DLCuelist.Steps = Converts.BytesToInt(reply(4), reply(5) And &H5F)
+                DLCuelist.BlackFlag = (reply(5) And &H80) <> 0
+                DLCuelist.SingleFlag = (reply(5) And &H20) <> 0
+                For j = 0 To DLCuelist.Steps - 1
+                    DLCuelist.CueNumber(j) = Converts.BytesToInt(reply(j * 6 + 6), reply(j * 6 + 7))
+                    time = Converts.ConvertTime(Converts.BytesToInt(reply(j * 6 + 8), reply(j * 6 + 9)))
+                    DLCuelist.FadeingTime(j).Minutes = time(0)
+                    DLCuelist.FadeingTime(j).Seconds = time(1)
+                    DLCuelist.FadeingTime(j).Millis = time(2)
+                    time = Converts.ConvertTime(Converts.BytesToInt(reply(j * 6 + 10), reply(j * 6 + 11)))
+                    DLCuelist.HoldingTime(j).Minutes = time(0)
+                    DLCuelist.HoldingTime(j).Seconds = time(1)
+                    DLCuelist.HoldingTime(j).Millis = time(2)
+                Next j
+                DLCuelist.Active = Not IsNewElement(reply, GetSendingBuffer(Control.WriteCueList, i, New CueList))
+                If DLCuelist.Active = True Then DLCuelist.Name = "no name"
+                DLCuelist.Number = i
+                CueListArray(i) = DLCuelist
+                RaiseEvent ProgressbarAdd(62, i, "Downloading Cuelists...")
+            Next i
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Sub
+
+    Private Sub DLSequences()
+        Dim reply() As Byte, time() As Integer
+        Dim retry, i, j, entry As Integer
+        Dim DLSequence As Sequence
+        RaiseEvent ProgressbarAdd(62, 0, "Downloading Sequences...")
+        Try
+            For i = 0 To 62
+                ' The reply is 1037 bytes: the 1036-byte WriteSequence frame after the leading 0.
+                reply = DLElement(Control.ReadSequence, i, 1037, 0, retry)
+                DLSequence = New Sequence
+                DLSequence.CueNumber = Converts.BytesToInt(reply(4), reply(5) And &H5F)
+                DLSequence.BlackFlag = (reply(5) And &H80) <> 0
+                DLSequence.SingleFlag = (reply(5) And &H20) <> 0
+                time = Converts.ConvertTime(Converts.BytesToInt(reply(6), reply(7)))
+                DLSequence.FadeingTime.Minutes = time(0)
+                DLSequence.FadeingTime.Seconds = time(1)
+                DLSequence.FadeingTime.Millis = time(2)
+                time = Converts.ConvertTime(Converts.BytesToInt(reply(8), reply(9)))
+                DLSequence.HoldingTime.Minutes = time(0)
+                DLSequence.HoldingTime.Seconds = time(1)
+                DLSequence.HoldingTime.Millis = time(2)
+                DLSequence.ShiftSteps = Converts.BytesToInt(reply(10), reply(11))
+                For j = 0 To 511
+                    ' &HFFFF is a negative entry; any other value is the Mapping value of the target.
+                    entry = Converts.BytesToInt(reply(12 + j * 2), reply(13 + j * 2))
+                    If entry = &HFFFF Then
+                        DLSequence.Table(Converts.Search(j, Mapping)) = -1
+                    Else
+                        DLSequence.Table(Converts.Search(j, Mapping)) = Converts.Search(entry, Mapping)
+                    End If
+                Next j
+                DLSequence.Active = Not IsNewElement(reply, GetSendingBuffer(Control.WriteSequence, i, New Sequence))
+                ' The shifts are not transferred, so ProfMode keeps the table from being rebuilt.
+                If DLSequence.Active = True Then
+                    DLSequence.Name = "no name"
+                    DLSequence.ProfMode = True
+                End If
+                DLSequence.Number = i
+                SequenceArray(i) = DLSequence
+                RaiseEvent ProgressbarAdd(62, i, "Downloading Sequences...")
+            Next i
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Sub
+
+    Private Sub DLSupercues()
+        Dim reply() As Byte
+        Dim retry, i, j As Integer
+        Dim DLSuperCue As SuperCue
+        RaiseEvent ProgressbarAdd(30, 0, "Downloading Supercues...")
+        Try
+            For i = 0 To 30
+                ' The reply is Steps*4+7 bytes, 4 per step from byte 6.
+                reply = DLElement(Control.ReadSuperCue, i, 6, 4, retry)
+                DLSuperCue = New SuperCue
+                DLSuperCue.Steps = Converts.BytesToInt(reply(4), reply(5) And &H5F)
+                DLSuperCue.BlackFlag = (reply(5) And &H80) <> 0
+                DLSuperCue.SingleFlag = (reply(5) And &H20) <> 0
+                For j = 0 To DLSuperCue.Steps - 1
+                    ' &H10 in the high number byte marks a sequence step.
+                    DLSuperCue.BasicNumber(j) = Converts.BytesToInt(reply(j * 4 + 6), reply(j * 4 + 7) And &HEF)
+                    If (reply(j * 4 + 7) And &H10) <> 0 Then
+                        DLSuperCue.BasicType(j) = SuperCue.BasicTypes.Sequence
+                    Else
+                        DLSuperCue.BasicType(j) = SuperCue.BasicTypes.Cuelist
+                    End If
+                    DLSuperCue.Repeats(j) = Converts.BytesToInt(reply(j * 4 + 8), reply(j * 4 + 9))
+                Next j
+                DLSuperCue.Active = Not IsNewElement(reply, GetSendingBuffer(Control.WriteSuperCue, i, New SuperCue))
+                If DLSuperCue.Active = True Then DLSuperCue.Name = "no name"
+                DLSuperCue.Number = i
+                SuperCueArray(i) = DLSuperCue
+                RaiseEvent ProgressbarAdd(30, i, "Downloading Supercues...")
+            Next i
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Requests element Number and returns its reply once it passes, after ACK. The reply is
+    ''' Length bytes, or with StepBytes > 0 a Length-byte head whose bytes 4 and 5 give the step
+    ''' count (flags masked out), then StepBytes per step and the checksum. A short reply, another
+    ''' code or number, or a failed parity check gets NACK, a cleared input buffer and a new
+    ''' request; Retry counts the failures of the whole download, and more than 50 abort it, as
+    ''' in Upload.
+    ''' </summary>
+    Private Function DLElement(ByVal Request As Control, ByVal Number As Integer, ByVal Length As Integer, ByVal StepBytes As Integer, ByRef Retry As Integer) As Byte()
+        Dim reply() As Byte
+        Dim rest As Integer
+        Do
+            moRS232.ClearInputBuffer()
+            Send(GetSendingBuffer(Request, Number))
+            If moRS232.Read(Length) = Length Then
+                reply = moRS232.InputStream
+                If reply(1) = Request - &H80 And Converts.BytesToInt(reply(2), reply(3)) = Number Then
+                    If StepBytes > 0 Then
+                        rest = Converts.BytesToInt(reply(4), reply(5) And &H5F) * StepBytes + 1
+                        ReDim Preserve reply(Length + rest - 1)
+                        If moRS232.Read(rest) = rest Then
+                            moRS232.InputStream.CopyTo(reply, Length)
+                        Else
+                            reply = Nothing
+                        End If
+                    End If
+                    If Not reply Is Nothing AndAlso Converts.ParityCheck(reply) Then
+                        Send(GetSendingBuffer(Control.ACK))
+                        Return reply
+                    End If
+                End If
+            End If
+            Send(GetSendingBuffer(Control.NACK))
+            moRS232.ClearInputBuffer()
+            Retry += 1
+            If Retry > 50 Then Throw New ApplicationException("Reading error.")
+        Loop
+    End Function
+
+    ''' <summary>
+    ''' The frames carry no active flag and no name: an element reads as active when its reply
+    ''' differs from the frame of a new element (reply byte k = frame byte k-1).
+    ''' </summary>
+    Private Function IsNewElement(ByVal Reply() As Byte, ByVal Frame() As Byte) As Boolean
+        If Reply.Length <> Frame.Length + 1 Then Return False
+        For k As Integer = 0 To Frame.Length - 1
+            If Reply(k + 1) <> Frame(k) Then Return False
+        Next k
+        Return True
+    End Function
 
 #End Region
 

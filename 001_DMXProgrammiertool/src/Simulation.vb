@@ -163,7 +163,7 @@ Public Class Simulation
         ' cue.
         If FadingTime = StepCount Then
             For Count = 0 To 511
-                channelColor(Count) = CByte(StopCue.Value(Count))
+                channelColor(Count) = CByte(StopCue.Data(Count))
             Next
         Else
             For Count = 0 To 511
@@ -171,7 +171,7 @@ Public Class Simulation
                 ' FadingTime * (start - stop). With FadingTime 4, start 200 and stop 0, the ticks
                 ' give 150, 100, 50, then 0.
                 channelColor(Count) = CByte(
-                                        ((FadingTime - StepCount) / FadingTime) * ((StartCue.Value(Count) - StopCue.Value(Count))) + StopCue.Value(Count))
+                                        ((FadingTime - StepCount) / FadingTime) * ((StartCue.Data(Count) - StopCue.Data(Count))) + StopCue.Data(Count))
             Next
 
         End If
@@ -232,10 +232,50 @@ Public Class Simulation
         ' The previous target becomes the new start, so each fade begins from what is shown. This
         ' must run before StopColorCue is reloaded.
         StartColorCue.Copy(StopColorCue)
-        StopColorCue.Copy(CueArray(SimulationCuelist.Value(CueCount)))
+        StopColorCue.Copy(CueArray(SimulationCuelist.CueNumber(CueCount)))
         FadingTime = ConvertTime(SimulationCuelist.FadeingTime(CueCount).Minutes, SimulationCuelist.FadeingTime(CueCount).Seconds, SimulationCuelist.FadeingTime(CueCount).Millis)
         HoldingTime = ConvertTime(SimulationCuelist.HoldingTime(CueCount).Minutes, SimulationCuelist.HoldingTime(CueCount).Seconds, SimulationCuelist.HoldingTime(CueCount).Millis)
         CueCount += 1
+        TimerFade.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' The sequence counterpart of GetNextCuelistStep. Step 0 fades to the sequence's cue; each
+    ''' further step moves every level from channel i to channel Table(i), and a channel nothing
+    ''' moves into goes dark. The callers set FadingTime and HoldingTime.
+    ''' </summary>
+    Private Sub GetNextSequenceStep()
+        Static StepCount As Integer = 0
+        If SimulationSequence.ShiftSteps = 0 Then Exit Sub
+        If StepCount = SimulationSequence.ShiftSteps Then
+
+            StepCount = 0
+            If SimulationType = Types.Supercue Then
+                GetNextSuperCueStep()
+                Exit Sub
+            ElseIf SimulationSequence.SingleFlag = True Then
+                If SimulationSequence.BlackFlag = True Then
+                    StartColorCue = New Cue
+                    StopColorCue = New Cue
+                    FadeCue(StopColorCue, StartColorCue, 1)
+                End If
+                TimerFade.Enabled = False
+                ButtonGo.Enabled = True
+                Exit Sub
+            End If
+        End If
+
+        StartColorCue.Copy(StopColorCue)
+        If StepCount = 0 Then
+            StopColorCue.Copy(CueArray(SimulationSequence.CueNumber))
+        Else
+            Dim Levels(511) As Byte
+            For Count As Integer = 0 To 511
+                If SimulationSequence.Table(Count) >= 0 Then Levels(SimulationSequence.Table(Count)) = StartColorCue.Data(Count)
+            Next
+            StopColorCue.Data = Levels
+        End If
+        StepCount += 1
         TimerFade.Enabled = True
     End Sub
 
@@ -262,11 +302,11 @@ Public Class Simulation
         StartColorCue.Copy(StopColorCue)
         ' BasicType 0 selects a cuelist; any other value selects a sequence.
         If SimulationSupercue.BasicType(StepCount) = 0 Then
-            SimulationCuelist.Copy(CueListArray(SimulationSupercue.Value(StepCount)))
+            SimulationCuelist.Copy(CueListArray(SimulationSupercue.BasicNumber(StepCount)))
             ActualSimulation = Types.Cuelist
             GetNextCuelistStep()
         Else
-            SimulationSequence.Copy(SequenceArray(SimulationSupercue.Value(StepCount)))
+            SimulationSequence.Copy(SequenceArray(SimulationSupercue.BasicNumber(StepCount)))
             FadingTime = ConvertTime(SimulationSequence.FadeingTime.Minutes, SimulationSequence.FadeingTime.Seconds, SimulationSequence.FadeingTime.Millis)
             HoldingTime = ConvertTime(SimulationSequence.HoldingTime.Minutes, SimulationSequence.HoldingTime.Seconds, SimulationSequence.HoldingTime.Millis)
             ActualSimulation = Types.Sequence

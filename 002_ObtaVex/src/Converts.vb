@@ -630,6 +630,21 @@ Module Converts
         CancelEvent = False
         Return True
     End Function
+    ''' <summary>
+    ''' The check ListViewCueList_Click runs before it stores the edited cue list: the fade and hold
+    ''' times of the main time set, all 16 steps. The message comes from CheckTime.
+    ''' </summary>
+    Friend Function CheckCuelistValues() As Boolean
+        For i As Integer = 0 To 15
+            If Not CheckTime(CInt(ActualCuelist.FadeingTime(i).Time(ActualCuelist.MainTimeValue - 1).Minutes), _
+                             CInt(ActualCuelist.FadeingTime(i).Time(ActualCuelist.MainTimeValue - 1).Seconds), _
+                             CInt(ActualCuelist.FadeingTime(i).Time(ActualCuelist.MainTimeValue - 1).Millis), True) Then Return False
+            If Not CheckTime(CInt(ActualCuelist.HoldingTime(i).Time(ActualCuelist.MainTimeValue - 1).Minutes), _
+                             CInt(ActualCuelist.HoldingTime(i).Time(ActualCuelist.MainTimeValue - 1).Seconds), _
+                             CInt(ActualCuelist.HoldingTime(i).Time(ActualCuelist.MainTimeValue - 1).Millis), False) Then Return False
+        Next i
+        Return True
+    End Function
     Friend Function CheckSupercueValues() As Boolean
         'Check if the repeats and steps the user entered in the supercue are valid
         For i As Integer = 0 To ActualSuperCue.Steps - 1

@@ -54,6 +54,16 @@
         End Set
     End Property
 
+    ' Indexing a cue means its channel byte, Data(Index).
+    Default Public Property Item(ByVal Index As Integer)
+        Get
+            Return Data(Index)
+        End Get
+        Set(ByVal Value)
+            Data(Index) = Value
+        End Set
+    End Property
+
     Public Property Active()
         Get
             Return CueActive

@@ -36,7 +36,7 @@ Partial Public Class MainDialog
 
         Catch ex As Exception
 
-            MessageBox.Show(GetString("SaveError"), GetString("Titel"), MessageBoxButtons.OK, _
+            MessageBox.Show(Language.GetString("SaveError"), Language.GetString("Titel"), MessageBoxButtons.OK, _
                                 MessageBoxIcon.Error)
         End Try
 
@@ -47,7 +47,7 @@ Partial Public Class MainDialog
 
         If SuperCueArray(SuperCueNumber).Active = True Then
 
-            Result = MessageBox.Show(GetString("OverrideSupercue"), GetString("Titel"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+            Result = MessageBox.Show(Language.GetString("OverrideSupercue"), Language.GetString("Titel"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
 
             If Result = MsgBoxResult.No Then
                 Exit Sub
@@ -86,7 +86,7 @@ Partial Public Class MainDialog
             End If
         Catch
 
-            MessageBox.Show(GetString("WrongFile"), GetString("Titel"), MessageBoxButtons.OK, _
+            MessageBox.Show(Language.GetString("WrongFile"), Language.GetString("Titel"), MessageBoxButtons.OK, _
                                 MessageBoxIcon.Error)
         End Try
 
@@ -113,7 +113,7 @@ Partial Public Class MainDialog
         If CancelEvent = True Then Exit Sub
 
         If Valuechanged.CueList = True Or Valuechanged.Sequence = True Or Valuechanged.SuperCue = True Then
-            If MessageBox.Show(GetString("ChangeWithoutSave"), GetString("Titel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+            If MessageBox.Show(Language.GetString("ChangeWithoutSave"), Language.GetString("Titel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
                 Exit Sub
             End If
             Valuechanged.CueList = False
@@ -205,7 +205,7 @@ Partial Public Class MainDialog
 
 
         If Valuechanged.Cue = True Or Valuechanged.Sequence = True Or Valuechanged.SuperCue = True Then
-            If MessageBox.Show(GetString("ChangeWithoutSave"), GetString("Titel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+            If MessageBox.Show(Language.GetString("ChangeWithoutSave"), Language.GetString("Titel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
                 Exit Sub
             End If
             Valuechanged.Cue = False
@@ -286,7 +286,7 @@ Partial Public Class MainDialog
 
 
         If Valuechanged.CueList = True Or Valuechanged.Cue = True Or Valuechanged.SuperCue = True Then
-            If MessageBox.Show(GetString("ChangeWithoutSave"), GetString("Titel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+            If MessageBox.Show(Language.GetString("ChangeWithoutSave"), Language.GetString("Titel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
                 Exit Sub
             End If
             Valuechanged.CueList = False
@@ -313,8 +313,8 @@ Partial Public Class MainDialog
         ToolBarButtonDelete.Enabled = False
         ToolBarButtonPlus.Enabled = False
         ToolBarButtonMinus.Enabled = False
-        Label4.Text = GetString("Sequence") & ": " & (SequenceNumber + 1).ToString
-        Label6.Text = GetString("Sequence") & " Generator"
+        Label4.Text = Language.GetString("Sequence") & ": " & (SequenceNumber + 1).ToString
+        Label6.Text = Language.GetString("Sequence") & " Generator"
 
         MenuItemSaveCue.Enabled = False
         MenuItemLoadCue.Enabled = False
@@ -367,7 +367,7 @@ Partial Public Class MainDialog
         If CancelEvent = True Then Exit Sub
 
         If Valuechanged.CueList = True Or Valuechanged.Sequence = True Or Valuechanged.Cue = True Then
-            If MessageBox.Show(GetString("ChangeWithoutSave"), GetString("Titel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+            If MessageBox.Show(Language.GetString("ChangeWithoutSave"), Language.GetString("Titel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
                 Exit Sub
             End If
             Valuechanged.CueList = False
@@ -495,6 +495,166 @@ Partial Public Class MainDialog
         ToolBarButtonPaste.Enabled = True
         MenuItemPaste.Enabled = True
 
+    End Sub
+
+    ''' <summary>
+    ''' Counterpart of MenuItemCopy_Click: whole elements replace the current one, steps go in from
+    ''' the first selected step on, a colour goes to the selected lamps.
+    ''' </summary>
+    Private Sub MenuItemPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemPaste.Click
+
+        If ListViewCue.Focused = True Then
+            If Clipboards.Cue = True Then
+                ActualCue.Copy(CopyCue)
+                ActualCue.Active = True
+                CueArray(CueNumber).Copy(ActualCue)
+                ListViewCue.Items(CueNumber).ForeColor = Color.Black
+                ListViewCue.Items(CueNumber).SubItems(1).Text = CStr(ActualCue.Name)
+                ActualizeCue()
+                Valuechanged.Cue = False
+            End If
+        ElseIf PanelDevice.Focused = True Then
+            If Clipboards.Color = True Then
+                PasteColor(CopyColor)
+            End If
+        ElseIf ListViewCueList.Focused = True Then
+            If Clipboards.CueList = True Then
+                ActualCuelist.Copy(CopyCueList)
+                ActualCuelist.Active = True
+                CueListArray(CueListNumber).Copy(ActualCuelist)
+                ListViewCueList.Items(CueListNumber).ForeColor = Color.Black
+                ListViewCueList.Items(CueListNumber).SubItems(1).Text = CStr(ActualCuelist.Name)
+                ActualizeCueList()
+                Valuechanged.CueList = False
+            End If
+        ElseIf ListViewSequence.Focused = True Then
+            If Clipboards.Sequence = True Then
+                ActualSequence.Copy(CopySequence)
+                ActualSequence.Active = True
+                SequenceArray(SequenceNumber).Copy(ActualSequence)
+                ListViewSequence.Items(SequenceNumber).ForeColor = Color.Black
+                ListViewSequence.Items(SequenceNumber).SubItems(1).Text = CStr(ActualSequence.Name)
+                ActualizeSequence()
+            End If
+        ElseIf ListViewSuperCue.Focused = True Then
+            If Clipboards.SuperCue = True Then
+                ActualSuperCue.Copy(CopySuperCue)
+                ActualSuperCue.Active = True
+                SuperCueArray(SuperCueNumber).Copy(ActualSuperCue)
+                ListViewSuperCue.Items(SuperCueNumber).ForeColor = Color.Black
+                ListViewSuperCue.Items(SuperCueNumber).SubItems(1).Text = CStr(ActualSuperCue.Name)
+                ActualizeSupercue()
+                Valuechanged.SuperCue = False
+            End If
+        ElseIf ListViewCueListAdd.Focused = True Then
+            If Clipboards.CueListEntry = True Then
+                ' Steps that would run past step 16 are dropped.
+                For i As Integer = CLCopyStart To CLCopyStop
+                    If CLStart + i - CLCopyStart > 15 Then Exit For
+                    ActualCuelist(CLStart + i - CLCopyStart) = CopyCuelistSteps(i)
+                    System.Array.Copy(CopyCuelistSteps.FadeingTime(i).Time, ActualCuelist.FadeingTime(CLStart + i - CLCopyStart).Time, 9)
+                    System.Array.Copy(CopyCuelistSteps.HoldingTime(i).Time, ActualCuelist.HoldingTime(CLStart + i - CLCopyStart).Time, 9)
+                Next
+                ActualizeCueList()
+                Valuechanged.CueList = True
+            End If
+        ElseIf ListViewSuperCueSteps.Focused = True Then
+            If Clipboards.SuperCueEntry = True Then
+                ' Steps that would run past step 32 are dropped.
+                For i As Integer = SCCopyStart To SCCopyStop
+                    If SCStart + i - SCCopyStart > 31 Then Exit For
+                    ActualSuperCue(SCStart + i - SCCopyStart) = CopySuperCueSteps(i)
+                    ActualSuperCue.BasicType(SCStart + i - SCCopyStart) = CopySuperCueSteps.BasicType(i)
+                    ActualSuperCue.Repeats(SCStart + i - SCCopyStart) = CopySuperCueSteps.Repeats(i)
+                Next
+                ActualizeSupercue()
+                Valuechanged.SuperCue = True
+            End If
+        Else
+            ProcessControls(Controls, 2)
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Counterpart of MenuItemCopy_Click: whole elements are reset to empty ones, steps to cue or
+    ''' entry 1 with default times, the selected lamps to black.
+    ''' </summary>
+    Private Sub MenuItemDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDelete.Click
+
+        If ListViewCue.Focused = True Then
+            CueArray(CueNumber) = New Cue
+            ActualCue.Copy(CueArray(CueNumber))
+            ListViewCue.Items(CueNumber).ForeColor = Color.LightGray
+            ListViewCue.Items(CueNumber).SubItems(1).Text = CStr(ActualCue.Name)
+            ActualizeCue()
+            Valuechanged.Cue = False
+        ElseIf PanelDevice.Focused = True Then
+            PasteColor(Color.Black)
+        ElseIf ListViewCueList.Focused = True Then
+            CueListArray(CueListNumber) = New CueList
+            ActualCuelist.Copy(CueListArray(CueListNumber))
+            ListViewCueList.Items(CueListNumber).ForeColor = Color.LightGray
+            ListViewCueList.Items(CueListNumber).SubItems(1).Text = CStr(ActualCuelist.Name)
+            ActualizeCueList()
+            Valuechanged.CueList = False
+        ElseIf ListViewSequence.Focused = True Then
+            SequenceArray(SequenceNumber) = New Sequence
+            ActualSequence.Copy(SequenceArray(SequenceNumber))
+            ListViewSequence.Items(SequenceNumber).ForeColor = Color.LightGray
+            ListViewSequence.Items(SequenceNumber).SubItems(1).Text = CStr(ActualSequence.Name)
+            ActualizeSequence()
+        ElseIf ListViewSuperCue.Focused = True Then
+            SuperCueArray(SuperCueNumber) = New SuperCue
+            ActualSuperCue.Copy(SuperCueArray(SuperCueNumber))
+            ListViewSuperCue.Items(SuperCueNumber).ForeColor = Color.LightGray
+            ListViewSuperCue.Items(SuperCueNumber).SubItems(1).Text = CStr(ActualSuperCue.Name)
+            ActualizeSupercue()
+            Valuechanged.SuperCue = False
+        ElseIf ListViewCueListAdd.Focused = True Then
+            Dim EmptyList As New CueList
+            For i As Integer = CLStart To CLStop
+                ActualCuelist(i) = EmptyList(i)
+                System.Array.Copy(EmptyList.FadeingTime(i).Time, ActualCuelist.FadeingTime(i).Time, 9)
+                System.Array.Copy(EmptyList.HoldingTime(i).Time, ActualCuelist.HoldingTime(i).Time, 9)
+            Next
+            ActualizeCueList()
+            Valuechanged.CueList = True
+        ElseIf ListViewSuperCueSteps.Focused = True Then
+            For i As Integer = SCStart To SCStop
+                ActualSuperCue(i) = 0
+                ActualSuperCue.BasicType(i) = SuperCue.BasicTypes.Cuelist
+                ActualSuperCue.Repeats(i) = 0
+            Next
+            ActualizeSupercue()
+            Valuechanged.SuperCue = True
+        Else
+            ProcessControls(Controls, 3)
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Gives the selected lamps a colour through the faders, as Device_Click does.
+    ''' </summary>
+    Private Sub PasteColor(ByVal NewColor As Color)
+        Dim PasteRGB(2) As Byte
+        PasteRGB(0) = NewColor.R
+        PasteRGB(1) = NewColor.G
+        PasteRGB(2) = NewColor.B
+        If GlobalVariables.Absolute = False Then
+            PasteRGB(0) /= 2.55
+            PasteRGB(1) /= 2.55
+            PasteRGB(2) /= 2.55
+        End If
+        If GlobalVariables.DeviceRGB(GlobalVariables.DeviceNumber) = True Then
+            SynchronizeFader(PasteRGB(0), PasteRGB(1), PasteRGB(2), True)
+        Else
+            SynchronizeFader(PasteRGB(0), PasteRGB(0), PasteRGB(0), False)
+        End If
+        ChangeColor(PasteRGB(0), PasteRGB(1), PasteRGB(2))
     End Sub
 
     Private Sub ProcessControls(ByVal ctrls As Control.ControlCollection, ByVal CutCopyPasteDel As Integer)
@@ -660,7 +820,7 @@ Partial Public Class MainDialog
                 Process.Start(path)
             End If
         Catch ex As Exception
-            MessageBox.Show(GetString("ExcelError"), GetString("Titel"), MessageBoxButtons.OK, _
+            MessageBox.Show(Language.GetString("ExcelError"), Language.GetString("Titel"), MessageBoxButtons.OK, _
                                     MessageBoxIcon.Error)
         End Try
 

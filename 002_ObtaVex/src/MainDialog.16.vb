@@ -359,6 +359,37 @@ Partial Public Class MainDialog
 
     End Sub
 
+    ''' <summary>
+    ''' Values come in fader scale: 0 to 255 in absolute mode, otherwise percent. Every selected
+    ''' lamp takes the colour, and its channels in ActualCue take the bytes.
+    ''' </summary>
+    Friend Sub ChangeColor(ByVal Red As Integer, ByVal Green As Integer, ByVal Blue As Integer)
+        If GlobalVariables.Absolute = False Then
+            Red = CInt(Red * 2.55)
+            Green = CInt(Green * 2.55)
+            Blue = CInt(Blue * 2.55)
+        End If
+        Dim i As Integer = 0
+        ' Same channel walk as ActualizeCue: three channels for an RGB lamp, one for a monochrome
+        ' lamp.
+        For j As Integer = 0 To GlobalVariables.DeviceMatrixHeight * GlobalVariables.DeviceMatrixLength - 1
+            If DeviceArray(j).BorderStyle = BorderStyle.FixedSingle Then
+                DeviceArray(j).BackColor = Color.FromArgb(Red, Green, Blue)
+                GlobalVariables.ActualCue(i) = Red
+                If GlobalVariables.DeviceRGB(j) = True Then
+                    GlobalVariables.ActualCue(i + 1) = Green
+                    GlobalVariables.ActualCue(i + 2) = Blue
+                End If
+            End If
+            If GlobalVariables.DeviceRGB(j) = True Then
+                i += 3
+            Else
+                i += 1
+            End If
+        Next
+        GlobalVariables.Valuechanged.Cue = True
+    End Sub
+
 
     ''' <summary>
     ''' In absolute mode only the limits are raised. ActualizeCue then reloads the faders from lamp
@@ -520,9 +551,12 @@ Partial Public Class MainDialog
             DownloadMenu.Enabled = False
             MenuItemControl.Enabled = False
             DLThreat.ConnectVario_Sequencer()
-            ' TimerDMX runs only while online.
-            TimerDMX.Enabled = True
-            TimerDMX.Start()
+            ' TimerDMX runs only while online: a failed connect has unticked the box already
+            ' (ErrorOccured).
+            If CheckBoxCueOnline.Checked = True Then
+                TimerDMX.Enabled = True
+                TimerDMX.Start()
+            End If
         Else
             CheckBoxCueOnline.Text = "Online"
             DownloadMenu.Enabled = True
@@ -532,6 +566,15 @@ Partial Public Class MainDialog
             TimerDMX.Stop()
             TimerDMX.Enabled = False
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Sends the levels of the cue being edited over the link opened by the Online box.
+    ''' </summary>
+    Private Sub TimerDMX_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerDMX.Tick
+        ' Without Preview the frame would be read from RemoteConfigFile.
+        DLThreat.Preview = True
+        DLThreat.Vario_DMX_Data()
     End Sub
 
     Private Sub Panel2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) _

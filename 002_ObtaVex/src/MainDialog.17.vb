@@ -3,6 +3,56 @@ Imports System.Resources
 Partial Public Class MainDialog
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' The cue list serves three editors: the cue editor loads the clicked cue, the cue list
+    ''' editor puts it into the selected steps and the sequence editor makes it the sequence's cue.
+    ''' </summary>
+    Private Sub ListViewCue_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewCue.Click
+        Dim ClickedCue As Integer = ListViewCue.FocusedItem.Index
+
+        If ToolBarButtonCue.Pushed = True Then
+            SetCopyPaste()
+
+            If Valuechanged.Cue Then
+                If Warning Then
+                    Result = MessageBox.Show(Language.GetString("WarningSaveCue"), Language.GetString("Titel"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+                Else
+                    ' With warnings off, unsaved changes are saved without asking.
+                    Result = MsgBoxResult.Yes
+                End If
+                If Result = MsgBoxResult.Yes Then
+                    ' The edited cue is kept under its own number, CueNumber.
+                    ActualCue.Active = True
+                    CueArray(CueNumber).Copy(ActualCue)
+                    ListViewCue.Items(CueNumber).SubItems(1).Text = CStr(ActualCue.Name)
+                    ListViewCue.Items(CueNumber).ForeColor = Color.Black
+                ElseIf Result = MsgBoxResult.Cancel Then
+                    ListViewCue.Items(CueNumber).Selected = True
+                    ListViewCue.Items(CueNumber).Focused = True
+                    Exit Sub
+                End If
+            End If
+            CueNumber = ClickedCue
+            ActualCue.Copy(CueArray(CueNumber))
+            ActualizeCue()
+            ' Cleared last: ActualizeCue sets it.
+            Valuechanged.Cue = False
+
+        ElseIf ToolBarButtonCueList.Pushed = True Then
+            For i As Integer = CLStart To CLStop
+                ActualCuelist(i) = ClickedCue
+                ListViewCueListAdd.Items(i).SubItems(1).Text = CStr(ClickedCue + 1)
+                ListViewCueListAdd.Items(i).SubItems(2).Text = CStr(CueArray(ClickedCue).Name)
+            Next
+            Valuechanged.CueList = True
+
+        ElseIf ToolBarButtonSequence.Pushed = True Then
+            ActualSequence.CueNumber = ClickedCue
+            TextBoxSequenceCue.Text = (ClickedCue + 1).ToString + "  " + CueArray(ClickedCue).Name
+            Valuechanged.Sequence = True
+        End If
+    End Sub
+
     Private Sub ListViewCueList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewCueList.Click
         SetCopyPaste()
 

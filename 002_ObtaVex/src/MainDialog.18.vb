@@ -376,6 +376,8 @@ Partial Public Class MainDialog
 
 
     Private Sub DownloadingDone() Handles DLThreat.DLDone
+        ' Raised on the worker thread (StartThreat): the form is reached on its own thread.
+        If InvokeRequired Then Invoke(New MethodInvoker(AddressOf DownloadingDone)) : Exit Sub
         ' After reading the time or the mapping the lists are not rebuilt. Every other transfer
         ' type reinitialises them.
         If DLThreat.Type <> RS232Communication.Control.ReadTime And DLThreat.Type <> RS232Communication.Control.ReadMapping Then
@@ -387,11 +389,94 @@ Partial Public Class MainDialog
     End Sub
 
     Private Sub ProgressbarValues(ByVal MaxSteps As Integer, ByVal Value As Integer, ByVal Text As String) Handles DLThreat.ProgressbarAdd
+        If InvokeRequired Then Invoke(New RS232Communication.ProgressbarAddEventHandler(AddressOf ProgressbarValues), MaxSteps, Value, Text) : Exit Sub
         ' Maximum is set before Value, since a Value above the current Maximum throws
         ' ArgumentOutOfRangeException, for example Value 40 while Maximum is still 20.
         ProgressBarSave.Maximum = MaxSteps
         ProgressBarSave.Value = Value
         StatusBar.Panels(1).Text = Text
+    End Sub
+
+    ''' <summary>
+    ''' Runs one transfer of DLThreat on a worker thread, so the window repaints meanwhile. Its
+    ''' events (DLDone, ULDone, ErrorOccured) end the wait.
+    ''' </summary>
+    Private Sub StartThreat(ByVal Transfer As System.Threading.ThreadStart)
+        StartWait()
+        Dim Worker As New System.Threading.Thread(Transfer)
+        Worker.IsBackground = True
+        Worker.Start()
+    End Sub
+
+    ''' <summary>
+    ''' A download overwrites the project, so unsaved changes are offered for saving first, as in
+    ''' MenuItemOpenFile_Click. False on Cancel.
+    ''' </summary>
+    Private Function AskBeforeDownload() As Boolean
+        If Valuechanged.All = True Then
+            Result = MessageBox.Show(Language.GetString("WarningDL"), Language.GetString("Titel"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+            If Result = MsgBoxResult.Yes Then
+                MenuItemSave_Click(Nothing, Nothing)
+            ElseIf Result = MsgBoxResult.Cancel Then
+                Return False
+            End If
+        End If
+        Return True
+    End Function
+
+    Private Sub MenuItemDLAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDLAll.Click
+        If AskBeforeDownload() = False Then Exit Sub
+        ' DownloadAll does not read Type, but DownloadingDone does: ReadCue rebuilds the lists.
+        DLThreat.Type = RS232Communication.Control.ReadCue
+        StartThreat(AddressOf DLThreat.DownloadAll)
+    End Sub
+
+    Private Sub MenuItemDL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDLCues.Click, MenuItemDLCuelists.Click, MenuItemDLSequences.Click, MenuItemDLSupercues.Click, MenuItemDLMapping.Click
+        If AskBeforeDownload() = False Then Exit Sub
+        If sender Is MenuItemDLCues Then
+            DLThreat.Type = RS232Communication.Control.ReadCue
+        ElseIf sender Is MenuItemDLCuelists Then
+            DLThreat.Type = RS232Communication.Control.ReadCueList
+        ElseIf sender Is MenuItemDLSequences Then
+            DLThreat.Type = RS232Communication.Control.ReadSequence
+        ElseIf sender Is MenuItemDLSupercues Then
+            DLThreat.Type = RS232Communication.Control.ReadSuperCue
+        Else
+            DLThreat.Type = RS232Communication.Control.ReadMapping
+        End If
+        StartThreat(AddressOf DLThreat.Download)
+    End Sub
+
+    Private Sub MenuItemULAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemULAll.Click, MenuItemULActive.Click
+        ' Upload Active skips the elements whose Active is False.
+        DLThreat.Actives = sender Is MenuItemULActive
+        StartThreat(AddressOf DLThreat.UploadAll)
+    End Sub
+
+    ''' <summary>
+    ''' The Actual items send the working copy under its number, the All items the stored array.
+    ''' The working copy first gets the checks of MenuItemSimulation_Click and ListViewCueList_Click.
+    ''' </summary>
+    Private Sub MenuItemUL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemULActualCue.Click, MenuItemULAllCues.Click, _
+            MenuItemULActualCuelist.Click, MenuItemULAllCuelists.Click, MenuItemULActualSequence.Click, MenuItemULAllSequences.Click, _
+            MenuItemULActualSupercue.Click, MenuItemULAllSupercues.Click, MenuItemULMapping.Click
+        ToolBar.Focus()
+        If CancelEvent = True Then Exit Sub
+        DLThreat.SingleElement = sender Is MenuItemULActualCue Or sender Is MenuItemULActualCuelist Or sender Is MenuItemULActualSequence Or sender Is MenuItemULActualSupercue
+        If sender Is MenuItemULActualCue Or sender Is MenuItemULAllCues Then
+            DLThreat.Type = RS232Communication.Control.WriteCue
+        ElseIf sender Is MenuItemULActualCuelist Or sender Is MenuItemULAllCuelists Then
+            If DLThreat.SingleElement AndAlso CheckCuelistValues() = False Then Exit Sub
+            DLThreat.Type = RS232Communication.Control.WriteCueList
+        ElseIf sender Is MenuItemULActualSequence Or sender Is MenuItemULAllSequences Then
+            DLThreat.Type = RS232Communication.Control.WriteSequence
+        ElseIf sender Is MenuItemULActualSupercue Or sender Is MenuItemULAllSupercues Then
+            If DLThreat.SingleElement AndAlso CheckSupercueValues() = False Then Exit Sub
+            DLThreat.Type = RS232Communication.Control.WriteSuperCue
+        Else
+            DLThreat.Type = RS232Communication.Control.WriteMapping
+        End If
+        StartThreat(AddressOf DLThreat.Upload)
     End Sub
 #End Region
 End Class

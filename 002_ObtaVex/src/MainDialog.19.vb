@@ -25,6 +25,8 @@ Partial Public Class MainDialog
     ' Performes things which have to be done when transfering is finished
     Private Sub UploadingDone() _
      Handles DLThreat.ULDone
+        ' Raised on the worker thread (StartThreat): the form is reached on its own thread.
+        If InvokeRequired Then Invoke(New MethodInvoker(AddressOf UploadingDone)) : Exit Sub
 
         MessageBox.Show(Language.GetString("FinishUL"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Information)
         StopWait()
@@ -33,6 +35,7 @@ Partial Public Class MainDialog
     ' Performes things which have to be done when an error in transfering occures
     Private Sub ErrorOccured() _
      Handles DLThreat.ErrorOccured
+        If InvokeRequired Then Invoke(New MethodInvoker(AddressOf ErrorOccured)) : Exit Sub
 
         MessageBox.Show(Language.GetString("ErrorDL"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         If CheckBoxCueOnline.Checked Then CheckBoxCueOnline.Checked = False
@@ -466,6 +469,12 @@ Friend Module GlobalVariables
     Friend Supercuesteps As Integer 'Anzahl an Supercueeinträgen
     Friend FileDate As Date = Now   'Dateidatum [lvs-Datei]
     Friend TimeBase As Integer = 25 'Time base of the CLUT; Will be read from the CLUT and is divider for setting the fade/hold times in the menu
+    Friend EIBCommand As Integer 'Shown and set by the shared DefaultSettings dialog
+    Friend ReadOnly Property InternalTimeBase As Integer 'The shared DefaultSettings dialog reads TimeBase by this name
+        Get
+            Return TimeBase
+        End Get
+    End Property
 
     Friend DeviceMatrixHeight As Integer = 1   'Maxima Devices at every y-point of the Matrix
     Friend DeviceMatrixLength As Integer = 16  'Setup for every y-point

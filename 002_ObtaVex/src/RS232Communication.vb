@@ -659,9 +659,147 @@ Partial Public Class RS232Communication
 #Region "Download"
 
     ''' <summary>
+    ''' Reads cues 0-63 as 100-byte replies. Reply byte k holds frame byte k - 1 of the WriteCue
+    ''' layout: byte 1 must be 0, the WriteCue code, and the 96 channel bytes sit at 3-98. A bad
+    ''' reply is answered with NACK and the same index is read again; more than 50 bad replies
+    ''' throw, as in Upload.
+    ''' </summary>
+    Private Sub DLCues()
+        Dim i As Integer
+        Dim j As Integer
+        Dim k As Integer
+        Dim Active As Boolean
+
+        RaiseEvent ProgressbarAdd(64, 0, "Downloading Cues...")
+
+        Try
+            For i = 0 To 63
+                moRS232.ClearInputBuffer()
+                Send(GetSendingBuffer(Control.ReadCue, i))
+
+                moRS232.Read(100)
+
+                If moRS232.InputStream(1) <> 0 Or Not Converts.ParityCheck(moRS232.InputStream) Then
+                    i -= 1
+                    j += 1
+                    Send(GetSendingBuffer(Control.NACK))
+                    If j > 50 Then
+                        Throw New ApplicationException("Too many errors")
+                    End If
+                Else
+                    Send(GetSendingBuffer(Control.ACK))
+
+                    ActualCue = New Cue
+                    Active = False
+                    For k = 0 To 95
+                        ActualCue(k) = moRS232.InputStream(k + 3)
+                        If moRS232.InputStream(k + 3) <> 0 Then Active = True
+                    Next k
+
+                    ' Names are not transferred. A cue with any channel above zero counts as
+                    ' active and gets the placeholder name, an all-black one as unused.
+                    If Active = True Then
+                        ActualCue.Active = True
+                        ActualCue.Name = "no name"
+                    End If
+
+                    CueArray(i).Copy(ActualCue)
+                    RaiseEvent ProgressbarAdd(64, i, "Downloading Cues...")
+                End If
+
+                moRS232.ClearInputBuffer()
+                Thread.Sleep(100)
+            Next i
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads cue lists 0-7 as 596-byte replies with code 1 (WriteCueList) in byte 1. Step n takes
+    ''' 37 bytes from reply byte n * 37 + 3: the cue byte, nine fade and nine hold times. Only the
+    ''' last step carries flags in bits 6 and 7 of its cue byte, and it gives the step count.
+    ''' </summary>
+    Private Sub DLCuelists()
+        Dim i As Integer
+        Dim j As Integer
+        Dim n As Integer
+        Dim t As Integer
+        Dim CueByte As Integer
+        Dim Time() As Integer
+
+        RaiseEvent ProgressbarAdd(8, 0, "Downloading Cuelists...")
+
+        Try
+            For i = 0 To 7
+                moRS232.ClearInputBuffer()
+                Send(GetSendingBuffer(Control.ReadCueList, i))
+
+                moRS232.Read(596)
+
+                If moRS232.InputStream(1) <> 1 Or Not Converts.ParityCheck(moRS232.InputStream) Then
+                    i -= 1
+                    j += 1
+                    Send(GetSendingBuffer(Control.NACK))
+                    If j > 50 Then
+                        Throw New ApplicationException("Too many errors")
+                    End If
+                Else
+                    Send(GetSendingBuffer(Control.ACK))
+
+                    ActualCuelist = New CueList
+
+                    For n = 0 To 15
+                        CueByte = moRS232.InputStream(n * 37 + 3)
+                        ActualCuelist(n) = CueByte And &H3F
+                        ' The upload sets bit 6 for SingleFlag and bit 7 for BlackFlag or for no
+                        ' flag at all, so both bits mean single with blackout.
+                        If (CueByte And &HC0) <> 0 Then
+                            ActualCuelist.Steps = n + 1
+                            ActualCuelist.SingleFlag = (CueByte And &H40) = &H40
+                            ActualCuelist.BlackFlag = (CueByte And &HC0) = &HC0
+                        End If
+
+                        ' Fades decode with True and holds with False, as in DLSequences.
+                        For t = 0 To 8
+                            Time = Converts.ConvertTime(Converts.BytesToInt(moRS232.InputStream(n * 37 + 4 + t * 2), moRS232.InputStream(n * 37 + 5 + t * 2)), True)
+                            ActualCuelist.FadeingTime(n).Time(t).Minutes = Time(0)
+                            ActualCuelist.FadeingTime(n).Time(t).Seconds = Time(1)
+                            ActualCuelist.FadeingTime(n).Time(t).Millis = Time(2)
+
+                            Time = Converts.ConvertTime(Converts.BytesToInt(moRS232.InputStream(n * 37 + 22 + t * 2), moRS232.InputStream(n * 37 + 23 + t * 2)), False)
+                            ActualCuelist.HoldingTime(n).Time(t).Minutes = Time(0)
+                            ActualCuelist.HoldingTime(n).Time(t).Seconds = Time(1)
+                            ActualCuelist.HoldingTime(n).Time(t).Millis = Time(2)
+                        Next t
+                    Next n
+
+                    ' Names are not transferred. A list with steps counts as active, keeps the
+                    ' downloaded times as expert settings and gets the placeholder name.
+                    If ActualCuelist.Steps <> 0 Then
+                        ActualCuelist.Active = True
+                        ActualCuelist.ProfMode = True
+                        ActualCuelist.Name = "no name"
+                    End If
+
+                    CueListArray(i).Copy(ActualCuelist)
+                    RaiseEvent ProgressbarAdd(8, i, "Downloading Cuelists...")
+                End If
+
+                moRS232.ClearInputBuffer()
+                Thread.Sleep(100)
+            Next i
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Reads sequences 0-15 as 46-byte replies. Reply byte k holds frame byte k - 1 of the
     ''' WriteSequence layout, and byte 1 must be 2, the WriteSequence code. A bad reply is answered
-    ''' with NACK and the same index is read again.
+    ''' with NACK and the same index is read again; more than 50 bad replies throw, as in Upload.
     ''' </summary>
     Private Sub DLSequences()
         Dim i As Integer
@@ -680,6 +818,9 @@ Partial Public Class RS232Communication
                     i -= 1
                     j += 1
                     Send(GetSendingBuffer(Control.NACK))
+                    If j > 50 Then
+                        Throw New ApplicationException("Too many errors")
+                    End If
                 Else
                     Send(GetSendingBuffer(Control.ACK))
 
@@ -802,6 +943,76 @@ Partial Public Class RS232Communication
                         SequenceArray(i).Copy(ActualSequence)
                         RaiseEvent ProgressbarAdd(16, i, "Downloading Sequences...")
                     End If
+                End If
+
+                moRS232.ClearInputBuffer()
+                Thread.Sleep(100)
+            Next i
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads supercues 0-1 as 100-byte replies with code 3 (WriteSuperCue) in byte 1. Element n
+    ''' sits at reply bytes n * 3 + 3 to n * 3 + 5: number with type and single bits, end marker
+    ''' and repeats. The last element is the one with bit 7 or an end marker.
+    ''' </summary>
+    Private Sub DLSupercues()
+        Dim i As Integer
+        Dim j As Integer
+        Dim n As Integer
+        Dim NumberByte As Integer
+        Dim EndMarker As Integer
+
+        RaiseEvent ProgressbarAdd(2, 0, "Downloading Supercues...")
+
+        Try
+            For i = 0 To 1
+                moRS232.ClearInputBuffer()
+                Send(GetSendingBuffer(Control.ReadSuperCue, i))
+
+                moRS232.Read(100)
+
+                If moRS232.InputStream(1) <> 3 Or Not Converts.ParityCheck(moRS232.InputStream) Then
+                    i -= 1
+                    j += 1
+                    Send(GetSendingBuffer(Control.NACK))
+                    If j > 50 Then
+                        Throw New ApplicationException("Too many errors")
+                    End If
+                Else
+                    Send(GetSendingBuffer(Control.ACK))
+
+                    ActualSuperCue = New SuperCue
+
+                    For n = 0 To 31
+                        NumberByte = moRS232.InputStream(n * 3 + 3)
+                        EndMarker = moRS232.InputStream(n * 3 + 4)
+                        ActualSuperCue(n) = NumberByte And &H3F
+                        If (NumberByte And &H40) = &H40 Then
+                            ActualSuperCue.BasicType(n) = SuperCue.BasicTypes.Sequence
+                        End If
+                        ActualSuperCue.Repeats(n) = moRS232.InputStream(n * 3 + 5)
+                        ' Bit 7 alone is SingleFlag, bit 7 with the marker single with blackout,
+                        ' the marker alone neither flag.
+                        If (NumberByte And &H80) = &H80 Or EndMarker <> 0 Then
+                            ActualSuperCue.Steps = n + 1
+                            ActualSuperCue.SingleFlag = (NumberByte And &H80) = &H80
+                            ActualSuperCue.BlackFlag = (NumberByte And &H80) = &H80 And EndMarker <> 0
+                        End If
+                    Next n
+
+                    ' Names are not transferred. A supercue with steps counts as active and gets
+                    ' the placeholder name.
+                    If ActualSuperCue.Steps <> 0 Then
+                        ActualSuperCue.Active = True
+                        ActualSuperCue.Name = "no name"
+                    End If
+
+                    SuperCueArray(i).Copy(ActualSuperCue)
+                    RaiseEvent ProgressbarAdd(2, i, "Downloading Supercues...")
                 End If
 
                 moRS232.ClearInputBuffer()

@@ -166,6 +166,79 @@ Partial Public Class SQTimeSettings
         End If
     End Sub
 
+    ''' <summary>
+    ''' The twin of CLTimeSettings' handler for ActualSequence. sender and e are never read, so
+    ''' BeforeClosing can call this with Nothing.
+    ''' </summary>
+    Private Sub GroupBoxFactor_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles GroupBoxMainTime.Validating, GroupBoxFactor.Validating
+
+        ' The main time follows the checked reference step. With none checked it stays as it is.
+        If RadioButtonLeft.Checked = True Then
+            ActualSequence.MainTime = 1
+        ElseIf RadioButtonMiddle.Checked = True Then
+            ActualSequence.MainTime = 5
+        ElseIf RadioButtonRight.Checked = True Then
+            ActualSequence.MainTime = 9
+        End If
+
+        ActualSequence.Factor(0) = NumericUpDownFaktor1.Value
+        ActualSequence.Factor(1) = NumericUpDownFaktor2.Value
+        ActualSequence.Factor(2) = NumericUpDownFaktor3.Value
+        ActualSequence.Factor(3) = NumericUpDownFaktor4.Value
+        ActualSequence.Factor(4) = NumericUpDownFaktor5.Value
+        ActualSequence.Factor(5) = NumericUpDownFaktor6.Value
+        ActualSequence.Factor(6) = NumericUpDownFaktor7.Value
+        ActualSequence.Factor(7) = NumericUpDownFaktor8.Value
+        ActualSequence.Factor(8) = NumericUpDownFaktor9.Value
+
+        ' Each reference step keeps its own factor set.
+        If ActualSequence.MainTime = 1 Then
+
+            FactorStack_1(0) = NumericUpDownFaktor1.Value
+            FactorStack_1(1) = NumericUpDownFaktor2.Value
+            FactorStack_1(2) = NumericUpDownFaktor3.Value
+            FactorStack_1(3) = NumericUpDownFaktor4.Value
+            FactorStack_1(4) = NumericUpDownFaktor5.Value
+            FactorStack_1(5) = NumericUpDownFaktor6.Value
+            FactorStack_1(6) = NumericUpDownFaktor7.Value
+            FactorStack_1(7) = NumericUpDownFaktor8.Value
+            FactorStack_1(8) = NumericUpDownFaktor9.Value
+
+        ElseIf ActualSequence.MainTime = 5 Then
+
+            FactorStack_5(0) = NumericUpDownFaktor1.Value
+            FactorStack_5(1) = NumericUpDownFaktor2.Value
+            FactorStack_5(2) = NumericUpDownFaktor3.Value
+            FactorStack_5(3) = NumericUpDownFaktor4.Value
+            FactorStack_5(4) = NumericUpDownFaktor5.Value
+            FactorStack_5(5) = NumericUpDownFaktor6.Value
+            FactorStack_5(6) = NumericUpDownFaktor7.Value
+            FactorStack_5(7) = NumericUpDownFaktor8.Value
+            FactorStack_5(8) = NumericUpDownFaktor9.Value
+
+        Else
+
+            FactorStack_9(0) = NumericUpDownFaktor1.Value
+            FactorStack_9(1) = NumericUpDownFaktor2.Value
+            FactorStack_9(2) = NumericUpDownFaktor3.Value
+            FactorStack_9(3) = NumericUpDownFaktor4.Value
+            FactorStack_9(4) = NumericUpDownFaktor5.Value
+            FactorStack_9(5) = NumericUpDownFaktor6.Value
+            FactorStack_9(6) = NumericUpDownFaktor7.Value
+            FactorStack_9(7) = NumericUpDownFaktor8.Value
+            FactorStack_9(8) = NumericUpDownFaktor9.Value
+
+        End If
+
+        ' Outside expert mode the times are rebuilt from the factors.
+        If ActualSequence.ProfMode = False Then
+
+            Converts.ConvertTime(ActualSequence)
+
+        End If
+
+    End Sub
+
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
 
         Me.Close()

@@ -301,6 +301,16 @@
         End Set
     End Property
 
+    ' Indexing a sequence means its speed factor, Factor(Index).
+    Default Public Property Item(ByVal Index As Integer)
+        Get
+            Return Factor(Index)
+        End Get
+        Set(ByVal Value)
+            Factor(Index) = Value
+        End Set
+    End Property
+
     Public Property MainTime()
         Get
             Return SequenceMainTime

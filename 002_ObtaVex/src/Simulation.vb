@@ -360,6 +360,84 @@ Public Class Simulation
         Me.TimerFade.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' The sequence counterpart of GetNextCuelistStep. Step 0 shows the sequence's cue, and each
+    ''' further step moves the channels ShiftStartAddress to ShiftStopAddress on by ShiftWidth.
+    ''' SequenceTable holds the channel values of the running sequence.
+    ''' </summary>
+    Private Sub GetNextSequenceStep()
+        Static Counter As Integer = 0
+        Dim j As Integer
+
+        If SimulationSequence.ShiftSteps = 0 Then Exit Sub
+
+        If Counter = SimulationSequence.ShiftSteps Then
+            Counter = 0
+
+            If GlobalVariables.SimulationType = GlobalVariables.Types.Supercue Then
+                GetNextSuperCueStep()
+                Exit Sub
+            End If
+
+            If SimulationSequence.SingleFlag = True Then
+                If SimulationSequence.BlackFlag = True Then
+                    StartColorCue = New Cue
+                    StopColorCue = New Cue
+
+                    FadeCue(StopColorCue, StartColorCue, 1)
+                End If
+
+                Me.TimerFade.Enabled = False
+                Me.ButtonGo.Enabled = True
+
+                Exit Sub
+            End If
+        End If
+
+        If Counter = 0 Then
+            For j = 0 To 95
+                SequenceTable(j) = GlobalVariables.CueArray(SimulationSequence.CueNumber)(j)
+            Next
+        Else
+            Dim OldTable(95) As Integer
+            Dim Start As Integer = SimulationSequence.ShiftStartAddress
+            Dim Length As Integer = SimulationSequence.ShiftStopAddress - Start + 1
+            Dim Width As Integer = SimulationSequence.ShiftWidth
+            Dim Source As Integer
+            SequenceTable.CopyTo(OldTable, 0)
+            ' Left moves the values towards lower channels. Rotate wraps them around the range;
+            ' a snake leaves the freed channels with their colour or black.
+            For j = Start To Start + Length - 1
+                If SimulationSequence.LeftFlag = True Then
+                    Source = j - Start + Width
+                Else
+                    Source = j - Start - Width
+                End If
+                If SimulationSequence.Rotate = Sequence.Rotieren.Rotate Then
+                    SequenceTable(j) = OldTable(Start + ((Source Mod Length) + Length) Mod Length)
+                ElseIf Source >= 0 And Source < Length Then
+                    SequenceTable(j) = OldTable(Start + Source)
+                ElseIf SimulationSequence.Rotate = Sequence.Rotieren.Black_Snake Then
+                    SequenceTable(j) = 0
+                End If
+            Next
+        End If
+
+        StartColorCue.Copy(StopColorCue)
+        For j = 0 To 95
+            StopColorCue(j) = SequenceTable(j)
+        Next
+
+        FadingTime = Converts.ConvertTime(SimulationSequence.FadeingTime.Time(SimulationMainTime).Minutes, SimulationSequence.FadeingTime.Time(SimulationMainTime).Seconds, SimulationSequence.FadeingTime.Time(SimulationMainTime).Millis)
+        HoldingTime = Converts.ConvertTime(SimulationSequence.HoldingTime.Time(SimulationMainTime).Minutes, SimulationSequence.HoldingTime.Time(SimulationMainTime).Seconds, SimulationSequence.HoldingTime.Time(SimulationMainTime).Millis)
+
+        LabelFade.Text = Convert.ToString(SimulationSequence.FadeingTime.Time(SimulationMainTime).Minutes) & ":" & Convert.ToString(SimulationSequence.FadeingTime.Time(SimulationMainTime).Seconds) & ":" & Convert.ToString(SimulationSequence.FadeingTime.Time(SimulationMainTime).Millis)
+        LabelHold.Text = Convert.ToString(SimulationSequence.HoldingTime.Time(SimulationMainTime).Minutes) & ":" & Convert.ToString(SimulationSequence.HoldingTime.Time(SimulationMainTime).Seconds) & ":" & Convert.ToString(SimulationSequence.HoldingTime.Time(SimulationMainTime).Millis)
+
+        Counter = Counter + 1
+        Me.TimerFade.Enabled = True
+    End Sub
+
     Private Sub GetNextSuperCueStep()
         Static CueFlag As Boolean = True
         Static RoundCounter As Integer = 0
