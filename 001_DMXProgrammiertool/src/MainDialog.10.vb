@@ -397,7 +397,6 @@ Partial Public Class MainDialog
             If GlobalVariables.Result = MsgBoxResult.Yes Then
                 If Converts.CheckCuelistValues() = False Then Exit Sub
                 GlobalVariables.ActualCuelist.Active = True
-                GlobalVariables.CueListNumber = Me.ListViewCueList.FocusedItem.Index
                 GlobalVariables.CueListArray(GlobalVariables.CueListNumber).Copy(GlobalVariables.ActualCuelist)
                 Me.ListViewCueList.Items(GlobalVariables.CueListNumber).SubItems(1).Text = GlobalVariables.ActualCuelist.Name
                 Me.ListViewCueList.Items(GlobalVariables.CueListNumber).ForeColor = Color.Black

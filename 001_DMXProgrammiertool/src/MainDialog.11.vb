@@ -55,13 +55,17 @@ Partial Public Class MainDialog
 
         ListViewCueListAdd.EndUpdate()
 
-        ' The time spinners show only the step at CLStart.
+        ' The time spinners show only the step at CLStart. Their change handlers write to
+        ' CLStart..CLStop, so while they load the range is that one step.
+        Dim LastStep As Integer = CLStop
+        CLStop = CLStart
         NumericUpDownCLFadeMin.Value = ActualCuelist.FadeingTime(CLStart).Minutes
         NumericUpDownCLFadeSec.Value = ActualCuelist.FadeingTime(CLStart).Seconds
         NumericUpDownCLFadeMs.Value = ActualCuelist.FadeingTime(CLStart).Millis
         NumericUpDownCLHoldMin.Value = ActualCuelist.HoldingTime(CLStart).Minutes
         NumericUpDownCLHoldSec.Value = ActualCuelist.HoldingTime(CLStart).Seconds
         NumericUpDownCLHoldMs.Value = ActualCuelist.HoldingTime(CLStart).Millis
+        CLStop = LastStep
 
     End Sub
 

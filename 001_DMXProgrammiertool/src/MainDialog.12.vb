@@ -238,7 +238,8 @@ Partial Public Class MainDialog
         ToolBarButtonCopy.Enabled = True
         ToolBarButtonDelete.Enabled = True
         Dim DataFromClipboard As System.Windows.Forms.IDataObject = Clipboard.GetDataObject()
-        If DataFromClipboard.GetDataPresent(DataFormats.Text) Then
+        ' Mono answers an empty clipboard with Nothing.
+        If DataFromClipboard IsNot Nothing AndAlso DataFromClipboard.GetDataPresent(DataFormats.Text) Then
             ToolBarButtonPaste.Enabled = True
             MenuItemPaste.Enabled = True
         End If

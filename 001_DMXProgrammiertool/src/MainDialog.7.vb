@@ -107,7 +107,8 @@ Partial Public Class MainDialog
         ' filled.
         InitLists()
         InstallDevice()
-
+        ' Installing shows the cue (ActualizeCue), which marks it changed; nothing is edited yet.
+        Valuechanged.Cue = False
 
     End Sub
 

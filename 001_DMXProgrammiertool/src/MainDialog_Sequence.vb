@@ -36,7 +36,6 @@ Partial Public Class MainDialog
 
             If Result = MsgBoxResult.Yes Then
                 ActualSequence.Active = True
-                SequenceNumber = ListViewSequence.FocusedItem.Index
 
                 ' GetSequenceTable runs only when ProfMode is off.
                 If ActualSequence.ProfMode = False Then

@@ -27,7 +27,6 @@ Partial Public Class MainDialog
             If Result = MsgBoxResult.Yes Then
                 If CheckSupercueValues() Then
                     ActualSuperCue.Active = True
-                    SuperCueNumber = ListViewSuperCue.FocusedItem.Index
                     SuperCueArray(SuperCueNumber).Copy(ActualSuperCue)
 
                     ' The row label takes the text box, not ActualSuperCue.Name.
@@ -146,6 +145,44 @@ Partial Public Class MainDialog
                 ActualSuperCue.BasicType(i) = 1
             Next
         End If
+
+        Valuechanged.SuperCue = True
+
+    End Sub
+
+    ''' <summary>
+    ''' The chosen cue list goes into every step from SCStart to SCStop, rows written as
+    ''' ActualizeSupercue writes them. Only a choice made in the combo counts: the code sets the
+    ''' combos itself (step selection, editor switch) while another control has the focus.
+    ''' </summary>
+    Private Sub ComboBoxCueList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxCueList.SelectedIndexChanged
+
+        If Not (RadioButtonCueList.Checked And ComboBoxCueList.Focused) Then Exit Sub
+
+        For i As Integer = SCStart To SCStop
+            ActualSuperCue.BasicNumber(i) = ComboBoxCueList.SelectedIndex
+            ActualSuperCue.BasicType(i) = 0
+            ListViewSuperCueSteps.Items(i).SubItems(1).Text = "Cuelist"
+            ListViewSuperCueSteps.Items(i).SubItems(2).Text = Convert.ToString(ActualSuperCue.BasicNumber(i) + 1) & "  " & CueListArray(ActualSuperCue.BasicNumber(i)).Name
+        Next
+
+        Valuechanged.SuperCue = True
+
+    End Sub
+
+    ''' <summary>
+    ''' The same for the chosen sequence.
+    ''' </summary>
+    Private Sub ComboBoxSequence_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxSequence.SelectedIndexChanged
+
+        If Not (RadioButtonSequence.Checked And ComboBoxSequence.Focused) Then Exit Sub
+
+        For i As Integer = SCStart To SCStop
+            ActualSuperCue.BasicNumber(i) = ComboBoxSequence.SelectedIndex
+            ActualSuperCue.BasicType(i) = 1
+            ListViewSuperCueSteps.Items(i).SubItems(1).Text = Language.GetString("Sequence")
+            ListViewSuperCueSteps.Items(i).SubItems(2).Text = Convert.ToString(ActualSuperCue.BasicNumber(i) + 1) & "  " & SequenceArray(ActualSuperCue.BasicNumber(i)).Name
+        Next
 
         Valuechanged.SuperCue = True
 

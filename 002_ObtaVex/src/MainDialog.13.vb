@@ -506,7 +506,7 @@ Partial Public Class MainDialog
         Label6.Text = ""
         ' The title becomes the resource "Titel" plus the file name, for example "… - New
         ' Project.lvs".
-        ActiveForm.Text = Language.GetString("Titel") & " - " & FileName
+        Text = Language.GetString("Titel") & " - " & FileName
         ResetFocus()
         Me.ResumeLayout()
     End Sub

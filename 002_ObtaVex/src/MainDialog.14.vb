@@ -27,7 +27,7 @@ Partial Public Class MainDialog
                 Dim FileInf As New FileInfo(SaveFileDialog.FileName)
                 FileName = FileInf.Name
                 FolderName = FileInf.DirectoryName
-                Form.ActiveForm.Text = Language.GetString("Titel") & " - " & FileName
+                Text = Language.GetString("Titel") & " - " & FileName
                 StatusBar.Panels(1).Text = Language.GetString("StatusBarTextSave") & " " & FileName & "..."
                 ProgressBarSave.Value = 0
                 ProgressBarSave.Maximum = 100
@@ -146,7 +146,7 @@ Partial Public Class MainDialog
                 FileInf = New FileInfo(OpenFileDialog.FileName)
                 FileName = FileInf.Name
                 FolderName = FileInf.DirectoryName
-                Form.ActiveForm.Text = Language.GetString("Titel") & " - " & FileName
+                Text = Language.GetString("Titel") & " - " & FileName
                 FileDate = FileInf.LastWriteTime
                 Dim FileStreamOpen As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim ReaderSerialize As New BinaryReader(FileStreamOpen)

@@ -1122,7 +1122,7 @@ Partial Public Class RS232Communication
                 For j = 0 To 79
                     AsciiChar(j) = Convert.ToChar(moRS232.InputStream(j + 17))
                 Next j
-                FileName = Convert.ToString(New String(AsciiChar))
+                FileName = Convert.ToString(New String(AsciiChar)).Split(ChrW(0))(0)
                 Exit Sub
             End If
             Throw New ApplicationException("Reading error.")
