@@ -260,7 +260,7 @@ Module Converts
     Friend Function CheckSupercueValues() As Boolean
         Dim i As Integer
         ' Repeat Überprüfung
-        For i = 1 To ActualSuperCue.Steps
+        For i = 0 To ActualSuperCue.Steps - 1
             If ActualSuperCue.Repeats(i) < 0 Then
                 MessageBox.Show(LanguageConverts.GetString("WrongRepeats"), LanguageConverts.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 CancelEvent = True

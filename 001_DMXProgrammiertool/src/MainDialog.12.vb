@@ -210,6 +210,8 @@ Partial Public Class MainDialog
             SuspendLayout()
             GlobalVariables.DeviceMatrixHeight = Height
             GlobalVariables.DeviceMatrixLength = Width
+            ' InitLists takes the working copies at these numbers, and ResetFocus selects element 1.
+            GlobalVariables.CueNumber = 0 : GlobalVariables.CueListNumber = 0 : GlobalVariables.SequenceNumber = 0 : GlobalVariables.SuperCueNumber = 0
             InstallDevice()
             InitLists()
             PanelNew.Show()

@@ -46,8 +46,11 @@ Public Class RGBSettings
 #Region "Operational"
 
     Private Sub RGBSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Leaves room for the margins and buttons. For example, an 8 by 4 grid gives 290 by 270.
-        MyBase.Size = New Drawing.Size(30 * DeviceMatrixLength + 50, 30 * DeviceMatrixHeight + 150)
+        ' Leaves room for the margins and buttons, held within MinimumSize and MaximumSize here as
+        ' Mono does not hold a form to them. For example, an 8 by 4 grid gives 290 by 270, widened
+        ' to 490 by 270.
+        MyBase.Size = New Drawing.Size(Math.Min(Math.Max(30 * DeviceMatrixLength + 50, MinimumSize.Width), MaximumSize.Width), _
+                                       Math.Min(Math.Max(30 * DeviceMatrixHeight + 150, MinimumSize.Height), MaximumSize.Height))
         InstallDevice()
     End Sub
 

@@ -452,7 +452,9 @@ Public Class RS232Communication
                 Send(GetSendingBuffer(Control.ACK))
                 moRS232.InputStream.CopyTo(buffer, 0)
                 ' The name is read one byte at a time, up to 256 bytes, until a zero byte. A zero
-                ' at the first position gives an empty FileName.
+                ' at the first position gives an empty FileName. Settings' OK resizes AsciiChar to the
+                ' current name, so it is sized for 256 again here.
+                ReDim AsciiChar(255)
                 For j = 0 To 255
                     moRS232.Read(1) : moRS232.InputStream.CopyTo(buffer, 2 + j)
                     If moRS232.InputStream(0) = 0 Then

@@ -333,6 +333,10 @@ Partial Public Class MainDialog
         ' works while TimeBase is at most 500; otherwise NumericUpDown throws.
         NumericUpDownCLFadeMs.Value = TimeBase
         NumericUpDownSeqFadeMs.Value = TimeBase
+        ' The cue list spinner's handler has written into ActualCuelist and set its flag: both are
+        ' taken again.
+        ActualCuelist.Copy(CueListArray(CueListNumber))
+        Valuechanged.CueList = False
 
         'Daten für Add Sequence anpassen:
         NumericUpDownSeq1Start.Maximum = Channels

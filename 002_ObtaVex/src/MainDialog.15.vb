@@ -441,10 +441,11 @@ Partial Public Class MainDialog
             End If
         Next
 
+        ' Step 0, as ActualizeSupercue shows it: SCStart may still be a step of another type.
         If ActualSuperCue.BasicType(0) = 0 Then
-            ComboBoxCueList.Text = ComboBoxCueList.Items(ActualSuperCue(SCStart))
+            ComboBoxCueList.Text = ComboBoxCueList.Items(ActualSuperCue(0))
         Else
-            ComboBoxSequence.Text = ComboBoxSequence.Items(ActualSuperCue(SCStart))
+            ComboBoxSequence.Text = ComboBoxSequence.Items(ActualSuperCue(0))
         End If
 
         ActualizeSupercue()

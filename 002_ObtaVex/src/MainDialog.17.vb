@@ -90,8 +90,6 @@ Partial Public Class MainDialog
                     End If
                 Next i
                 ActualCuelist.active = True
-                ' Reads the index of the row that was just clicked.
-                CueListNumber = ListViewCueList.FocusedItem.Index
                 CueListArray(CueListNumber).copy(ActualCuelist)
                 ListViewCueList.Items(CueListNumber).SubItems(1).Text = CStr(ActualCuelist.name)
                 ListViewCueList.Items(CueListNumber).ForeColor = Color.Black
@@ -310,14 +308,17 @@ Partial Public Class MainDialog
             End With
         Next
         ListViewCueListAdd.EndUpdate()
-        ' Setting these spinners fires their handlers, which write the CLStart step's values back
-        ' across CLStart to CLStop.
+        ' The spinners show the step at CLStart. Their handlers write to CLStart..CLStop, so while
+        ' they load the range is that one step.
+        Dim LastStep As Integer = CLStop
+        CLStop = CLStart
         NumericUpDownCLFadeMin.Value = CDec(ActualCuelist.FadeingTime(CLStart).time(ActualCuelist.mainTimeValue - 1).minutes)
         NumericUpDownCLFadeSec.Value = CDec(ActualCuelist.FadeingTime(CLStart).time(ActualCuelist.mainTimeValue - 1).seconds)
         NumericUpDownCLFadeMs.Value = CDec(ActualCuelist.FadeingTime(CLStart).time(ActualCuelist.mainTimeValue - 1).millis)
         NumericUpDownCLHoldMin.Value = CDec(ActualCuelist.holdingTime(CLStart).time(ActualCuelist.mainTimeValue - 1).minutes)
         NumericUpDownCLHoldSec.Value = CDec(ActualCuelist.holdingTime(CLStart).time(ActualCuelist.mainTimeValue - 1).seconds)
         NumericUpDownCLHoldMs.Value = CDec(ActualCuelist.holdingTime(CLStart).time(ActualCuelist.mainTimeValue - 1).millis)
+        CLStop = LastStep
     End Sub
 
 End Class

@@ -34,7 +34,6 @@ Partial Public Class MainDialog
             End If
             If Result = MsgBoxResult.Yes Then
                 ActualSequence.Active = True
-                SequenceNumber = ListViewSequence.FocusedItem.Index
                 SequenceArray(SequenceNumber).Copy(ActualSequence)
                 ListViewSequence.Items(SequenceNumber).SubItems(1).Text = ActualSequence.Name
                 ListViewSequence.Items(SequenceNumber).ForeColor = Color.Black
@@ -192,7 +191,6 @@ Partial Public Class MainDialog
                     Exit Sub
                 End If
                 ActualSuperCue.Active = True
-                SuperCueNumber = ListViewSuperCue.FocusedItem.Index
                 SuperCueArray(SuperCueNumber).Copy(ActualSuperCue)
                 ListViewSuperCue.Items(SuperCueNumber).SubItems(1).Text = TextBoxSuperCue.Text
                 ListViewSuperCue.Items(SuperCueNumber).ForeColor = Color.Black
@@ -276,6 +274,31 @@ Partial Public Class MainDialog
                 ListViewSuperCueSteps.Items(n).SubItems(1).Text = Language.GetString("Sequence")
                 ActualSuperCue.BasicType(n) = 1
             Next
+        End If
+        Valuechanged.SuperCue = True
+    End Sub
+    ''' <summary>
+    ''' The cue list or sequence chosen in the combo of the checked radio button goes into every
+    ''' step from SCStart to SCStop. Only a choice in the focused combo counts: the code sets the
+    ''' combos itself, unfocused, when a step is selected or the editor opens.
+    ''' </summary>
+    Private Sub ComboBoxesSuperCue_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxCueList.SelectedIndexChanged, ComboBoxSequence.SelectedIndexChanged
+        If RadioButtonCueList.Checked And ComboBoxCueList.Focused Then
+            For n As Integer = SCStart To SCStop
+                ActualSuperCue(n) = ComboBoxCueList.SelectedIndex
+                ActualSuperCue.BasicType(n) = 0
+                ListViewSuperCueSteps.Items(n).SubItems(1).Text = "Cuelist"
+                ListViewSuperCueSteps.Items(n).SubItems(2).Text = Convert.ToString(ActualSuperCue(n) + 1) + "  " + CueListArray(ActualSuperCue(n)).Name
+            Next
+        ElseIf RadioButtonSequence.Checked And ComboBoxSequence.Focused Then
+            For n As Integer = SCStart To SCStop
+                ActualSuperCue(n) = ComboBoxSequence.SelectedIndex
+                ActualSuperCue.BasicType(n) = 1
+                ListViewSuperCueSteps.Items(n).SubItems(1).Text = Language.GetString("Sequence")
+                ListViewSuperCueSteps.Items(n).SubItems(2).Text = Convert.ToString(ActualSuperCue(n) + 1) + "  " + SequenceArray(ActualSuperCue(n)).Name
+            Next
+        Else
+            Exit Sub
         End If
         Valuechanged.SuperCue = True
     End Sub

@@ -327,7 +327,8 @@ Partial Public Class MainDialog
 
         Dim myCBData As IDataObject = System.Windows.Forms.Clipboard.GetDataObject()
 
-        If myCBData.GetDataPresent(System.Windows.Forms.DataFormats.Text) Then
+        ' Mono gives Nothing for an empty clipboard.
+        If myCBData IsNot Nothing AndAlso myCBData.GetDataPresent(System.Windows.Forms.DataFormats.Text) Then
             ToolBarButtonPaste.Enabled = True
             MenuItemPaste.Enabled = True
         End If

@@ -84,7 +84,7 @@ Public Class MappingTable
 
         ' The typed number is one-based and is stored zero-based. For example, typing "12" stores
         ' 11.
-        If CDbl(e.Label) >= 0 And CDbl(e.Label) <= 512 Then
+        If CDbl(e.Label) >= 1 And CDbl(e.Label) <= 96 Then
             ' Array muss nullbasierend sein, Mapping aber stellt die 1 basierende Kanalnummer dar, daher -1 für das Array 
             Mapping(e.Item) = CInt(CDbl(e.Label) - 1)
         Else

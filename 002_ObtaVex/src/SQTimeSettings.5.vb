@@ -172,15 +172,6 @@ Partial Public Class SQTimeSettings
     ''' </summary>
     Private Sub GroupBoxFactor_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles GroupBoxMainTime.Validating, GroupBoxFactor.Validating
 
-        ' The main time follows the checked reference step. With none checked it stays as it is.
-        If RadioButtonLeft.Checked = True Then
-            ActualSequence.MainTime = 1
-        ElseIf RadioButtonMiddle.Checked = True Then
-            ActualSequence.MainTime = 5
-        ElseIf RadioButtonRight.Checked = True Then
-            ActualSequence.MainTime = 9
-        End If
-
         ActualSequence.Factor(0) = NumericUpDownFaktor1.Value
         ActualSequence.Factor(1) = NumericUpDownFaktor2.Value
         ActualSequence.Factor(2) = NumericUpDownFaktor3.Value
@@ -236,6 +227,113 @@ Partial Public Class SQTimeSettings
             Converts.ConvertTime(ActualSequence)
 
         End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The twins of CLTimeSettings' radio handlers: the checked step becomes the main time and its
+    ''' factor set is loaded. Bound to Click, so setting Checked in code does not run them.
+    ''' </summary>
+    Private Sub RadioButtonLeft_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonLeft.Click
+
+        If RadioButtonLeft.Checked = True Then
+
+            Me.NumericUpDownFaktor1.Value = 100
+            ActualSequence.Factor(0) = 100
+            ActualSequence.MainTime = 1
+            Me.NumericUpDownFaktor1.Enabled = False
+            Me.NumericUpDownFaktor5.Enabled = True
+            Me.NumericUpDownFaktor9.Enabled = True
+
+            Me.NumericUpDownFaktor1.Value = FactorStack_1(0)
+            Me.NumericUpDownFaktor2.Value = FactorStack_1(1)
+            Me.NumericUpDownFaktor3.Value = FactorStack_1(2)
+            Me.NumericUpDownFaktor4.Value = FactorStack_1(3)
+            Me.NumericUpDownFaktor5.Value = FactorStack_1(4)
+            Me.NumericUpDownFaktor6.Value = FactorStack_1(5)
+            Me.NumericUpDownFaktor7.Value = FactorStack_1(6)
+            Me.NumericUpDownFaktor8.Value = FactorStack_1(7)
+            Me.NumericUpDownFaktor9.Value = FactorStack_1(8)
+
+            Valuechanged.Sequence = True
+
+        End If
+
+    End Sub
+
+    Private Sub RadioButtonMiddle_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonMiddle.Click
+
+        If RadioButtonMiddle.Checked = True Then
+
+            Me.NumericUpDownFaktor5.Value = 100
+            ActualSequence.Factor(4) = 100
+            ActualSequence.MainTime = 5
+            Me.NumericUpDownFaktor1.Enabled = True
+            Me.NumericUpDownFaktor5.Enabled = False
+            Me.NumericUpDownFaktor9.Enabled = True
+
+            Me.NumericUpDownFaktor1.Value = FactorStack_5(0)
+            Me.NumericUpDownFaktor2.Value = FactorStack_5(1)
+            Me.NumericUpDownFaktor3.Value = FactorStack_5(2)
+            Me.NumericUpDownFaktor4.Value = FactorStack_5(3)
+            Me.NumericUpDownFaktor5.Value = FactorStack_5(4)
+            Me.NumericUpDownFaktor6.Value = FactorStack_5(5)
+            Me.NumericUpDownFaktor7.Value = FactorStack_5(6)
+            Me.NumericUpDownFaktor8.Value = FactorStack_5(7)
+            Me.NumericUpDownFaktor9.Value = FactorStack_5(8)
+
+            Valuechanged.Sequence = True
+
+        End If
+
+    End Sub
+
+    Private Sub RadioButtonRight_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonRight.Click
+
+        If RadioButtonRight.Checked = True Then
+
+            Me.NumericUpDownFaktor9.Value = 100
+            ActualSequence.Factor(8) = 100
+            ActualSequence.MainTime = 9
+            Me.NumericUpDownFaktor1.Enabled = True
+            Me.NumericUpDownFaktor5.Enabled = True
+            Me.NumericUpDownFaktor9.Enabled = False
+
+            Me.NumericUpDownFaktor1.Value = FactorStack_9(0)
+            Me.NumericUpDownFaktor2.Value = FactorStack_9(1)
+            Me.NumericUpDownFaktor3.Value = FactorStack_9(2)
+            Me.NumericUpDownFaktor4.Value = FactorStack_9(3)
+            Me.NumericUpDownFaktor5.Value = FactorStack_9(4)
+            Me.NumericUpDownFaktor6.Value = FactorStack_9(5)
+            Me.NumericUpDownFaktor7.Value = FactorStack_9(6)
+            Me.NumericUpDownFaktor8.Value = FactorStack_9(7)
+            Me.NumericUpDownFaktor9.Value = FactorStack_9(8)
+
+            Valuechanged.Sequence = True
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The default factors of a new Sequence go into the controls and ActualSequence.
+    ''' </summary>
+    Private Sub ButtonReset_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.Click
+
+        Dim DefaultSequence As New Sequence
+
+        Me.NumericUpDownFaktor1.Value = DefaultSequence.Factor(0)
+        Me.NumericUpDownFaktor2.Value = DefaultSequence.Factor(1)
+        Me.NumericUpDownFaktor3.Value = DefaultSequence.Factor(2)
+        Me.NumericUpDownFaktor4.Value = DefaultSequence.Factor(3)
+        Me.NumericUpDownFaktor5.Value = DefaultSequence.Factor(4)
+        Me.NumericUpDownFaktor6.Value = DefaultSequence.Factor(5)
+        Me.NumericUpDownFaktor7.Value = DefaultSequence.Factor(6)
+        Me.NumericUpDownFaktor8.Value = DefaultSequence.Factor(7)
+        Me.NumericUpDownFaktor9.Value = DefaultSequence.Factor(8)
+
+        Array.Copy(DefaultSequence.Factor, ActualSequence.Factor, 9)
+        Valuechanged.Sequence = True
 
     End Sub
 

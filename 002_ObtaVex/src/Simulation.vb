@@ -466,7 +466,7 @@ Public Class Simulation
 
         StartColorCue.Copy(StopColorCue)
 
-        If SimulationSupercue.BasicType(RoundCounter) = GlobalVariables.Types.Cuelist Then
+        If SimulationSupercue.BasicType(RoundCounter) = SuperCue.BasicTypes.Cuelist Then
 
             SimulationCuelist.Copy(GlobalVariables.CueListArray(SimulationSupercue(RoundCounter)))
             ActualSimulation = GlobalVariables.Types.Cuelist
