@@ -1,84 +1,36 @@
-Imports System.Diagnostics
-Imports System.IO
 Imports Xunit.Abstractions
 
-' Transfers over the virtual cable: each test starts a socat pty pair (the link COM9 in the test
-' host's folder) and the device stand-in on its other end, and drives RS232Communication as
-' MainDialog does (GlobalVariables, Type, SingleElement, the entry point on a worker thread). The
-' test host needs the LD_PRELOAD shim stubs/ptyshim.c (the project's runsettings loads it).
-<CollectionDefinition("Cable", DisableParallelization:=True)>
-Public Class CableCollection
-End Class
-
+' Transfers over the virtual cable (the link COM9, the stand-in in its DMX mode): the tests drive
+' RS232Communication as MainDialog does (GlobalVariables, Type, SingleElement, the entry point on
+' a worker thread).
 <Collection("Cable")>
 Public Class CableTests
     Implements IDisposable
 
-    Private ReadOnly output As ITestOutputHelper
-    Private ReadOnly log As New Text.StringBuilder
-    Private ReadOnly socat, device As Process
+    Private ReadOnly cable As Cable
     Private ReadOnly link As New RS232Communication
     Private ended As String
 
     Public Sub New(ByVal output As ITestOutputHelper)
-        Me.output = output
-        Assert.True(File.ReadAllText("/proc/self/maps").Contains("libptyshim.so"), "The test host runs without the LD_PRELOAD shim (stubs/ptyshim.c).")
-        socat = Start("socat", "pty,rawer,link=COM9 pty,rawer,link=COM9-device")
-        For i = 1 To 50
-            If File.Exists("COM9") And File.Exists("COM9-device") Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        device = Start("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe") & """ COM9-device dmx")
+        cable = New Cable(output, 9, "dmx")
         GlobalVariables.Port = 9
         AddHandler link.DLDone, Sub() ended = "DLDone"
         AddHandler link.ULDone, Sub() ended = "ULDone"
         AddHandler link.ErrorOccured, Sub() ended = "ErrorOccured"
     End Sub
 
-    Private Function Start(ByVal program As String, ByVal arguments As String) As Process
-        Dim info As New ProcessStartInfo(program, arguments)
-        info.UseShellExecute = False
-        info.RedirectStandardOutput = True
-        info.RedirectStandardError = True
-        info.EnvironmentVariables.Remove("LD_PRELOAD")
-        Dim started As Process = Process.Start(info)
-        AddHandler started.OutputDataReceived, AddressOf Logged
-        AddHandler started.ErrorDataReceived, AddressOf Logged
-        started.BeginOutputReadLine()
-        started.BeginErrorReadLine()
-        Return started
-    End Function
-
-    Private Sub Logged(ByVal sender As Object, ByVal e As DataReceivedEventArgs)
-        SyncLock log
-            If e.Data IsNot Nothing Then log.AppendLine(e.Data)
-        End SyncLock
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each started In {device, socat}
-            If Not started.HasExited Then started.Kill()
-            started.WaitForExit(5000)
-        Next
-        ' Killed, socat leaves its links behind.
-        File.Delete("COM9")
-        File.Delete("COM9-device")
+        cable.Dispose()
         For i = 0 To 511
             Mapping(i) = i
         Next
-        SyncLock log
-            output.WriteLine(log.ToString())
-        End SyncLock
     End Sub
 
-    ' Runs the transfer on a worker thread as MainDialog's StartThreat does; the event that ended it.
+    ' Runs the transfer as MainDialog's StartThreat does; the event that ended it.
     Private Function Transfer(ByVal type As RS232Communication.Control, ByVal entry As Threading.ThreadStart) As String
         ended = Nothing
         link.Type = type
-        Dim worker As New Threading.Thread(entry)
-        worker.IsBackground = True
-        worker.Start()
-        Assert.True(worker.Join(45000), "The transfer hangs.")
+        cable.Run(entry, 45)
         Return ended
     End Function
 

@@ -1,37 +1,11 @@
 Imports System.ComponentModel
 Imports System.Linq
-Imports System.Reflection
 
 ' The editing jobs of MainDialog as a user runs them: rows are clicked (focus, selection, Click),
 ' lamps pressed, values typed into the number fields, menu items clicked. Questions are off
 ' (Warning = False); a message box that still shows is closed and its text read.
 <Collection("Windows")>
 Public Class EditorTests
-
-    ' Raises a control's own event (OnClick, OnMouseDown, OnValidating ...) as a user's action does.
-    Friend Shared Sub Raise(ByVal control As Control, ByVal name As String, ByVal e As EventArgs)
-        control.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
-    End Sub
-
-    ' Runs the action; each message box it shows is answered with the given button (else closed)
-    ' and its text returned (Mono's message box form keeps it in msgbox_text).
-    Friend Shared Function Messages(ByVal action As Action, Optional ByVal answer As String = Nothing) As List(Of String)
-        Dim texts As New List(Of String)
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       For Each open As Form In Application.OpenForms
-                                           Dim text = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                           If text Is Nothing Then Continue For
-                                           texts.Add(text.GetValue(open))
-                                           If answer Is Nothing Then open.Close() Else FindButton(open, answer).PerformClick()
-                                           Exit For
-                                       Next
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
-        Return texts
-    End Function
 
     ' The main window as the program starts it, on a row of four lamps (the first two RGB); Load's
     ' message about the test host's own argument (no project file) is closed.
@@ -53,23 +27,6 @@ Public Class EditorTests
         Return form
     End Function
 
-    ' A row clicked with the mouse: the list takes the focus, the row the focus and selection.
-    Private Shared Sub ClickRow(ByVal list As ListView, ByVal row As Integer)
-        list.Focus()
-        list.Items(row).Selected = True
-        list.Items(row).Focused = True
-        Raise(list, "OnClick", EventArgs.Empty)
-    End Sub
-
-    ' Rows first to last chosen in a step list (click, Shift+click).
-    Private Shared Sub Choose(ByVal list As ListView, ByVal first As Integer, ByVal last As Integer)
-        list.Focus()
-        list.SelectedItems.Clear()
-        For row = first To last
-            list.Items(row).Selected = True
-        Next
-    End Sub
-
     Private Shared Function Lamp(ByVal form As MainDialog, ByVal i As Integer) As PictureBox
         Return CType(form.PanelDevice.Controls(i.ToString), PictureBox)
     End Function
@@ -84,16 +41,6 @@ Public Class EditorTests
 
     Private Shared Function Data(ByVal cue As Cue) As Integer()
         Return CType(cue.Data, Byte()).Take(8).Select(Function(b) CInt(b)).ToArray()
-    End Function
-
-    ' A dialog's button, wherever it sits in the dialog.
-    Private Shared Function FindButton(ByVal parent As Control, ByVal text As String) As Button
-        For Each child As Control In parent.Controls
-            If TypeOf child Is Button AndAlso child.Text.Replace("&", "") = text Then Return child
-            Dim inner = FindButton(child, text)
-            If inner IsNot Nothing Then Return inner
-        Next
-        Return Nothing
     End Function
 
     Private Shared Sub Copy(ByVal form As MainDialog, ByVal source As Control)
@@ -169,15 +116,7 @@ Public Class EditorTests
             form.MenuItemCue.PerformClick()
             Lamp(form, 1).BackColor = Drawing.Color.FromArgb(255, 0, 0)
 
-            Using timer As New Timer With {.Interval = 100}
-                AddHandler timer.Tick, Sub()
-                                           For Each open In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToList()
-                                               FindButton(open, "OK")?.PerformClick()
-                                           Next
-                                       End Sub
-                timer.Start()
-                Press(form, 1, MouseButtons.Right)
-            End Using
+            Answering(form, Sub() Press(form, 1, MouseButtons.Right), Sub(dialog) FindButton(dialog, "OK").PerformClick())
 
             Assert.Equal({255, 0, 0}, Data(ActualCue).Skip(3).Take(3))
             Assert.Equal(255, CInt(form.NumericUpDownRed.Value))
@@ -291,20 +230,16 @@ Public Class EditorTests
             form.NumericUpDownSeq1Width.Value = 2
             form.CheckBoxSeq1Left.Checked = True
             Raise(form.GroupBoxEasyMode, "OnValidating", New CancelEventArgs)
-            Using timer As New Timer With {.Interval = 100}
-                AddHandler timer.Tick, Sub()
-                                           For Each shifts In Application.OpenForms.OfType(Of SequenceExtraShifts)().ToList()
-                                               shifts.CheckBoxSeq2Activate.Checked = True
-                                               shifts.NumericUpDownSeq2StopAddress.Value = 30
-                                               shifts.NumericUpDownSeq2Start.Value = 21
-                                               shifts.NumericUpDownSeq2Width.Value = 3
-                                               Raise(shifts.GroupBoxShift2, "OnValidating", New CancelEventArgs)
-                                               shifts.ButtonClose.PerformClick()
-                                           Next
-                                       End Sub
-                timer.Start()
-                form.ButtonMoreSeq.PerformClick()
-            End Using
+            Answering(form, AddressOf form.ButtonMoreSeq.PerformClick,
+                      Sub(dialog)
+                          Dim shifts = CType(dialog, SequenceExtraShifts)
+                          shifts.CheckBoxSeq2Activate.Checked = True
+                          shifts.NumericUpDownSeq2StopAddress.Value = 30
+                          shifts.NumericUpDownSeq2Start.Value = 21
+                          shifts.NumericUpDownSeq2Width.Value = 3
+                          Raise(shifts.GroupBoxShift2, "OnValidating", New CancelEventArgs)
+                          shifts.ButtonClose.PerformClick()
+                      End Sub)
             form.NumericUpDownSeqFadeSec.Value = 1
             form.NumericUpDownSeqHoldMs.Value = 50
             Raise(form.GroupBoxTime, "OnValidating", New CancelEventArgs)

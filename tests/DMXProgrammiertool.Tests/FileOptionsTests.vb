@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Linq
-Imports System.Reflection
 Imports Xunit.Abstractions
 
 ' The File, Options and Help jobs through MainDialog's menus, as a user runs them: each window that
@@ -50,46 +49,22 @@ Public Class FileOptionsTests
         Return New Resources.ResourceManager("DMX_Programmiertool." & table, GetType(MainDialog).Assembly).GetString(key)
     End Function
 
-    ' Runs the action (and waits up to 60 s for the answers a transfer's end needs); each time
-    ' another window comes on top of the main windows, the next answer takes it (a window beyond
-    ' the answers is cancelled, and the count fails).
+    ' The windows that come on top of the main windows meanwhile, each taken by the next answer.
     Private Sub Answering(ByVal action As Action, ByVal ParamArray answers() As Action(Of Form))
-        Dim count As Integer, last As Form = Nothing, limit As Date = Now.AddSeconds(60)
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible And Not TypeOf f Is MainDialog)
-                                       If top Is last Then Return
-                                       last = top
-                                       If top Is Nothing Then Return
-                                       count += 1
-                                       If count <= answers.Length Then answers(count - 1)(top) Else top.DialogResult = DialogResult.Cancel
-                                   End Sub
-            timer.Start()
-            action()
-            Do While count < answers.Length And Now < limit
-                Application.DoEvents()
-                Threading.Thread.Sleep(10)
-            Loop
-        End Using
-        Assert.Equal(answers.Length, count)
+        AnsweringInTurn(GetType(MainDialog), action, answers)
     End Sub
 
     ' A message box: its text is kept in texts, the button given closes it.
     Private Function Box(ByVal button As DialogResult) As Action(Of Form)
         Return Sub(shown)
-                   texts.Add(shown.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(shown))
+                   texts.Add(MessageText(shown))
                    shown.DialogResult = button
                End Sub
     End Function
 
     ' The main window's file dialog: the name (in the project folder) typed in, then Save or Open.
     Private Function Choose(ByVal name As String) As Action(Of Form)
-        Dim field = Function(dialog As FileDialog, member As String) GetType(FileDialog).GetField(member, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
-        Return Sub(shown)
-                   Dim dialog As FileDialog = If(field(main.SaveFileDialog, "form") Is shown, main.SaveFileDialog, main.OpenFileDialog)
-                   CType(field(dialog, "fileNameComboBox"), ComboBox).Text = Path.Combine(folder, name)
-                   CType(field(dialog, "openSaveButton"), Button).PerformClick()
-               End Sub
+        Return FileChosen(main.SaveFileDialog, main.OpenFileDialog, Path.Combine(folder, name))
     End Function
 
     ' File > New with the matrix dialog set to these columns and rows (RGB lamps or not).
@@ -378,7 +353,7 @@ Public Class FileOptionsTests
                   Box(DialogResult.OK),
                   Sub(shown)
                       settings.ButtonMonochrome.PerformClick()
-                      GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(settings.Panel1.Controls(0), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                      Raise(settings.Panel1.Controls(0), "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                       settings.ButtonRGB.PerformClick()
                       settings.ButtonClose.PerformClick()
                   End Sub)

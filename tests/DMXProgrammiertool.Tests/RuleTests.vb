@@ -16,7 +16,7 @@ Public Class RuleTests
     ' Runs a check: Nothing when it passes, else the key of the one message it showed.
     Private Shared Function Refusal(ByVal check As Func(Of Boolean)) As String
         Dim passed As Boolean
-        Dim shown = EditorTests.Messages(Sub() passed = check())
+        Dim shown = Messages(Sub() passed = check())
         Assert.Equal(Not passed, CancelEvent)
         Assert.Equal(If(passed, 0, 1), shown.Count)
         Return {"OddMillis", "ToLongTime", "ToShortTime", "WrongStartaddress", "WrongStopaddress", "WrongShiftWidth", "WrongRepeats", "WrongSupercueSteps"}.

@@ -1,5 +1,4 @@
 Imports System.Linq
-Imports System.Reflection
 Imports Xunit.Abstractions
 
 ' The transfer menu handlers of MainDialog on the virtual cable (started by CableTests, as there):
@@ -24,28 +23,9 @@ Public Class UploadMenuTests
         cable.Dispose()
     End Sub
 
-    ' Runs the action and lets the form run until a message box shows; closes it and returns its
-    ' text (Mono's message box form keeps it in msgbox_text).
+    ' Runs the action and lets the form run until a message box shows; closes it and returns its text.
     Private Function Answer(ByVal action As Action) As String
-        Dim text As String = Nothing
-        Dim limit As Date = Now.AddSeconds(60)
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       For Each open As Form In Application.OpenForms
-                                           If open Is form Then Continue For
-                                           text = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(open)
-                                           open.Close()
-                                           Exit For
-                                       Next
-                                   End Sub
-            timer.Start()
-            action()
-            Do While text Is Nothing And Now < limit
-                Application.DoEvents()
-                Threading.Thread.Sleep(10)
-            Loop
-        End Using
-        Return text
+        Return Messages(action, count:=1).FirstOrDefault()
     End Function
 
     ' The working copy goes out with the table that its shift builds (ProfMode off), comes back

@@ -1,54 +1,16 @@
 Imports System.Linq
-Imports System.Reflection
 
 ' The windows as their .resx lay them out: the main window with its menus, toolbar and editor
 ' panels, and every dialog, each shown once under Xvfb.
-<CollectionDefinition("Windows", DisableParallelization:=True)>
-Public Class WindowsCollection
-End Class
-
 <Collection("Windows")>
 Public Class WindowTests
-
-    ' Every visible control lies inside its container and clear of its visible siblings; each tab
-    ' page is looked at in turn. A scrolling panel (the lamp grid) may hold more than it shows.
-    Private Shared Sub AssertLaidOut(ByVal parent As Control)
-        Dim shown = parent.Controls.Cast(Of Control)().Where(Function(c) c.Visible).ToList()
-        For Each c In shown
-            Assert.True(parent.ClientRectangle.Contains(c.Bounds), c.Name & " is cut off in " & parent.Name)
-            Dim hit = shown.FirstOrDefault(Function(other) other IsNot c AndAlso other.Bounds.IntersectsWith(c.Bounds))
-            Assert.True(hit Is Nothing, c.Name & " overlaps " & hit?.Name)
-            If TypeOf c Is TabControl Then
-                For Each page As TabPage In CType(c, TabControl).TabPages
-                    CType(c, TabControl).SelectedTab = page
-                    AssertLaidOut(page)
-                Next
-            ElseIf TypeOf c Is GroupBox OrElse (TypeOf c Is Panel AndAlso Not CType(c, Panel).AutoScroll) Then
-                AssertLaidOut(c)
-            End If
-        Next
-    End Sub
-
-    ' Load takes the test host's first argument for a project file and says so in a message box;
-    ' a timer closes that box (Mono's message box form), so Show returns.
-    Private Shared Sub ShowMain(ByVal form As MainDialog)
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       For Each open As Form In Application.OpenForms
-                                           If open IsNot form Then open.Close() : Exit For
-                                       Next
-                                   End Sub
-            timer.Start()
-            form.Show()
-        End Using
-    End Sub
 
     ' The main window opens with its menus, File > New and Open usable at once, the toolbar and
     ' the start panel; each editor then shows its own panel in the place they all share.
     <Fact>
     Public Sub MainDialog_Starts_AndEachEditorShowsItsPanel()
         Using form As New MainDialog
-            ShowMain(form)
+            Messages(AddressOf form.Show)
 
             Assert.Equal({"&File", "&Edit", "&Transfer", "&Options", "&Help"}, form.Menu.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text))
             Assert.True(form.MenuItemNew.Enabled And form.MenuItemOpenFile.Enabled)

@@ -1,35 +1,18 @@
-Imports System.Diagnostics
-Imports System.IO
 Imports Xunit.Abstractions
 
-' Transfers over the virtual cable: each test starts a socat pty pair (the link COM7 in the test
-' host's folder) and the device stand-in in its ObtaVex mode on its other end, and drives
-' RS232Communication as MainDialog does (GlobalVariables, Type, SingleElement, Actives, the entry
-' point on a worker thread). The test host needs the LD_PRELOAD shim stubs/ptyshim.c (the
-' project's runsettings loads it).
-<CollectionDefinition("Cable", DisableParallelization:=True)>
-Public Class CableCollection
-End Class
-
+' Transfers over the virtual cable (the link COM7, the stand-in in its ObtaVex mode): the tests
+' drive RS232Communication as MainDialog does (GlobalVariables, Type, SingleElement, Actives, the
+' entry point on a worker thread).
 <Collection("Cable")>
 Public Class CableTests
     Implements IDisposable
 
-    Private ReadOnly output As ITestOutputHelper
-    Private ReadOnly log As New Text.StringBuilder
-    Private ReadOnly socat, device As Process
+    Private ReadOnly cable As Cable
     Private ReadOnly link As New RS232Communication
     Private ended As String
 
     Public Sub New(ByVal output As ITestOutputHelper)
-        Me.output = output
-        Assert.True(File.ReadAllText("/proc/self/maps").Contains("libptyshim.so"), "The test host runs without the LD_PRELOAD shim (stubs/ptyshim.c).")
-        socat = Start("socat", "pty,rawer,link=COM7 pty,rawer,link=COM7-device")
-        For i = 1 To 50
-            If File.Exists("COM7") And File.Exists("COM7-device") Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        device = Start("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe") & """ COM7-device obtavex")
+        cable = New Cable(output, 7, "obtavex")
         GlobalVariables.Port = 7
         GlobalVariables.Channels = 48
         GlobalVariables.TimeBase = 25
@@ -39,58 +22,15 @@ Public Class CableTests
         AddHandler link.ErrorOccured, Sub() ended = "ErrorOccured"
     End Sub
 
-    Private Function Start(ByVal program As String, ByVal arguments As String) As Process
-        Dim info As New ProcessStartInfo(program, arguments)
-        info.UseShellExecute = False
-        info.RedirectStandardOutput = True
-        info.RedirectStandardError = True
-        info.EnvironmentVariables.Remove("LD_PRELOAD")
-        Dim started As Process = Process.Start(info)
-        AddHandler started.OutputDataReceived, AddressOf Collect
-        AddHandler started.ErrorDataReceived, AddressOf Collect
-        started.BeginOutputReadLine()
-        started.BeginErrorReadLine()
-        Return started
-    End Function
-
-    Private Sub Collect(ByVal sender As Object, ByVal e As DataReceivedEventArgs)
-        SyncLock log
-            If e.Data IsNot Nothing Then log.AppendLine(e.Data)
-        End SyncLock
-    End Sub
-
-    ' Whether the stand-in's log shows Text within 5 s.
-    Private Function Logged(ByVal text As String) As Boolean
-        For i = 1 To 50
-            SyncLock log
-                If log.ToString().Contains(text) Then Return True
-            End SyncLock
-            Threading.Thread.Sleep(100)
-        Next
-        Return False
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each started In {device, socat}
-            If Not started.HasExited Then started.Kill()
-            started.WaitForExit(5000)
-        Next
-        ' Killed, socat leaves its links behind.
-        File.Delete("COM7")
-        File.Delete("COM7-device")
+        cable.Dispose()
         NewProject()
-        SyncLock log
-            output.WriteLine(log.ToString())
-        End SyncLock
     End Sub
 
-    ' Runs Entry on a worker thread as MainDialog's StartThreat does; the event that ended it.
+    ' Runs Entry as MainDialog's StartThreat does; the event that ended it.
     Private Function Run(ByVal entry As Threading.ThreadStart) As String
         ended = Nothing
-        Dim worker As New Threading.Thread(entry)
-        worker.IsBackground = True
-        worker.Start()
-        Assert.True(worker.Join(60000), "The transfer hangs.")
+        cable.Run(entry, 60)
         Return ended
     End Function
 
@@ -296,8 +236,8 @@ Public Class CableTests
         link.Vario_DMX_Data()
         link.RemoteControl(5)
 
-        Assert.True(Logged("(live levels): 2 above 0: 1=255 96=7"), "No live frame.")
-        Assert.True(Logged("Remote [20 05 DA]: takes command 5"), "No remote command.")
+        Assert.True(cable.Logged("(live levels): 2 above 0: 1=255 96=7"), "No live frame.")
+        Assert.True(cable.Logged("Remote [20 05 DA]: takes command 5"), "No remote command.")
         link.Close_Vario_Sequencer()
     End Sub
 

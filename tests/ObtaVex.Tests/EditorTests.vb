@@ -1,6 +1,5 @@
 Imports System.ComponentModel
 Imports System.Linq
-Imports System.Reflection
 
 ' The editing jobs of MainDialog as a user runs them: rows are clicked (focus, selection, Click),
 ' lamps pressed, values typed into the number fields, menu items clicked. Questions are off
@@ -15,42 +14,6 @@ Public Class EditorTests
         Array.Clear(DeviceRGB, 0, DeviceRGB.Length)
         Warning = True
         CancelEvent = False
-    End Sub
-
-    ' Raises a control's own event (OnClick, OnMouseDown, OnValidating ...) as a user's action does.
-    Friend Shared Sub Raise(ByVal control As Control, ByVal name As String, ByVal e As EventArgs)
-        control.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
-    End Sub
-
-    ' Runs the action; each message box it shows is closed and its text returned (Mono's message
-    ' box form keeps it in msgbox_text).
-    Friend Shared Function Messages(ByVal action As Action) As List(Of String)
-        Dim texts As New List(Of String)
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       For Each open As Form In Application.OpenForms
-                                           Dim text = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                           If text IsNot Nothing Then texts.Add(text.GetValue(open)) : open.Close() : Exit For
-                                       Next
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
-        Return texts
-    End Function
-
-    ' Runs the action while the first other form that opens is handed to the answer (once).
-    Private Shared Sub Answering(ByVal main As Form, ByVal action As Action, ByVal answer As Action(Of Form))
-        Dim answered As Boolean
-        Using timer As New Timer With {.Interval = 100}
-            AddHandler timer.Tick, Sub()
-                                       Dim open = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot main And f.Visible)
-                                       If open IsNot Nothing And Not answered Then answered = True : answer(open)
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
-        Assert.True(answered)
     End Sub
 
     ' The main window as the program starts it; Load's message about the test host's own argument
@@ -73,23 +36,6 @@ Public Class EditorTests
         Valuechanged = New ClipboardsValues
         Return form
     End Function
-
-    ' A row clicked with the mouse: the list takes the focus, the row the focus and selection.
-    Private Shared Sub ClickRow(ByVal list As ListView, ByVal row As Integer)
-        list.Focus()
-        list.Items(row).Selected = True
-        list.Items(row).Focused = True
-        Raise(list, "OnClick", EventArgs.Empty)
-    End Sub
-
-    ' Rows first to last chosen in a step list (click, Shift+click).
-    Private Shared Sub Choose(ByVal list As ListView, ByVal first As Integer, ByVal last As Integer)
-        list.Focus()
-        list.SelectedItems.Clear()
-        For row = first To last
-            list.Items(row).Selected = True
-        Next
-    End Sub
 
     Private Shared Function Lamp(ByVal form As MainDialog, ByVal i As Integer) As PictureBox
         Return CType(form.PanelDevice.Controls(i.ToString), PictureBox)
@@ -217,7 +163,7 @@ Public Class EditorTests
             Lamp(form, 1).BackColor = Drawing.Color.FromArgb(255, 0, 0)
 
             Answering(form, Sub() Press(form, 1, MouseButtons.Right),
-                      Sub(dialog) dialog.Controls.Cast(Of Control).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick())
+                      Sub(dialog) FindButton(dialog, "OK").PerformClick())
 
             Assert.Equal({255, 0, 0}, Data(ActualCue).Skip(3).Take(3))
             Assert.Equal(255, CInt(form.NumericUpDownRed.Value))

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Linq
-Imports System.Reflection
 
 ' The File, Options and Help jobs through MainDialog's menus, as a user runs them: each window that
 ' opens over the main window is answered by the test (a timer finds it on top). Projects go to a
@@ -50,50 +49,22 @@ Public Class FileOptionsTests
         Return New Resources.ResourceManager("ObtaVex." & table, GetType(MainDialog).Assembly).GetString(key)
     End Function
 
-    ' Runs the action; each time another window comes on top of the main windows (and of those
-    ' open before) meanwhile, the next answer takes it (a window beyond the answers is cancelled,
-    ' and the count fails). An answer that fails cancels its window and fails the test once the
-    ' action returns. An answer may itself answer the windows of what it does.
+    ' The windows that come on top of the main windows meanwhile, each taken by the next answer.
     Private Sub Answering(ByVal action As Action, ByVal ParamArray answers() As Action(Of Form))
-        Dim count As Integer, last As Form = Nothing, failed As Exception = Nothing
-        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible And Not TypeOf f Is MainDialog And Not before.Contains(f))
-                                       If top Is last Then Return
-                                       last = top
-                                       If top Is Nothing Then Return
-                                       count += 1
-                                       Try
-                                           If count <= answers.Length And failed Is Nothing Then answers(count - 1)(top) Else top.DialogResult = DialogResult.Cancel
-                                       Catch ex As Exception
-                                           failed = ex
-                                           top.DialogResult = DialogResult.Cancel
-                                       End Try
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
-        If failed IsNot Nothing Then Throw failed
-        Assert.Equal(answers.Length, count)
+        AnsweringInTurn(GetType(MainDialog), action, answers)
     End Sub
 
     ' A message box: its text is kept in texts, the button given closes it.
     Private Function Box(ByVal button As DialogResult) As Action(Of Form)
         Return Sub(shown)
-                   texts.Add(shown.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(shown))
+                   texts.Add(MessageText(shown))
                    shown.DialogResult = button
                End Sub
     End Function
 
     ' The main window's file dialog: the name (in the project folder) typed in, then Save or Open.
     Private Function Choose(ByVal name As String) As Action(Of Form)
-        Dim field = Function(dialog As FileDialog, member As String) GetType(FileDialog).GetField(member, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
-        Return Sub(shown)
-                   Dim dialog As FileDialog = If(field(main.SaveFileDialog, "form") Is shown, main.SaveFileDialog, main.OpenFileDialog)
-                   CType(field(dialog, "fileNameComboBox"), ComboBox).Text = Path.Combine(folder, name)
-                   CType(field(dialog, "openSaveButton"), Button).PerformClick()
-               End Sub
+        Return FileChosen(main.SaveFileDialog, main.OpenFileDialog, Path.Combine(folder, name))
     End Function
 
     ' The matrix dialog set to these lamps across and down, the channel item (0 = 48, 1 = 72,
@@ -331,7 +302,7 @@ Public Class FileOptionsTests
                       Dim table = CType(shown, MappingTable)
                       Dim edit = Sub(label As String)
                                      typed = New LabelEditEventArgs(0, label)
-                                     GetType(ListView).GetMethod("OnAfterLabelEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(table.ListViewMapping, {typed})
+                                     Raise(table.ListViewMapping, "OnAfterLabelEdit", typed)
                                  End Sub
                       Try
                           Answering(Sub() edit("97"), Box(DialogResult.OK))
@@ -391,7 +362,7 @@ Public Class FileOptionsTests
                   Box(DialogResult.OK),
                   Sub(shown)
                       settings.ButtonMonochrome.PerformClick()
-                      GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(settings.Panel1.Controls(0), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                      Raise(settings.Panel1.Controls(0), "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                       settings.ButtonRGB.PerformClick()
                       settings.ButtonClose.PerformClick()
                   End Sub)
