@@ -5,13 +5,13 @@ Partial Public Class MainDialog
 
     '***********************************************************
     '*** Änderung der Fader
-    Private Sub NumericUpDownRed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownBlue.TextChanged, NumericUpDownGreen.TextChanged, NumericUpDownRed.TextChanged
+    Private Sub NumericUpDownRed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownBlue.TextChanged, NumericUpDownGreen.TextChanged, NumericUpDownRed.TextChanged, NumericUpDownBlue.ValueChanged, NumericUpDownGreen.ValueChanged, NumericUpDownRed.ValueChanged
         If Absolute_Update Then Exit Sub
         SynchronizeFader(NumericUpDownRed.Value, NumericUpDownGreen.Value, NumericUpDownBlue.Value, True)
         ChangeColor(NumericUpDownRed.Value, NumericUpDownGreen.Value, NumericUpDownBlue.Value)
     End Sub
 
-    Private Sub NumericUpDownMonochrome_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownMonochrome.TextChanged
+    Private Sub NumericUpDownMonochrome_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownMonochrome.TextChanged, NumericUpDownMonochrome.ValueChanged
         If Absolute_Update Then Exit Sub
         SynchronizeFader(NumericUpDownMonochrome.Value, NumericUpDownMonochrome.Value, NumericUpDownMonochrome.Value, False)
         ChangeColor(NumericUpDownMonochrome.Value, NumericUpDownMonochrome.Value, NumericUpDownMonochrome.Value)
@@ -444,7 +444,7 @@ Partial Public Class MainDialog
         SetCopyPaste()
     End Sub
 
-    Private Sub NumericUpDownCLFadeMin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeMin.TextChanged
+    Private Sub NumericUpDownCLFadeMin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeMin.TextChanged, NumericUpDownCLFadeMin.ValueChanged
         Dim i As Integer
         For i = CLStart To CLStop
             GlobalVariables.ActualCuelist.FadeingTime(i).Minutes = NumericUpDownCLFadeMin.Value
@@ -455,7 +455,7 @@ Partial Public Class MainDialog
 
     End Sub
 
-    Private Sub NumericUpDownCLFadeSec_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeSec.TextChanged
+    Private Sub NumericUpDownCLFadeSec_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeSec.TextChanged, NumericUpDownCLFadeSec.ValueChanged
         Dim i As Integer
         For i = CLStart To CLStop
             GlobalVariables.ActualCuelist.FadeingTime(i).Seconds = NumericUpDownCLFadeSec.Value
@@ -464,7 +464,7 @@ Partial Public Class MainDialog
         GlobalVariables.Valuechanged.CueList = True
     End Sub
 
-    Private Sub NumericUpDownCLFadeMs_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeMs.TextChanged
+    Private Sub NumericUpDownCLFadeMs_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeMs.TextChanged, NumericUpDownCLFadeMs.ValueChanged
         Dim i As Integer
         For i = CLStart To CLStop
             GlobalVariables.ActualCuelist.FadeingTime(i).Millis = NumericUpDownCLFadeMs.Value
@@ -473,7 +473,7 @@ Partial Public Class MainDialog
         GlobalVariables.Valuechanged.CueList = True
     End Sub
 
-    Private Sub NumericUpDownCLHoldMin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldMin.TextChanged
+    Private Sub NumericUpDownCLHoldMin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldMin.TextChanged, NumericUpDownCLHoldMin.ValueChanged
         Dim i As Integer
         For i = CLStart To CLStop
             GlobalVariables.ActualCuelist.HoldingTime(i).Minutes = NumericUpDownCLHoldMin.Value
@@ -483,7 +483,7 @@ Partial Public Class MainDialog
         GlobalVariables.Valuechanged.CueList = True
     End Sub
 
-    Private Sub NumericUpDownCLHoldSec_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldSec.TextChanged
+    Private Sub NumericUpDownCLHoldSec_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldSec.TextChanged, NumericUpDownCLHoldSec.ValueChanged
         Dim i As Integer
         For i = CLStart To CLStop
             GlobalVariables.ActualCuelist.HoldingTime(i).Seconds = NumericUpDownCLHoldSec.Value
@@ -492,7 +492,7 @@ Partial Public Class MainDialog
         GlobalVariables.Valuechanged.CueList = True
     End Sub
 
-    Private Sub NumericUpDownCLHoldMs_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldMs.TextChanged
+    Private Sub NumericUpDownCLHoldMs_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldMs.TextChanged, NumericUpDownCLHoldMs.ValueChanged
         Dim i As Integer
         For i = CLStart To CLStop
             GlobalVariables.ActualCuelist.HoldingTime(i).Millis = NumericUpDownCLHoldMs.Value
@@ -501,7 +501,7 @@ Partial Public Class MainDialog
         GlobalVariables.Valuechanged.CueList = True
     End Sub
 
-    Private Sub NumericUpDownSteps_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownSteps.TextChanged
+    Private Sub NumericUpDownSteps_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownSteps.TextChanged, NumericUpDownSteps.ValueChanged
         Dim i As Integer
         If NumericUpDownSteps.Value > GlobalVariables.ActualCuelist.Steps Then
             ' Steps count from 1 and rows from 0. For example, going from 4 to 6 steps turns rows

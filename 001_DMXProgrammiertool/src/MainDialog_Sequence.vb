@@ -201,8 +201,10 @@ Partial Public Class MainDialog
         ListViewCue.Items(ActualSequence.CueNumber).Selected = True
 
         TextBoxSequence.Text = ActualSequence.Name
-        CheckBoxSeqBlack.Checked = ActualSequence.BlackFlag
+        ' Each box's handler stores both boxes: Single goes first, with the loaded Black flag kept.
+        Dim BlackFlag As Boolean = ActualSequence.BlackFlag
         CheckBoxSeqSingle.Checked = ActualSequence.SingleFlag
+        CheckBoxSeqBlack.Checked = BlackFlag
         CheckBoxSeq1Left.Checked = ActualSequence.Shift_1.LeftFlag
 
         If ActualSequence.ProfMode = True Then

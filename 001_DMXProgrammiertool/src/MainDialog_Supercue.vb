@@ -74,6 +74,8 @@ Partial Public Class MainDialog
     ''' the selection because Ctrl multi-select is blocked.
     ''' </summary>
     Private Sub ListViewSuperCueSteps_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewSuperCueSteps.SelectedIndexChanged
+        ' Mono hands a click that closes a menu to the list even while its panel is hidden.
+        If Not ListViewSuperCueSteps.Visible Then Exit Sub
         'Cut, Copy and Paste
 
         SetCopyPaste()
@@ -207,7 +209,7 @@ Partial Public Class MainDialog
     ''' Handles TextChanged. Rows are recoloured against the old step count before it is replaced.
     ''' Going from 3 to 5 steps blackens rows 3 and 4, and going from 5 to 3 greys rows 3 and 4.
     ''' </summary>
-    Private Sub NumericUpDownSCSteps_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownSCSteps.TextChanged
+    Private Sub NumericUpDownSCSteps_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownSCSteps.TextChanged, NumericUpDownSCSteps.ValueChanged
         If NumericUpDownSCSteps.Value > ActualSuperCue.Steps Then
             For i As Integer = ActualSuperCue.Steps + 1 To NumericUpDownSCSteps.Value
                 ListViewSuperCueSteps.Items(i - 1).ForeColor = Color.Black

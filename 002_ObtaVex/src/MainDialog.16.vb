@@ -212,12 +212,14 @@ Partial Public Class MainDialog
     End Sub
 
     ''' <summary>
-    ''' This is bound to TextChanged, so it also runs while a value is typed. It reads all three
+    ''' This is bound to TextChanged, so it also runs while a value is typed, and to ValueChanged,
+    ''' which brings the typed value once the control validates. It reads all three
     ''' controls, whichever one fired.
     ''' </summary>
     Private Sub NumericUpDownRed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles NumericUpDownRed.TextChanged, NumericUpDownGreen.TextChanged, _
-            NumericUpDownBlue.TextChanged
+            NumericUpDownBlue.TextChanged, NumericUpDownRed.ValueChanged, _
+            NumericUpDownGreen.ValueChanged, NumericUpDownBlue.ValueChanged
         ' Skipped while Change_Settings is rescaling.
         If Absolute_Update = True Then Exit Sub
         SynchronizeFader(NumericUpDownRed.Value, NumericUpDownGreen.Value, _
@@ -227,7 +229,7 @@ Partial Public Class MainDialog
 
     Private Sub NumericUpDownMonochrome_ValueChanged(ByVal sender As System.Object, _
                                                      ByVal e As System.EventArgs) _
-            Handles NumericUpDownMonochrome.TextChanged
+            Handles NumericUpDownMonochrome.TextChanged, NumericUpDownMonochrome.ValueChanged
         If Absolute_Update = True Then Exit Sub
         SynchronizeFader(NumericUpDownMonochrome.Value, NumericUpDownMonochrome.Value, _
                          NumericUpDownMonochrome.Value, False)

@@ -140,6 +140,9 @@ Partial Public Class MainDialog
             NumericUpDownCLHoldMin.Value = CDec(ActualCuelist.holdingTime(CLStart).time(ActualCuelist.mainTimeValue - 1).minutes)
             NumericUpDownCLHoldSec.Value = CDec(ActualCuelist.holdingTime(CLStart).time(ActualCuelist.mainTimeValue - 1).seconds)
             NumericUpDownCLHoldMs.Value = CDec(ActualCuelist.holdingTime(CLStart).time(ActualCuelist.mainTimeValue - 1).millis)
+            ' ConvertTime scales the main times, so they follow the step just loaded.
+            CLMainFadetime = ActualCuelist.FadeingTime(CLStart).time(ActualCuelist.mainTimeValue - 1)
+            CLMainHoldtime = ActualCuelist.holdingTime(CLStart).time(ActualCuelist.mainTimeValue - 1)
         End If
     End Sub
 
@@ -148,10 +151,10 @@ Partial Public Class MainDialog
     End Sub
 
     ''' <summary>
-    ''' These handlers use TextChanged, so they also fire when the Value is set in code, for example
+    ''' These handlers use TextChanged and ValueChanged, so they also fire when the Value is set in code, for example
     ''' from ActualizeCueList. Each one stores only its own part but rebuilds the whole column.
     ''' </summary>
-    Private Sub NumericUpDownCLFadeMin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeMin.TextChanged
+    Private Sub NumericUpDownCLFadeMin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeMin.TextChanged, NumericUpDownCLFadeMin.ValueChanged
         For i As Integer = CLStart To CLStop
             ActualCuelist.FadeingTime(i).time(ActualCuelist.mainTimeValue - 1).minutes = NumericUpDownCLFadeMin.Value
             ' Column 3 shows fade time as min:sec:ms with no padding, e.g. 1 min 5 s 250 ms
@@ -160,14 +163,14 @@ Partial Public Class MainDialog
         Next
         ValueChanged.cuelist = True
     End Sub
-    Private Sub NumericUpDownCLFadeSec_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeSec.TextChanged
+    Private Sub NumericUpDownCLFadeSec_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeSec.TextChanged, NumericUpDownCLFadeSec.ValueChanged
         For i As Integer = CLStart To CLStop
             ActualCuelist.FadeingTime(i).time(ActualCuelist.mainTimeValue - 1).seconds = NumericUpDownCLFadeSec.Value
             ListViewCueListAdd.Items(i).SubItems(3).Text = NumericUpDownCLFadeMin.Value.ToString & ":" & NumericUpDownCLFadeSec.Value.ToString & ":" & NumericUpDownCLFadeMs.Value.ToString
         Next
         ValueChanged.cuelist = True
     End Sub
-    Private Sub NumericUpDownCLFadeMs_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeMs.TextChanged
+    Private Sub NumericUpDownCLFadeMs_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLFadeMs.TextChanged, NumericUpDownCLFadeMs.ValueChanged
         For i As Integer = CLStart To CLStop
             ActualCuelist.FadeingTime(i).time(ActualCuelist.mainTimeValue - 1).millis = NumericUpDownCLFadeMs.Value
             ListViewCueListAdd.Items(i).SubItems(3).Text = NumericUpDownCLFadeMin.Value.ToString & ":" & NumericUpDownCLFadeSec.Value.ToString & ":" & NumericUpDownCLFadeMs.Value.ToString
@@ -175,21 +178,21 @@ Partial Public Class MainDialog
         ValueChanged.cuelist = True
     End Sub
 
-    Private Sub NumericUpDownCLHoldMin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldMin.TextChanged
+    Private Sub NumericUpDownCLHoldMin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldMin.TextChanged, NumericUpDownCLHoldMin.ValueChanged
         For i As Integer = CLStart To CLStop
             ActualCuelist.holdingTime(i).time(ActualCuelist.mainTimeValue - 1).minutes = NumericUpDownCLHoldMin.Value
             ListViewCueListAdd.Items(i).SubItems(4).Text = NumericUpDownCLHoldMin.Value.ToString & ":" & NumericUpDownCLHoldSec.Value.ToString & ":" & NumericUpDownCLHoldMs.Value.ToString
         Next
         ValueChanged.cuelist = True
     End Sub
-    Private Sub NumericUpDownCLHoldSec_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldSec.TextChanged
+    Private Sub NumericUpDownCLHoldSec_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldSec.TextChanged, NumericUpDownCLHoldSec.ValueChanged
         For i As Integer = CLStart To CLStop
             ActualCuelist.holdingTime(i).time(ActualCuelist.mainTimeValue - 1).seconds = NumericUpDownCLHoldSec.Value
             ListViewCueListAdd.Items(i).SubItems(4).Text = NumericUpDownCLHoldMin.Value.ToString & ":" & NumericUpDownCLHoldSec.Value.ToString & ":" & NumericUpDownCLHoldMs.Value.ToString
         Next
         ValueChanged.cuelist = True
     End Sub
-    Private Sub NumericUpDownCLHoldMs_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldMs.TextChanged
+    Private Sub NumericUpDownCLHoldMs_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownCLHoldMs.TextChanged, NumericUpDownCLHoldMs.ValueChanged
         For i As Integer = CLStart To CLStop
             ActualCuelist.holdingTime(i).time(ActualCuelist.mainTimeValue - 1).millis = NumericUpDownCLHoldMs.Value
             ListViewCueListAdd.Items(i).SubItems(4).Text = NumericUpDownCLHoldMin.Value.ToString & ":" & NumericUpDownCLHoldSec.Value.ToString & ":" & NumericUpDownCLHoldMs.Value.ToString
@@ -197,7 +200,7 @@ Partial Public Class MainDialog
         ValueChanged.cuelist = True
     End Sub
 
-    Private Sub NumericUpDownSteps_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownSteps.TextChanged
+    Private Sub NumericUpDownSteps_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownSteps.TextChanged, NumericUpDownSteps.ValueChanged
         ' Must run before steps is updated below, because it compares against the old count. Going
         ' from 4 to 6 steps turns rows 4 and 5 black; going from 6 to 4 turns them light gray.
         If NumericUpDownSteps.Value > ActualCuelist.steps Then

@@ -141,6 +141,9 @@ Partial Public Class MainDialog
         NumericUpDownSeqHoldMin.Value = ActualSequence.HoldingTime.Time(ActualSequence.MainTime - 1).Minutes
         NumericUpDownSeqHoldSec.Value = ActualSequence.HoldingTime.Time(ActualSequence.MainTime - 1).Seconds
         NumericUpDownSeqHoldMs.Value = ActualSequence.HoldingTime.Time(ActualSequence.MainTime - 1).Millis
+        ' ConvertTime scales the main times, so they follow the sequence just loaded.
+        SeqMainFadetime = ActualSequence.FadeingTime.Time(ActualSequence.MainTime - 1)
+        SeqMainHoldtime = ActualSequence.HoldingTime.Time(ActualSequence.MainTime - 1)
         NumericUpDownSeqSteps.Value = ActualSequence.ShiftSteps
         NumericUpDownSeq1Width.Value = ActualSequence.ShiftWidth
         ' This reverses the 0-based storage for display. Stored 0 is shown as 1.
@@ -221,6 +224,8 @@ Partial Public Class MainDialog
     ''' Despite its name, this handles SelectedIndexChanged. The one below handles Enter.
     ''' </summary>
     Private Sub ListViewSuperCueSteps_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewSuperCueSteps.SelectedIndexChanged
+        ' Mono hands a click that closes a menu to the list even while its panel is hidden.
+        If Not ListViewSuperCueSteps.Visible Then Exit Sub
         SetCopyPaste()
 
         Dim Sc As ListView.SelectedIndexCollection = ListViewSuperCueSteps.SelectedIndices
@@ -318,7 +323,7 @@ Partial Public Class MainDialog
     ''' 0-based. Growing from 3 to 5 blackens rows 3 and 4, and shrinking from 5 to 3 greys rows 3
     ''' and 4.
     ''' </summary>
-    Private Sub NumericUpDownSCSteps_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownSCSteps.TextChanged
+    Private Sub NumericUpDownSCSteps_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownSCSteps.TextChanged, NumericUpDownSCSteps.ValueChanged
         If NumericUpDownSCSteps.Value > ActualSuperCue.Steps Then
             For n As Integer = (ActualSuperCue.Steps + 1) To NumericUpDownSCSteps.Value
                 ListViewSuperCueSteps.Items(n - 1).ForeColor = Color.Black

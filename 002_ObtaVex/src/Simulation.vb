@@ -119,7 +119,7 @@ Public Class Simulation
     End Sub
 
     Private Sub ButtonFaster_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFaster.Click
-        SimulationMainTime = SimulationMainTime + 1
+        SimulationMainTime = SimulationMainTime - 1
         Me.ButtonSlower.Enabled = True
 
         If ActualSimulation = GlobalVariables.Types.Sequence Then
@@ -138,12 +138,12 @@ Public Class Simulation
             GetNextCuelistStep()
         End If
 
-        ' 8 is the highest index, so Faster is disabled there.
-        If SimulationMainTime = 8 Then Me.ButtonFaster.Enabled = False
+        ' 0 is the lowest index, the smallest factor, so Faster is disabled there.
+        If SimulationMainTime = 0 Then Me.ButtonFaster.Enabled = False
     End Sub
 
     Private Sub ButtonSlower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSlower.Click
-        SimulationMainTime = SimulationMainTime - 1
+        SimulationMainTime = SimulationMainTime + 1
         Me.ButtonFaster.Enabled = True
 
 
@@ -165,8 +165,8 @@ Public Class Simulation
             GetNextCuelistStep()
         End If
 
-        ' 0 is the lowest index, so Slower is disabled there.
-        If SimulationMainTime = 0 Then Me.ButtonSlower.Enabled = False
+        ' 8 is the highest index, the largest factor, so Slower is disabled there.
+        If SimulationMainTime = 8 Then Me.ButtonSlower.Enabled = False
     End Sub
 
 

@@ -109,6 +109,32 @@ Public Class EditorTests
         End Using
     End Sub
 
+    ' A level typed into the mono field reaches the lamp and the cue once the field validates.
+    <Fact>
+    Public Sub CueEditor_TypedLevelReachesTheCue()
+        Using form = Started()
+            form.MenuItemCue.PerformClick()
+            Press(form, 2)
+
+            Typed(form.NumericUpDownMonochrome, "200")
+
+            Assert.Equal(200, CInt(ActualCue.Data(6)))
+            Assert.Equal(200, CInt(Lamp(form, 2).BackColor.R))
+        End Using
+    End Sub
+
+    ' Mono hands the click that closes a menu to the supercue step list behind the start panel (its
+    ' handle made): a selection there, with the element combos still empty, changes nothing.
+    <Fact>
+    Public Sub SupercueSteps_SelectedWhileHidden_ChangeNothing()
+        Using form = Started()
+            Dim handle = form.ListViewSuperCueSteps.Handle
+            form.ListViewSuperCueSteps.Items(3).Selected = True
+
+            Assert.False(Valuechanged.SuperCue)
+        End Using
+    End Sub
+
     ' A right click opens the colour dialog on the lamp's colour; its OK colours the lamp and the cue.
     <Fact>
     Public Sub CueEditor_ColourDialog_ColoursTheLamp()

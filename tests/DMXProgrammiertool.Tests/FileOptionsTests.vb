@@ -173,12 +173,14 @@ Public Class FileOptionsTests
     End Sub
 
     ' File > Save as and Load of one cue, cue list, sequence and supercue, each from its editor: the
-    ' saved element comes back as element 8, active.
+    ' saved element comes back as element 8, active (the sequence with both its flags).
     <Fact>
     Public Sub SaveAsAndLoad_OfEachElement()
         ActualCue.Name = "cue"
         ActualCuelist.Name = "cuelist"
         ActualSequence.Name = "sequence"
+        ActualSequence.SingleFlag = True
+        ActualSequence.BlackFlag = True
         ActualSuperCue.Name = "supercue"
         Dim kinds = {(main.MenuItemCue, main.MenuItemSaveCue, main.MenuItemLoadCue, "x.cue"),
                      (main.MenuItemCuelist, main.MenuItemSaveCueList, main.MenuItemLoadCueList, "x.dcl"),
@@ -206,6 +208,7 @@ Public Class FileOptionsTests
 
         Assert.Equal({"cue", "cuelist", "sequence", "supercue"}, {CueArray(7).Name, CueListArray(7).Name, SequenceArray(7).Name, SuperCueArray(7).Name})
         Assert.True(CueArray(7).Active And CueListArray(7).Active And SequenceArray(7).Active And SuperCueArray(7).Active)
+        Assert.True(SequenceArray(7).SingleFlag And SequenceArray(7).BlackFlag)
         Assert.Equal("supercue", main.ListViewSuperCue.Items(7).SubItems(1).Text)
     End Sub
 

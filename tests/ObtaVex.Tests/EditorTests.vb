@@ -155,6 +155,32 @@ Public Class EditorTests
         End Using
     End Sub
 
+    ' A level typed into the mono field reaches the lamp and the cue once the field validates.
+    <Fact>
+    Public Sub CueEditor_TypedLevelReachesTheCue()
+        Using form = Started()
+            form.MenuItemCue.PerformClick()
+            Press(form, 2)
+
+            Typed(form.NumericUpDownMonochrome, "200")
+
+            Assert.Equal(200, CInt(ActualCue.Data(6)))
+            Assert.Equal(200, CInt(Lamp(form, 2).BackColor.R))
+        End Using
+    End Sub
+
+    ' Mono hands the click that closes a menu to the supercue step list behind the start panel (its
+    ' handle made): a selection there, with the element combos still empty, changes nothing.
+    <Fact>
+    Public Sub SupercueSteps_SelectedWhileHidden_ChangeNothing()
+        Using form = Started()
+            Dim handle = form.ListViewSuperCueSteps.Handle
+            form.ListViewSuperCueSteps.Items(3).Selected = True
+
+            Assert.False(Valuechanged.SuperCue)
+        End Using
+    End Sub
+
     ' A right click opens the colour dialog on the lamp's colour; its OK colours the lamp and the cue.
     <Fact>
     Public Sub CueEditor_ColourDialog_ColoursTheLamp()
@@ -269,6 +295,26 @@ Public Class EditorTests
             Assert.Equal({"1", "True", "3"}, {ActualCuelist.MainTimeValue, ActualCuelist.ProfMode, ActualCuelist.FadeingTime(1).Time(1).Seconds}.Select(Function(v) CStr(v)))
             Assert.Equal(400, CDbl(ActualCuelist.Factor(8)))
             Assert.True(Valuechanged.CueList)
+        End Using
+    End Sub
+
+    ' The time settings scale the chosen step's own main time, not the one of the step edited last.
+    <Fact>
+    Public Sub CueListTimeSettings_ScaleTheChosenStepsOwnTime()
+        Using form = Started()
+            form.MenuItemCuelist.PerformClick()
+            form.NumericUpDownSteps.Value = 2
+            For Each edit In {(0, 2, 0), (1, 0, 500)}
+                Choose(form.ListViewCueListAdd, edit.Item1, edit.Item1)
+                form.NumericUpDownCLFadeSec.Value = edit.Item2
+                form.NumericUpDownCLFadeMs.Value = edit.Item3
+                Raise(form.GroupBoxCLFading, "OnValidating", New CancelEventArgs)
+            Next
+            Choose(form.ListViewCueListAdd, 0, 0)
+
+            Answering(form, AddressOf form.ButtonAdvanced.PerformClick, Sub(dialog) CType(dialog, CLTimeSettings).ButtonClose.PerformClick())
+
+            Assert.Equal({2, 8}, {CInt(ActualCuelist.FadeingTime(0).Time(4).Seconds), CInt(ActualCuelist.FadeingTime(0).Time(8).Seconds)})
         End Using
     End Sub
 

@@ -443,6 +443,31 @@ Public Class FileOptionsTests
         Next
     End Sub
 
+    ' Faster plays the sequence with the times of the smaller factor below the main time, Slower
+    ' with those of the larger one above.
+    <Fact>
+    Public Sub Simulation_FasterShortensTheHold()
+        main.MenuItemSequence.PerformClick()
+        ActualSequence = Shifting(Sequence.Rotieren.Rotate)
+        ActualSequence.HoldingTime.Time(3).Seconds = 1
+        ActualSequence.HoldingTime.Time(5).Seconds = 3
+        Dim holds As New List(Of String)
+
+        Answering(AddressOf main.MenuItemSimulation.PerformClick,
+                  Sub(shown)
+                      Dim simulation = CType(shown, Simulation)
+                      simulation.ButtonGo.PerformClick()
+                      simulation.ButtonFaster.PerformClick()
+                      holds.Add(simulation.LabelHold.Text)
+                      simulation.ButtonSlower.PerformClick()
+                      simulation.ButtonSlower.PerformClick()
+                      holds.Add(simulation.LabelHold.Text)
+                      simulation.ButtonClose.PerformClick()
+                  End Sub)
+
+        Assert.Equal({"0:1:0", "0:3:0"}, holds)
+    End Sub
+
     ' A supercue plays its cue list entry (lamp 0 up), then its sequence entry, each as its type.
     <Fact>
     Public Sub Simulation_PlaysTheSupercueEntriesByType()

@@ -15,6 +15,15 @@ Friend Module WindowDriver
         control.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
+    ' A number typed key by key into a field's edit box, then Enter, on which Mono's field validates.
+    Friend Sub Typed(ByVal field As NumericUpDown, ByVal number As String)
+        Dim box = field.Controls.OfType(Of TextBox)().First()
+        For i = 1 To number.Length
+            box.Text = number.Substring(0, i)
+        Next
+        Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+    End Sub
+
     ' A message box's text; Nothing for another form.
     Friend Function MessageText(ByVal form As Form) As String
         Dim text = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
