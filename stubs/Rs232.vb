@@ -67,8 +67,8 @@ Friend Class Rs232
     End Sub
 
     ''' <summary>
-    ''' Waits until Bytes bytes came in or Timeout ran out; InputStream then holds exactly the bytes
-    ''' read, and their count is returned (0 when nothing came).
+    ''' Waits until Bytes bytes came in or Timeout ran out; InputStream then holds Bytes bytes, those
+    ''' that did not come 0, and the count of those read is returned (0 when nothing came).
     ''' </summary>
     Public Function Read(ByVal Bytes As Integer) As Integer
         Dim buffer(Bytes - 1) As Byte, count As Integer
@@ -80,7 +80,6 @@ Friend Class Rs232
             Loop
         Catch ex As TimeoutException
         End Try
-        ReDim Preserve buffer(count - 1)
         mabtRead = buffer
         Return count
     End Function

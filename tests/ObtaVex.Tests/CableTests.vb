@@ -7,11 +7,13 @@ Imports Xunit.Abstractions
 Public Class CableTests
     Implements IDisposable
 
+    Private ReadOnly output As ITestOutputHelper
     Private ReadOnly cable As Cable
     Private ReadOnly link As New RS232Communication
     Private ended As String
 
     Public Sub New(ByVal output As ITestOutputHelper)
+        Me.output = output
         cable = New Cable(output, 7, "obtavex")
         GlobalVariables.Port = 7
         GlobalVariables.Channels = 48
@@ -238,6 +240,18 @@ Public Class CableTests
 
         Assert.True(cable.Logged("(live levels): 2 above 0: 1=255 96=7"), "No live frame.")
         Assert.True(cable.Logged("Remote [20 05 DA]: takes command 5"), "No remote command.")
+        link.Close_Vario_Sequencer()
+    End Sub
+
+    ' A controller on COM8 switched on 13 s after the transfer starts, when the first Dummy probe's
+    ' 10 s wait is over: a later probe connects. (The pty keeps the Dummies sent before it starts,
+    ' so a start within that wait would answer the first probe.)
+    <Fact>
+    Public Sub Connect_DeviceSwitchedOnLate_ConnectsOnALaterProbe()
+        GlobalVariables.Port = 8
+        Using late As New Cable(output, 8, "obtavex", 13)
+            Assert.Null(Run(AddressOf link.ConnectVario_Sequencer))
+        End Using
         link.Close_Vario_Sequencer()
     End Sub
 

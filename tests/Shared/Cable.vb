@@ -5,7 +5,8 @@ Imports Xunit.Abstractions
 ' The virtual cable of the transfer tests: a socat pty pair (the link COM<port> in the test host's
 ' folder) and the device stand-in in the given mode on its other end. Dispose stops both and
 ' writes what they printed to the test's output. The test host needs the LD_PRELOAD shim
-' stubs/ptyshim.c (the project's runsettings loads it).
+' stubs/ptyshim.c (the project's runsettings loads it). Delay: seconds before the stand-in starts,
+' as a device that is switched on late.
 <CollectionDefinition("Cable", DisableParallelization:=True)>
 Public Class CableCollection
 End Class
@@ -18,13 +19,13 @@ Public Class Cable
     Private ReadOnly link As String
     Private ReadOnly socat, device As Process
 
-    Public Sub New(ByVal output As ITestOutputHelper, ByVal port As Integer, ByVal mode As String)
+    Public Sub New(ByVal output As ITestOutputHelper, ByVal port As Integer, ByVal mode As String, Optional ByVal delay As Integer = 0)
         Me.output = output
         link = "COM" & port
         Assert.True(File.ReadAllText("/proc/self/maps").Contains("libptyshim.so"), "The test host runs without the LD_PRELOAD shim (stubs/ptyshim.c).")
         socat = Start("socat", "pty,rawer,link=" & link & " pty,rawer,link=" & link & "-device")
         Waited(Function() File.Exists(link) And File.Exists(link & "-device"))
-        device = Start("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe") & """ " & link & "-device " & mode)
+        device = Start("sh", "-c 'sleep " & delay & "; exec mono """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe") & """ " & link & "-device " & mode & "'")
     End Sub
 
     Private Function Start(ByVal program As String, ByVal arguments As String) As Process
