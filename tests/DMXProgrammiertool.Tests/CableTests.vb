@@ -7,7 +7,7 @@ Imports Xunit.Abstractions
 Public Class CableTests
     Implements IDisposable
 
-    Private ReadOnly cable As Cable
+    Friend ReadOnly cable As Cable
     Private ReadOnly link As New RS232Communication
     Private ended As String
 

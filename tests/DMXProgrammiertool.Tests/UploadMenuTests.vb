@@ -2,7 +2,7 @@ Imports System.Linq
 Imports Xunit.Abstractions
 
 ' The transfer menu handlers of MainDialog on the virtual cable (started by CableTests, as there):
-' the transfer runs on a worker thread and ends in the form's own message box.
+' the transfer runs on a worker thread and ends in the form's own message box (a live job in none).
 <Collection("Cable")>
 Public Class UploadMenuTests
     Implements IDisposable
@@ -27,6 +27,56 @@ Public Class UploadMenuTests
     Private Function Answer(ByVal action As Action) As String
         Return Messages(action, count:=1).FirstOrDefault()
     End Function
+
+    ' Runs a live job (it ends in no message box) and lets the form run until the wait ends; the
+    ' boxes that showed meanwhile, closed.
+    Private Function Live(ByVal action As Action) As List(Of String)
+        Return Messages(Sub()
+                            action()
+                            RunUntil(Function() form.ListViewCue.Enabled, 30)
+                        End Sub)
+    End Function
+
+    ' Preview sends the cue being edited live: slot 0, then its levels.
+    <Fact>
+    Public Sub Preview_SendsTheEditedCueLive()
+        form.MenuItemCue.PerformClick()
+        ActualCue.Data(0) = 150
+        ActualCue.Data(1) = 60
+
+        Assert.Empty(Live(AddressOf form.ButtonPreview.PerformClick))
+
+        Assert.True(cable.cable.Logged("slot 0 = &H00 (a preview: 96 3C 00 "), "No preview frame.")
+    End Sub
+
+    ' Remote config sends the chosen file: its first byte is the slot, its other bytes follow.
+    <Fact>
+    Public Sub RemoteConfig_SendsTheChosenFile()
+        Dim config As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllBytes(config, {7, 150, 60})
+        ' Mono's dialog, opened on a folder that is missing, takes no file.
+        FolderName = IO.Path.GetDirectoryName(config)
+
+        Assert.Empty(Live(Sub() AnsweringInTurn(GetType(MainDialog), AddressOf form.MenuItemRemoteConfig.PerformClick, {FileChosen(form.SaveFileDialog, form.OpenFileDialog, config)})))
+
+        IO.File.Delete(config)
+        Assert.True(cable.cable.Logged("RemoteConfig [3F 07 02 00 96 3C 6F]: takes 2 config bytes after slot 0 = &H07"), "No config frame.")
+    End Sub
+
+    ' Remote control plays the element of the open editor: the cue just uploaded under its number.
+    <Fact>
+    Public Sub RemoteControl_PlaysTheUploadedCurrentCue()
+        Valuechanged = New ClipboardsValues
+        form.MenuItemCue.PerformClick()
+        ClickRow(form.ListViewCue, 4)
+        ActualCue.Data(0) = 150
+        ActualCue.Data(1) = 60
+        Assert.Equal(strings.GetString("FinishUL"), Answer(AddressOf form.MenuItemULActualCue.PerformClick))
+
+        Assert.Empty(Live(AddressOf form.MenuItemRemoteControl.PerformClick))
+
+        Assert.True(cable.cable.Logged("RemoteCue no. 5 [20 04 00 DB]: plays cue no. 5 (2 channels above 0)"), "The cue is not played.")
+    End Sub
 
     ' The working copy goes out with the table that its shift builds (ProfMode off), comes back
     ' through the sequence download, and the rebuilt list shows it active.

@@ -2,7 +2,7 @@ Imports Xunit.Abstractions
 
 ' Transfers over the virtual cable (the link COM7, the stand-in in its ObtaVex mode): the tests
 ' drive RS232Communication as MainDialog does (GlobalVariables, Type, SingleElement, Actives, the
-' entry point on a worker thread).
+' entry point on a worker thread); the live jobs run through their own forms.
 <Collection("Cable")>
 Public Class CableTests
     Implements IDisposable
@@ -223,22 +223,44 @@ Public Class CableTests
         Assert.False(CueArray(0).Active Or CueListArray(0).Active Or SequenceArray(0).Active Or SuperCueArray(0).Active)
     End Sub
 
-    ' The Online box's link: TimerDMX.Tick's live frame carries the edited levels, and Remote
-    ' control's command byte goes out over the same open port; neither waits for an answer.
+    ' The Online box on the cue editor: while it is ticked, TimerDMX's Tick sends the edited levels
+    ' live (no answer is awaited). Load sets the port of its settings.
     <Fact>
-    Public Sub Online_SendsTheLiveLevelsAndRemoteCommands()
-        ActualCue = New Cue
-        ActualCue(0) = 255
-        ActualCue(95) = 7
-        Assert.Null(Run(AddressOf link.ConnectVario_Sequencer))
+    Public Sub Online_SendsTheEditedLevelsLive()
+        Using form As New MainDialog
+            Messages(AddressOf form.Show)
+            GlobalVariables.Port = 7
+            form.MenuItemCue.PerformClick()
+            ActualCue(0) = 255
+            ActualCue(95) = 7
 
-        link.Preview = True
-        link.Vario_DMX_Data()
-        link.RemoteControl(5)
+            Assert.Empty(Messages(Sub()
+                                      form.CheckBoxCueOnline.Checked = True
+                                      RunUntil(Function() False, 1)
+                                      form.CheckBoxCueOnline.Checked = False
+                                  End Sub))
 
-        Assert.True(cable.Logged("(live levels): 2 above 0: 1=255 96=7"), "No live frame.")
-        Assert.True(cable.Logged("Remote [20 05 DA]: takes command 5"), "No remote command.")
-        link.Close_Vario_Sequencer()
+            Assert.True(cable.Logged("(live levels): 2 above 0: 1=255 96=7"), "No live frame.")
+        End Using
+    End Sub
+
+    ' The Remote control dialog connects when it opens; Send sends the command byte set. Without
+    ' a cable (COM6) the connect fails in the error message and Send is turned off.
+    <Fact>
+    Public Sub RemoteControl_SendsTheCommand_AndWithoutCableTurnsSendOff()
+        Using remote As New RemoteControl
+            Assert.Empty(Messages(AddressOf remote.Show))
+            remote.NumericUpDownCommand.Value = 5
+            Assert.Empty(Messages(AddressOf remote.ButtonSend.PerformClick))
+            Assert.True(cable.Logged("Remote [20 05 DA]: takes command 5"), "No remote command.")
+            remote.ButtonClose.PerformClick()
+        End Using
+        GlobalVariables.Port = 6
+
+        Using remote As New RemoteControl
+            Assert.Single(Messages(AddressOf remote.Show, count:=1))
+            Assert.False(remote.ButtonSend.Enabled)
+        End Using
     End Sub
 
     ' COM6 has no cable and no device behind it.
