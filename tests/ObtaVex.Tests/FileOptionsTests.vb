@@ -410,7 +410,7 @@ Public Class FileOptionsTests
         Return shift
     End Function
 
-    ' A cue list played once fades lamp 0 up (cue 1) and on to lamp 1 (cue 2).
+    ' A cue list played once fades lamp 0 up (cue 1), holds it and goes on to lamp 1 (cue 2).
     <Fact>
     Public Sub Simulation_PlaysTheCuelist()
         CueArray(1)(0) = 200
@@ -420,6 +420,7 @@ Public Class FileOptionsTests
         ActualCuelist(0) = 1
         ActualCuelist(1) = 2
         ActualCuelist.FadeingTime(0).Time(4).Millis = 500
+        ActualCuelist.HoldingTime(0).Time(4).Millis = 500
         ActualCuelist.SingleFlag = True
 
         Dim played = Simulated()
@@ -468,12 +469,14 @@ Public Class FileOptionsTests
         Assert.Equal({"0:1:0", "0:3:0"}, holds)
     End Sub
 
-    ' A supercue plays its cue list entry (lamp 0 up), then its sequence entry, each as its type.
+    ' A supercue plays its cue list entry (lamp 0 up and held), then its sequence entry, each as
+    ' its type.
     <Fact>
     Public Sub Simulation_PlaysTheSupercueEntriesByType()
         CueArray(1)(0) = 200
         CueListArray(4).Steps = 1
         CueListArray(4)(0) = 1
+        CueListArray(4).HoldingTime(0).Time(4).Millis = 500
         SequenceArray(5) = Shifting(Sequence.Rotieren.Black_Snake)
         main.MenuItemSupercue.PerformClick()
         ActualSuperCue.Steps = 2
