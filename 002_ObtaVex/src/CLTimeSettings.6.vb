@@ -234,6 +234,8 @@ Partial Public Class CLTimeSettings
 
         End If
 
+        Valuechanged.CueList = True
+
     End Sub
 
     ''' <summary>

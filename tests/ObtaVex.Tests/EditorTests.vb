@@ -318,6 +318,28 @@ Public Class EditorTests
         End Using
     End Sub
 
+    ' A factor set in the time settings is kept when the user moves to another cue list.
+    <Fact>
+    Public Sub CueListTimeSettings_FactorIsKeptOnTheNextCueList()
+        Using form = Started()
+            form.MenuItemCuelist.PerformClick()
+            ClickRow(form.ListViewCueList, 0)
+            Choose(form.ListViewCueListAdd, 0, 0)
+
+            Answering(form, AddressOf form.ButtonAdvanced.PerformClick,
+                      Sub(dialog)
+                          Dim times = CType(dialog, CLTimeSettings)
+                          times.NumericUpDownFaktor9.Value = 800
+                          times.ButtonClose.PerformClick()
+                      End Sub)
+            ClickRow(form.ListViewCueList, 1)
+
+            Dim kept = CueListArray(0)
+            Assert.Equal(800, CDbl(kept.Factor(8)))
+            Assert.Equal({25, 200}, {CInt(kept.FadeingTime(0).Time(4).Millis), CInt(kept.FadeingTime(0).Time(8).Millis)})
+        End Using
+    End Sub
+
     ' Cue, start, stop, width, direction, snake, times, steps, name and flags go into the picked
     ' sequence, kept in its own slot when the next is picked.
     <Fact>
