@@ -17,6 +17,15 @@ Partial Public Class MainDialog
         ChangeColor(NumericUpDownMonochrome.Value, NumericUpDownMonochrome.Value, NumericUpDownMonochrome.Value)
     End Sub
 
+    '**** Mono parst beim Verlassen nur eine Benutzereingabe; nach dem Lesen von Value in TextChanged bliebe die letzte Ziffer liegen
+    Private Sub NumericUpDown_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownRed.Leave, NumericUpDownGreen.Leave, NumericUpDownBlue.Leave, NumericUpDownMonochrome.Leave, NumericUpDownCLFadeMin.Leave, NumericUpDownCLFadeSec.Leave, NumericUpDownCLFadeMs.Leave, NumericUpDownCLHoldMin.Leave, NumericUpDownCLHoldSec.Leave, NumericUpDownCLHoldMs.Leave, NumericUpDownSteps.Leave, NumericUpDownSCSteps.Leave
+        Dim Field As NumericUpDown = DirectCast(sender, NumericUpDown)
+        Dim Number As Decimal
+        If Decimal.TryParse(Field.Text, Number) AndAlso Number <> Field.Value Then
+            Field.Value = Math.Min(Math.Max(Number, Field.Minimum), Field.Maximum)
+        End If
+    End Sub
+
     '**** Maustaste wird runtergedrückt
     Private Sub Device_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Dim i, StartAdress, StopAdress As Integer

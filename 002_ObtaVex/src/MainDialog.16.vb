@@ -238,6 +238,22 @@ Partial Public Class MainDialog
     End Sub
 
     ''' <summary>
+    ''' Under Mono, reading Value in the TextChanged handlers leaves the last keystroke unparsed when
+    ''' the field is left without Enter; the typed number is set here, so ValueChanged brings it.
+    ''' </summary>
+    Private Sub NumericUpDown_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+            Handles NumericUpDownRed.Leave, NumericUpDownGreen.Leave, NumericUpDownBlue.Leave, _
+            NumericUpDownMonochrome.Leave, NumericUpDownCLFadeMin.Leave, NumericUpDownCLFadeSec.Leave, _
+            NumericUpDownCLFadeMs.Leave, NumericUpDownCLHoldMin.Leave, NumericUpDownCLHoldSec.Leave, _
+            NumericUpDownCLHoldMs.Leave, NumericUpDownSteps.Leave, NumericUpDownSCSteps.Leave
+        Dim field As NumericUpDown = DirectCast(sender, NumericUpDown)
+        Dim number As Decimal
+        If Decimal.TryParse(field.Text, number) AndAlso number <> field.Value Then
+            field.Value = Math.Min(Math.Max(number, field.Minimum), field.Maximum)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' FixedSingle marks a selected lamp and Fixed3D an unselected one.
     ''' </summary>
     Private Sub Device_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)

@@ -169,6 +169,21 @@ Public Class EditorTests
         End Using
     End Sub
 
+    ' A level typed into the mono field reaches the lamp and the cue when the field is left without
+    ' Enter.
+    <Fact>
+    Public Sub CueEditor_TypedLevelReachesTheCueWhenTheFieldIsLeft()
+        Using form = Started()
+            form.MenuItemCue.PerformClick()
+            Press(form, 2)
+
+            Typed(form.NumericUpDownMonochrome, "120", leave:=True)
+
+            Assert.Equal(120, CInt(ActualCue.Data(6)))
+            Assert.Equal(120, CInt(Lamp(form, 2).BackColor.R))
+        End Using
+    End Sub
+
     ' Mono hands the click that closes a menu to the supercue step list behind the start panel (its
     ' handle made): a selection there, with the element combos still empty, changes nothing.
     <Fact>

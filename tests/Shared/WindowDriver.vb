@@ -15,13 +15,14 @@ Friend Module WindowDriver
         control.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
-    ' A number typed key by key into a field's edit box, then Enter, on which Mono's field validates.
-    Friend Sub Typed(ByVal field As NumericUpDown, ByVal number As String)
+    ' A number typed key by key into a field's edit box, then Enter, on which Mono's field validates,
+    ' or the field left without Enter.
+    Friend Sub Typed(ByVal field As NumericUpDown, ByVal number As String, Optional ByVal leave As Boolean = False)
         Dim box = field.Controls.OfType(Of TextBox)().First()
         For i = 1 To number.Length
             box.Text = number.Substring(0, i)
         Next
-        Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        If leave Then Raise(field, "OnLeave", EventArgs.Empty) Else Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
     End Sub
 
     ' A message box's text; Nothing for another form.
