@@ -52,14 +52,17 @@ Public Class UploadMenuTests
     ' Remote config sends the chosen file: its first byte is the slot, its other bytes follow.
     <Fact>
     Public Sub RemoteConfig_SendsTheChosenFile()
-        Dim config As String = IO.Path.GetTempFileName()
+        ' Mono's dialog, answered while it lists a large folder, hangs: the file gets a folder of its own.
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(folder)
+        Dim config As String = IO.Path.Combine(folder, "config.bin")
         IO.File.WriteAllBytes(config, {7, 150, 60})
         ' Mono's dialog, opened on a folder that is missing, takes no file.
-        FolderName = IO.Path.GetDirectoryName(config)
+        FolderName = folder
 
         Assert.Empty(Live(Sub() AnsweringInTurn(GetType(MainDialog), AddressOf form.MenuItemRemoteConfig.PerformClick, {FileChosen(form.SaveFileDialog, form.OpenFileDialog, config)})))
 
-        IO.File.Delete(config)
+        IO.Directory.Delete(folder, True)
         Assert.True(cable.cable.Logged("RemoteConfig [3F 07 02 00 96 3C 6F]: takes 2 config bytes after slot 0 = &H07"), "No config frame.")
     End Sub
 
