@@ -577,7 +577,7 @@ End Class
             Return (CueListCueNumber(Index))
         End Get
         Set(ByVal Value As Object)
-            If Value > 512 Then
+            If Value >= 512 Then
                 CueListCueNumber(Index) = 511
             Else
                 CueListCueNumber(Index) = Value
