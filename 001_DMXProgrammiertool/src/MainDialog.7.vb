@@ -448,6 +448,8 @@ Partial Public Class MainDialog
 
             NewMatrix.Dispose()
 
+            ResumeLayout()
+
             Exit Sub
 
         End If
