@@ -11,6 +11,7 @@ Partial Public Class MainDialog
 #Region "Programmierdatei speichern"
 
     Private Sub MenuItemSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemSave.Click
+        Dim DataPool As FileStream = Nothing
         Try
 
             SaveFileDialog.Filter = "*.eds|*.eds"
@@ -36,7 +37,7 @@ Partial Public Class MainDialog
 
                 StartWait()
 
-                Dim DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create)
+                DataPool = New FileStream(SaveFileDialog.FileName, FileMode.Create)
                 Dim SaveFile As New BinaryWriter(DataPool)
                 Dim DataTransfer As New BinaryFormatter
 
@@ -167,6 +168,7 @@ Partial Public Class MainDialog
         Catch WrongProgramError As Exception
             MessageBox.Show(Language.GetString("SaveError"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If DataPool IsNot Nothing Then DataPool.Close()
             StatusBar.Panels(1).Text = ""
             ProgressBarSave.Visible = False
             StopWait()
@@ -189,7 +191,7 @@ Partial Public Class MainDialog
             If SaveFileDialog.ShowDialog() = DialogResult.OK Then
 
                 ''Datei und DataTransfer Objekt erzeugen
-                Dim DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
+                Using DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
                 Dim DataTransfer As New BinaryFormatter
                 Dim SaveFile As New BinaryWriter(DataPool)
 
@@ -201,6 +203,7 @@ Partial Public Class MainDialog
 
                 ''Datei schließen
                 SaveFile.Close()
+                End Using
 
             End If
 
@@ -228,6 +231,7 @@ Partial Public Class MainDialog
         End If
 
         ''Datei öffnen
+        Dim DataPool As FileStream = Nothing
         Try
 
             OpenFileDialog.Filter = "CUE Files|*.cue"
@@ -237,7 +241,7 @@ Partial Public Class MainDialog
             If OpenFileDialog.ShowDialog() = DialogResult.OK Then
 
                 ''Datei und Datatransfer Objekt erstellen
-                Dim DataPool As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
+                DataPool = New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim LoadFile As New BinaryReader(DataPool)
                 Dim DataTransfer As New BinaryFormatter
 
@@ -269,6 +273,8 @@ Partial Public Class MainDialog
             End If
         Catch MismatchException As Exception
             MessageBox.Show(Language.GetString("WrongFile"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If DataPool IsNot Nothing Then DataPool.Close()
         End Try
 
     End Sub
@@ -288,7 +294,7 @@ Partial Public Class MainDialog
             If SaveFileDialog.ShowDialog() = DialogResult.OK Then
 
                 ''Datei und DataTransfer Objekt erzeugen
-                Dim DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
+                Using DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
                 Dim DataTransfer As New BinaryFormatter
                 Dim SaveFile As New BinaryWriter(DataPool)
 
@@ -300,6 +306,7 @@ Partial Public Class MainDialog
 
                 ''Datei schließen
                 SaveFile.Close()
+                End Using
 
             End If
 
@@ -326,6 +333,7 @@ Partial Public Class MainDialog
         End If
 
         ''Datei öffnen
+        Dim DataPool As FileStream = Nothing
         Try
 
             OpenFileDialog.Filter = "Cuelist Files|*.dcl"
@@ -335,7 +343,7 @@ Partial Public Class MainDialog
             If OpenFileDialog.ShowDialog() = DialogResult.OK Then
 
                 ''Datei und Datatransfer Objekt erstellen
-                Dim DataPool As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
+                DataPool = New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim LoadFile As New BinaryReader(DataPool)
                 Dim DataTransfer As New BinaryFormatter
 
@@ -366,6 +374,8 @@ Partial Public Class MainDialog
 
         Catch MismatchException As Exception
             MessageBox.Show(Language.GetString("WrongFile"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If DataPool IsNot Nothing Then DataPool.Close()
         End Try
 
     End Sub
@@ -385,7 +395,7 @@ Partial Public Class MainDialog
             If SaveFileDialog.ShowDialog() = DialogResult.OK Then
 
                 ''Datei und DataTransfer Objekt erzeugen
-                Dim DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
+                Using DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
                 Dim DataTransfer As New BinaryFormatter
                 Dim SaveFile As New BinaryWriter(DataPool)
 
@@ -397,6 +407,7 @@ Partial Public Class MainDialog
 
                 ''Datei schließen
                 SaveFile.Close()
+                End Using
 
             End If
 
@@ -423,6 +434,7 @@ Partial Public Class MainDialog
         End If
 
         ''Datei öffnen
+        Dim DataPool As FileStream = Nothing
         Try
 
             OpenFileDialog.Filter = "Sequence Files|*.dsq"
@@ -432,7 +444,7 @@ Partial Public Class MainDialog
             If OpenFileDialog.ShowDialog() = DialogResult.OK Then
 
                 ''Datei und Datatransfer Objekt erstellen
-                Dim DataPool As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
+                DataPool = New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim LoadFile As New BinaryReader(DataPool)
                 Dim DataTransfer As New BinaryFormatter
 
@@ -462,6 +474,8 @@ Partial Public Class MainDialog
             End If
         Catch MismatchException As Exception
             MessageBox.Show(Language.GetString("WrongFile"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If DataPool IsNot Nothing Then DataPool.Close()
         End Try
 
     End Sub
@@ -482,7 +496,7 @@ Partial Public Class MainDialog
             If SaveFileDialog.ShowDialog() = DialogResult.OK Then
 
                 ''Datei und DataTransfer Objekt erzeugen
-                Dim DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
+                Using DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
                 Dim DataTransfer As New BinaryFormatter
                 Dim SaveFile As New BinaryWriter(DataPool)
 
@@ -494,6 +508,7 @@ Partial Public Class MainDialog
 
                 ''Datei schließen
                 SaveFile.Close()
+                End Using
 
             End If
 
@@ -520,6 +535,7 @@ Partial Public Class MainDialog
         End If
 
         ''Datei öffnen
+        Dim DataPool As FileStream = Nothing
         Try
 
             OpenFileDialog.Filter = "Supercue Files|*.dsc"
@@ -529,7 +545,7 @@ Partial Public Class MainDialog
             If OpenFileDialog.ShowDialog() = DialogResult.OK Then
 
                 ''Datei und Datatransfer Objekt erstellen
-                Dim DataPool As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
+                DataPool = New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim LoadFile As New BinaryReader(DataPool)
                 Dim DataTransfer As New BinaryFormatter
 
@@ -563,6 +579,8 @@ Partial Public Class MainDialog
 
         Catch MismatchException As Exception
             MessageBox.Show(Language.GetString("WrongFile"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If DataPool IsNot Nothing Then DataPool.Close()
         End Try
 
     End Sub
