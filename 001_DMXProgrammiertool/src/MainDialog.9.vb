@@ -522,6 +522,7 @@ Partial Public Class MainDialog
         ' The settings dialog opens on its RS232 tab.
         Settings.TabControl1.SelectedTab = Settings.TabPageRS232
         Settings.ShowDialog()
+        Settings.Dispose()
     End Sub
 
     Private Sub MenuItemSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemSettings.Click
@@ -563,14 +564,14 @@ Partial Public Class MainDialog
         '-> sonst checkvalues in Cuelist, Sequence aufrufen
         If ToolBarButtonCueList.Pushed Then
             ' An implausible cue list stops here before the simulation dialog is shown.
-            If Not CheckCuelistValues() Then Return
+            If Not CheckCuelistValues() Then Sim.Dispose() : Return
             SimulationType = Types.Cuelist
         ElseIf ToolBarButtonSequence.Pushed Then
             ' The sequence table is rebuilt only outside ProfMode.
             If ActualSequence.ProfMode = False Then GetSequenceTable()
             SimulationType = Types.Sequence
         ElseIf ToolBarButtonSuperCue.Pushed Then
-            If Not CheckSupercueValues() Then Return
+            If Not CheckSupercueValues() Then Sim.Dispose() : Return
             SimulationType = Types.Supercue
         End If
         Sim.ShowDialog()
@@ -654,11 +655,11 @@ Partial Public Class MainDialog
         Else
             MenuItemZoomOut.Enabled = True
             ToolBarButtonMinus.Enabled = True
-            ' The simulation window uses the same pitch plus a margin. With size 30 and 8 columns
-            ' the width is 35 * 8 + 42 = 322.
-            SimulationWidth = (DeviceSize + 5) * DeviceMatrixLength + 42
-            SimulationHeight = (DeviceSize + 5) * DeviceMatrixHeight + 105
         End If
+        ' The simulation window uses the same pitch plus a margin. With size 30 and 8 columns
+        ' the width is 35 * 8 + 42 = 322.
+        SimulationWidth = (DeviceSize + 5) * DeviceMatrixLength + 42
+        SimulationHeight = (DeviceSize + 5) * DeviceMatrixHeight + 105
     End Sub
 
     'Methode die den Zoom auf normal zurückstellt
@@ -711,9 +712,9 @@ Partial Public Class MainDialog
         Else
             MenuItemZoomIn.Enabled = True
             ToolBarButtonPlus.Enabled = True
-            SimulationWidth = (DeviceSize + 5) * DeviceMatrixLength + 42
-            SimulationHeight = (DeviceSize + 5) * DeviceMatrixHeight + 105
         End If
+        SimulationWidth = (DeviceSize + 5) * DeviceMatrixLength + 42
+        SimulationHeight = (DeviceSize + 5) * DeviceMatrixHeight + 105
     End Sub
 
 #End Region
