@@ -149,7 +149,12 @@ Public Class MatrixDialog
             TextBoxFilename.Text = NewFolder.Name
             ' The trailing backslash is needed because the folder path is built by plain string
             ' joining.
-            InitFolder = NewFolder.Parent.FullName + "\"
+            If NewFolder.Parent Is Nothing Then
+                TextBoxFilename.Text = ""
+                InitFolder = NewFolder.FullName
+            Else
+                InitFolder = NewFolder.Parent.FullName + "\"
+            End If
 
         End If
 
