@@ -321,6 +321,7 @@ Public Class RS232Communication
                     ' example, a 10-byte file gives a count of 9 and a 14-byte frame. An empty
                     ' file makes ReadByte throw.
                     file_reader = New IO.BinaryReader(file_stream)
+                    Try
                     'Redim and fill with standard format
                     ReDim buffer(3 + file_stream.Length)
                     buffer(0) = &H3F
@@ -330,7 +331,9 @@ Public Class RS232Communication
                     For i = 0 To file_stream.Length - 2
                         buffer(i + 4) = file_reader.ReadByte
                     Next
-                    file_reader.Close()
+                    Finally
+                        file_reader.Close()
+                    End Try
                 End If
 
 #End Region
