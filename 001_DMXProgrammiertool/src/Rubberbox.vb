@@ -105,8 +105,8 @@ Module Rubberbox
             ' The top-left corner and the far edges must all lie within the frame for a box to be
             ' marked.
             If (DeviceArray(i).Location.X >= left) And (DeviceArray(i).Location.Y >= top) And _
-                    (DeviceArray(i).Location.X + DeviceArray(i).Height <= right) And _
-                        (DeviceArray(i).Location.Y + DeviceArray(i).Width <= bottom) Then
+                    (DeviceArray(i).Location.X + DeviceArray(i).Width <= right) And _
+                        (DeviceArray(i).Location.Y + DeviceArray(i).Height <= bottom) Then
 
 
 
