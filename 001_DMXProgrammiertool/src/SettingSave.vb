@@ -38,10 +38,11 @@ Public Class SettingSave
             If File.Exists(FileName) Then
                 Try
                     Dim xmlSerializer As New XmlSerializer(GetType(SettingSave))
-                    Dim fs As New FileStream(FileName, FileMode.Open)
-                    Dim Project As SettingSave = DirectCast(xmlSerializer.Deserialize(fs), SettingSave)
-                    fs.Close()
-                    Return Project
+                    Using fs As New FileStream(FileName, FileMode.Open)
+                        Dim Project As SettingSave = DirectCast(xmlSerializer.Deserialize(fs), SettingSave)
+                        fs.Close()
+                        Return Project
+                    End Using
                 Catch ex As Exception
                     Throw ex
                 End Try
@@ -57,9 +58,10 @@ Public Class SettingSave
             If File.Exists(FileName) Then
                 File.Delete(FileName)
             End If
-            Dim fs As New FileStream(FileName, FileMode.Create)
-            xmlSerializer.Serialize(fs, Me)
-            fs.Close()
+            Using fs As New FileStream(FileName, FileMode.Create)
+                xmlSerializer.Serialize(fs, Me)
+                fs.Close()
+            End Using
         Catch ex As Exception
             Throw ex
         End Try
