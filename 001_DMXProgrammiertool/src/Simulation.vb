@@ -61,6 +61,8 @@ Public Class Simulation
     End Sub
 
     Private Sub ButtonGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGo.Click
+        ' Go stays disabled until a single-pass run ends and enables it again.
+        ButtonGo.Enabled = False
         Select Case SimulationType
             Case Types.Cuelist
                 SimulationCuelist.Copy(ActualCuelist)
@@ -78,9 +80,6 @@ Public Class Simulation
                 SimulationSupercue.Copy(ActualSuperCue)
                 GetNextSuperCueStep()
         End Select
-
-        ' Go stays disabled until a single-pass run ends and enables it again.
-        ButtonGo.Enabled = False
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
@@ -161,7 +160,7 @@ Public Class Simulation
         Dim ColorCount As Integer
         ' The last step writes the stop values directly, so the fade lands exactly on the target
         ' cue.
-        If FadingTime = StepCount Then
+        If FadingTime <= StepCount Then
             For Count = 0 To 511
                 channelColor(Count) = CByte(StopCue.Data(Count))
             Next
@@ -203,7 +202,7 @@ Public Class Simulation
         ' Static, so the position survives between Go presses and between the cuelists of a super
         ' cue.
         Static CueCount As Integer = 0
-        If SimulationCuelist.Steps = 0 Then Exit Sub
+        If SimulationCuelist.Steps = 0 Then ButtonGo.Enabled = True : Exit Sub
         If CueCount = SimulationCuelist.Steps Then
 
             CueCount = 0
@@ -246,7 +245,7 @@ Public Class Simulation
     ''' </summary>
     Private Sub GetNextSequenceStep()
         Static StepCount As Integer = 0
-        If SimulationSequence.ShiftSteps = 0 Then Exit Sub
+        If SimulationSequence.ShiftSteps = 0 Then ButtonGo.Enabled = True : Exit Sub
         If StepCount = SimulationSequence.ShiftSteps Then
 
             StepCount = 0
@@ -283,7 +282,7 @@ Public Class Simulation
         Static StepCount As Integer = 0
         Static RepeatCount As Integer = 0
 
-        If SimulationSupercue.Steps = 0 Then Exit Sub
+        If SimulationSupercue.Steps = 0 Then ButtonGo.Enabled = True : Exit Sub
         If StepCount = SimulationSupercue.Steps Then
 
             StepCount = 0
