@@ -568,6 +568,7 @@ Module Converts
         For i As Integer = 0 To Array.Length - 1
             If Array(i) = Value Then Return i
         Next
+        Return -1
     End Function
 #End Region
 
