@@ -369,7 +369,7 @@ Partial Public Class MainDialog
         'Wenn Änderungen noch nicht gespeichert: Save-Dialog
         If (Valuechanged.All = True) Then
             Result = MessageBox.Show(Language.GetString("Exit"), Language.GetString("Titel"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
-            If Result = MsgBoxResult.No Then
+            If Result = MsgBoxResult.Yes Then
                 MenuItemSave_Click(Nothing, Nothing)
             ElseIf Result = MsgBoxResult.Cancel Then
                 ' Cancel keeps the window open and the project unchanged.

@@ -205,14 +205,14 @@ Public Class FileOptionsTests
         Assert.Equal("supercue", main.ListViewSuperCue.Items(1).SubItems(1).Text)
     End Sub
 
-    ' File > Exit asks about a changed project: Cancel keeps the window; No saves it, then closes.
+    ' File > Exit asks about a changed project: Cancel keeps the window; Yes saves it, then closes.
     <Fact>
     Public Sub Exit_AsksAboutAChangedProject()
         Valuechanged.All = True
         Answering(AddressOf main.MenuItemExit.PerformClick, Box(DialogResult.Cancel))
         Assert.True(main.Visible)
 
-        Answering(AddressOf main.MenuItemExit.PerformClick, Box(DialogResult.No), Choose("exit.lvs"))
+        Answering(AddressOf main.MenuItemExit.PerformClick, Box(DialogResult.Yes), Choose("exit.lvs"))
 
         Assert.Equal(Text("MainDialogStrings", "Exit"), texts(1))
         Assert.True(File.Exists(Path.Combine(folder, "exit.lvs")))
