@@ -41,7 +41,7 @@ Partial Public Class MainDialog
                 StartWait()
 
                 ' ***** Create file and streams *****
-                Dim FileStreamSave As New FileStream(SaveFileDialog.FileName, FileMode.Create)
+                Using FileStreamSave As New FileStream(SaveFileDialog.FileName, FileMode.Create)
                 Dim WriterSerialize As New BinaryWriter(FileStreamSave)
                 Dim BinarySerialize As New BinaryFormatter()
 
@@ -104,6 +104,7 @@ Partial Public Class MainDialog
                 Next
 
                 WriterSerialize.Close()
+                End Using
                 Valuechanged.All = False
             End If
         Catch ex As Exception
@@ -148,7 +149,7 @@ Partial Public Class MainDialog
                 FolderName = FileInf.DirectoryName
                 Text = Language.GetString("Titel") & " - " & FileName
                 FileDate = FileInf.LastWriteTime
-                Dim FileStreamOpen As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
+                Using FileStreamOpen As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim ReaderSerialize As New BinaryReader(FileStreamOpen)
                 Dim BinarySerialize As New BinaryFormatter()
 
@@ -273,6 +274,7 @@ Partial Public Class MainDialog
                 End Select
 
                 ReaderSerialize.Close()
+                End Using
 
                 ' ****** Clear device picture boxes *****
                 Me.SuspendLayout()
@@ -312,7 +314,7 @@ Partial Public Class MainDialog
             SaveFileDialog.InitialDirectory = FolderName
             SaveFileDialog.RestoreDirectory = True
             If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Dim FileStreamSaveCue As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
+                Using FileStreamSaveCue As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
                 Dim BinarySerialize As New BinaryFormatter()
                 Dim WriterSerialize As New BinaryWriter(FileStreamSaveCue)
 
@@ -320,6 +322,7 @@ Partial Public Class MainDialog
 
                 BinarySerialize.Serialize(FileStreamSaveCue, ActualCue)
                 WriterSerialize.Close()
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(Language.GetString("SaveError"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -344,7 +347,7 @@ Partial Public Class MainDialog
             OpenFileDialog.InitialDirectory = FolderName
             OpenFileDialog.RestoreDirectory = True
             If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Dim FileStreamLoadCue As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
+                Using FileStreamLoadCue As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim ReaderSerialize As New BinaryReader(FileStreamLoadCue)
                 Dim BinarySerialize As New BinaryFormatter()
 
@@ -352,6 +355,7 @@ Partial Public Class MainDialog
 
                 ActualCue.Copy(CType(BinarySerialize.Deserialize(FileStreamLoadCue), Cue))
                 ReaderSerialize.Close()
+                End Using
 
                 ActualCue.Active = True
                 CueArray(CueNumber).Copy(ActualCue)
@@ -373,7 +377,7 @@ Partial Public Class MainDialog
             SaveFileDialog.InitialDirectory = FolderName
             SaveFileDialog.RestoreDirectory = True
             If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Dim FileStreamSaveCueList As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
+                Using FileStreamSaveCueList As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
                 Dim BinarySerialize As New BinaryFormatter()
                 Dim WriterSerialize As New BinaryWriter(FileStreamSaveCueList)
 
@@ -381,6 +385,7 @@ Partial Public Class MainDialog
 
                 BinarySerialize.Serialize(FileStreamSaveCueList, ActualCuelist)
                 WriterSerialize.Close()
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(Language.GetString("SaveError"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -405,7 +410,7 @@ Partial Public Class MainDialog
             OpenFileDialog.InitialDirectory = FolderName
             OpenFileDialog.RestoreDirectory = True
             If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Dim FileStreamLoadCueList As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
+                Using FileStreamLoadCueList As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim ReaderSerialize As New BinaryReader(FileStreamLoadCueList)
                 Dim BinarySerialize As New BinaryFormatter()
 
@@ -413,6 +418,7 @@ Partial Public Class MainDialog
 
                 ActualCuelist.Copy(CType(BinarySerialize.Deserialize(FileStreamLoadCueList), CueList))
                 ReaderSerialize.Close()
+                End Using
                 ActualCuelist.Active = True
                 CueListArray(CueListNumber).Copy(ActualCuelist)
                 ListViewCueList.Items(CueListNumber).ForeColor = Color.Black
@@ -433,7 +439,7 @@ Partial Public Class MainDialog
             SaveFileDialog.InitialDirectory = FolderName
             SaveFileDialog.RestoreDirectory = True
             If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Dim FileStreamSaveSequence As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
+                Using FileStreamSaveSequence As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
                 Dim BinarySerialize As New BinaryFormatter()
                 Dim WriterSerialize As New BinaryWriter(FileStreamSaveSequence)
 
@@ -441,6 +447,7 @@ Partial Public Class MainDialog
 
                 BinarySerialize.Serialize(FileStreamSaveSequence, ActualSequence)
                 WriterSerialize.Close()
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(Language.GetString("SaveError"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -465,7 +472,7 @@ Partial Public Class MainDialog
             OpenFileDialog.InitialDirectory = FolderName
             OpenFileDialog.RestoreDirectory = True
             If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Dim FileStreamLoadSequence As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
+                Using FileStreamLoadSequence As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim ReaderSerialize As New BinaryReader(FileStreamLoadSequence)
                 Dim BinarySerialize As New BinaryFormatter()
 
@@ -473,6 +480,7 @@ Partial Public Class MainDialog
 
                 ActualSequence.Copy(CType(BinarySerialize.Deserialize(FileStreamLoadSequence), Sequence))
                 ReaderSerialize.Close()
+                End Using
                 ActualSequence.Active = True
                 SequenceArray(SequenceNumber).Copy(ActualSequence)
                 ListViewSequence.Items(SequenceNumber).ForeColor = Color.Black
