@@ -24,13 +24,14 @@ Partial Public Class MainDialog
 
             If SaveFileDialog.ShowDialog() = DialogResult.OK Then
 
-                Dim outstream As New FileStream(SaveFileDialog.FileName, FileMode.OpenOrCreate, FileAccess.ReadWrite)
+                Using outstream As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
                 Dim formatter As New BinaryFormatter
 
                 Dim check As New BinaryWriter(outstream)
                 check.Write(1)
                 formatter.Serialize(outstream, ActualSuperCue)
                 check.Close()
+                End Using
 
             End If
 
@@ -65,13 +66,14 @@ Partial Public Class MainDialog
 
             If OpenFileDialog.ShowDialog() = DialogResult.OK Then
 
-                Dim instream As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
+                Using instream As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim reader As New BinaryReader(instream)
                 Dim formatter As New BinaryFormatter
 
                 If reader.ReadInt32() <> 1 Then Throw New Exception()
                 ActualSuperCue.Copy(formatter.Deserialize(instream))
                 reader.Close()
+                End Using
 
                 ActualizeSupercue()
 
@@ -733,6 +735,7 @@ Partial Public Class MainDialog
         Dim Form1 As New DefaultSettings
         Form1.TabControl1.SelectedTab = Form1.TabPageRS232
         Form1.ShowDialog()
+        Form1.Dispose()
 
 
     End Sub
@@ -779,6 +782,7 @@ Partial Public Class MainDialog
             SimulationType = Types.Sequence
         ElseIf ToolBarButtonSuperCue.Pushed = True Then
             If CheckSupercueValues() = False Then
+                Form1.Dispose()
                 Exit Sub
             End If
             SimulationType = Types.Supercue
