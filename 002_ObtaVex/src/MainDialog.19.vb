@@ -137,6 +137,7 @@ Partial Public Class MainDialog
     End Sub
 
     Private Function OpenFile(ByVal Name As String) As Boolean
+        Dim TempFileStream As FileStream = Nothing
         Try
             Dim fInfo As New System.IO.FileInfo(Name)
             FileName = fInfo.Name
@@ -144,7 +145,7 @@ Partial Public Class MainDialog
             FileDate = fInfo.LastWriteTime
             Dim LowLevel As Int32
             'Load Data from hard disk and display on the started surface
-            Dim TempFileStream As New FileStream(Name, FileMode.Open, FileAccess.Read)
+            TempFileStream = New FileStream(Name, FileMode.Open, FileAccess.Read)
             Dim TempBinaryReader As New BinaryReader(TempFileStream)
             Dim bf As New BinaryFormatter
             Dim OldDeviceMatrixHeight As Integer 'Nur Wegen Abwärtskompatibilität
@@ -305,6 +306,7 @@ Partial Public Class MainDialog
             ResetFocus()
             OpenFile = True
         Catch ex As Exception
+            If TempFileStream IsNot Nothing Then TempFileStream.Close()
             MessageBox.Show(Language.GetString("WrongFile"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             OpenFile = False
         End Try
