@@ -10,6 +10,8 @@ Public Class MappingTable
     ''' value plus one.
     ''' </summary>
     Private Mapping(95) As Integer
+    ' True while Mapping holds the table of file 1 (loaded from file 1 at start)
+    Private MappingShowsFile1 As Boolean = True
 
 #End Region
 
@@ -200,6 +202,8 @@ Public Class MappingTable
     ''' the edits.
     ''' </summary>
     Private Sub RadioButtonsMappfile_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonFile1.Click, RadioButtonFile2.Click
+        ' die bereits angezeigte Datei wurde erneut angeklickt, nichts zu tun
+        If (sender Is RadioButtonFile1) = MappingShowsFile1 Then Return
         ' abchecken of die Jeweiligen Werte Zulässig sind
         For X As Integer = 0 To 95
             If Converts.Search(X, Mapping) = -1 Then
@@ -215,6 +219,7 @@ Public Class MappingTable
             End If
         Next
         ' das Mapping aktualisieren
+        MappingShowsFile1 = RadioButtonFile1.Checked
         If RadioButtonFile1.Checked = True Then
             Mapping.CopyTo(GlobalVariables.MappingFile_2, 0)
             GlobalVariables.MappingFile_1.CopyTo(Mapping, 0)
