@@ -116,7 +116,13 @@ Public Class MatrixDialog
             FolderName = ActDirectory.FullName
             TextBoxFilename.Text() = ActDirectory.Name
             ' The trailing backslash is kept so the OK handler can append the folder name.
-            InitFolder = ActDirectory.Parent.FullName + "\"
+            If ActDirectory.Parent Is Nothing Then
+                ' A drive root has no parent; its full name already ends in a backslash.
+                InitFolder = ActDirectory.FullName
+                TextBoxFilename.Text() = ""
+            Else
+                InitFolder = ActDirectory.Parent.FullName + "\"
+            End If
         End If
 
     End Sub
