@@ -446,7 +446,7 @@ Partial Public Class RS232Communication
                     ' 97-byte file gives the slot plus 96 bytes, length 96 and a 101-byte frame,
                     ' the same size as the preview. An empty file makes ReadByte throw before
                     ' anything is sent.
-                    Dim f As New FileStream(RemoteConfigFile, FileMode.Open, FileAccess.Read)
+                    Using f As New FileStream(RemoteConfigFile, FileMode.Open, FileAccess.Read)
                     Dim reader As BinaryReader = New BinaryReader(f)
 
                     ' Length + 4 bytes: four header bytes at 0-3, Length - 1 payload bytes from
@@ -466,6 +466,7 @@ Partial Public Class RS232Communication
                     For i = 0 To CInt(f.Length - 2)
                         RValue(i + 4) = reader.ReadByte
                     Next
+                    End Using
 
                 End If
         End Select
@@ -1312,6 +1313,9 @@ Partial Public Class RS232Communication
             Connecting()
 
         Catch ex As Exception
+            If moRS232 IsNot Nothing AndAlso moRS232.IsOpen Then
+                moRS232.Close()
+            End If
             RaiseEvent ErrorOccured()
         End Try
     End Sub
