@@ -248,8 +248,8 @@ Public Class Simulation
     ''' finished. The step counter lives in FadingTimesteps.
     ''' </summary>
     Private Function FadeCue(ByVal StartCue As Cue, ByVal StopCue As Cue, ByVal FadingTime As Integer) As Boolean
-        ' Any exception ends the call with the default result False. FadingCuelist and
-        ' FadingSequence act only on True, so the fade timer keeps running.
+        ' Any exception ends the call with the result False. The error is shown, the fade timer
+        ' is stopped and Go is enabled again.
         Try
             Dim i As Integer
             Dim j As Integer
@@ -299,6 +299,11 @@ Public Class Simulation
             End If
 
         Catch ex As Exception
+            FadingTimesteps = 1
+            Me.TimerFade.Enabled = False
+            Me.ButtonGo.Enabled = True
+            MessageBox.Show(ex.Message)
+            Return False
         End Try
     End Function
 
