@@ -170,8 +170,8 @@
         End Get
         Set(ByVal Value)
             ' Set Cuenumber of speed list
-            If Value > 64 Then
-                ' Values above 64 are stored as 63. 64 and below go in unchanged.
+            If Value >= 64 Then
+                ' Values from 64 up are stored as 63, the last cue. Below 64 they go in unchanged.
                 CueListCueNumber(Index) = 63
             Else
                 CueListCueNumber(Index) = Value
