@@ -453,7 +453,7 @@ Partial Public Class MainDialog
 
         ' On anything but OK the current project and its device boxes stay untouched. The dialog
         ' is disposed on both paths.
-        If Result <> MsgBoxResult.Ok Then Dialog.Dispose() : Exit Sub
+        If Result <> MsgBoxResult.Ok Then Dialog.Dispose() : ResumeLayout() : Exit Sub
 
         Dialog.Dispose()
 
