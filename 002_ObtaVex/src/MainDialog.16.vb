@@ -27,12 +27,10 @@ Partial Public Class MainDialog
 
         PanelDevice.ResumeLayout()
 
-        ' Zoom-in stops once the next step would reach 100, so the largest size is 95. At the
-        ' limit the routine returns before the simulation size is recomputed.
+        ' Zoom-in stops once the next step would reach 100, so the largest size is 95.
         If GlobalVariables.DeviceSize + 5 >= 100 Then
             MenuItemZoomIn.Enabled = False
             ToolBarButtonPlus.Enabled = False
-            Exit Sub
         Else
             MenuItemZoomOut.Enabled = True
             ToolBarButtonMinus.Enabled = True
@@ -99,7 +97,6 @@ Partial Public Class MainDialog
         If GlobalVariables.DeviceSize - 5 <= 5 Then
             MenuItemZoomOut.Enabled = False
             ToolBarButtonMinus.Enabled = False
-            Exit Sub
         Else
             MenuItemZoomIn.Enabled = True
             ToolBarButtonPlus.Enabled = True
