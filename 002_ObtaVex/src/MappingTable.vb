@@ -66,9 +66,10 @@ Public Class MappingTable
         Dim CodeConverter As New System.Text.ASCIIEncoding
         Dim ASCIIBytes As Byte()
 
-        ' In VB, comparing a string with Nothing is also true for an empty string. A cancelled or
-        ' empty edit therefore leaves Mapping unchanged.
-        If e.Label = Nothing Then Return
+        ' A cancelled edit leaves Mapping unchanged; an empty one is cancelled, so the item keeps
+        ' its number.
+        If e.Label Is Nothing Then Return
+        If e.Label.Length = 0 Then e.CancelEdit = True : Return
         ' jedes Zeichen des Labels als Array überprüfen
         Dim CharArray As Char() = e.Label.ToCharArray
         For X As Integer = 0 To CharArray.Length - 1
