@@ -86,6 +86,8 @@ Public Class Simulation
     End Sub
 
     Private Sub ButtonGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGo.Click
+        ' Go stays disabled until a single-run list or supercue ends and enables it again.
+        Me.ButtonGo.Enabled = False
         Select GlobalVariables.SimulationType
 
             Case GlobalVariables.Types.Cuelist
@@ -110,8 +112,6 @@ Public Class Simulation
                 GetNextSuperCueStep()
 
         End Select
-        ' Go stays disabled until a single-run list or supercue ends and enables it again.
-        Me.ButtonGo.Enabled = False
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
@@ -312,7 +312,7 @@ Public Class Simulation
         Static Counter As Integer = 0
 
         ' An empty list returns without starting the fade timer.
-        If SimulationCuelist.Steps = 0 Then Exit Sub
+        If SimulationCuelist.Steps = 0 Then Me.ButtonGo.Enabled = True : Exit Sub
 
         If Counter = SimulationCuelist.Steps Then
             Counter = 0
@@ -374,7 +374,7 @@ Public Class Simulation
         Static Counter As Integer = 0
         Dim j As Integer
 
-        If SimulationSequence.ShiftSteps = 0 Then Exit Sub
+        If SimulationSequence.ShiftSteps = 0 Then Me.ButtonGo.Enabled = True : Exit Sub
 
         If Counter = SimulationSequence.ShiftSteps Then
             Counter = 0
@@ -448,7 +448,7 @@ Public Class Simulation
         Static RoundCounter As Integer = 0
         Static SequenceCounter As Integer = 0
 
-        If SimulationSupercue.Steps = 0 Then Exit Sub
+        If SimulationSupercue.Steps = 0 Then Me.ButtonGo.Enabled = True : Exit Sub
 
         ' After the last entry the rounds start again, unless SingleFlag stops playback here.
         If RoundCounter = SimulationSupercue.Steps Then
