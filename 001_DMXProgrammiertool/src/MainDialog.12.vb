@@ -222,6 +222,7 @@ Partial Public Class MainDialog
             ResumeLayout()
             Return True
         Catch ex As Exception
+            If BinaryFile IsNot Nothing Then BinaryFile.Close()
             MessageBox.Show(Language.GetString("WrongFile"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End Try
