@@ -212,6 +212,19 @@ Public Class FileOptionsTests
         Assert.Equal("supercue", main.ListViewSuperCue.Items(7).SubItems(1).Text)
     End Sub
 
+    ' A cue file of another version is refused and closed again, so it can be written over.
+    <Fact>
+    Public Sub LoadOfAWrongFile_RefusesAndClosesIt()
+        Dim wrong = Path.Combine(folder, "wrong.cue")
+        File.WriteAllBytes(wrong, BitConverter.GetBytes(3))
+        main.MenuItemCue.PerformClick()
+        Answering(AddressOf main.MenuItemLoadCue.PerformClick, Choose("wrong.cue"), Box(DialogResult.OK))
+
+        Assert.Equal(Text("MainDialogStrings", "WrongFile"), texts.Single())
+        Using New FileStream(wrong, FileMode.Create)
+        End Using
+    End Sub
+
     ' File > Exit asks to save a changed project: Cancel keeps the window, Yes saves and closes it.
     <Fact>
     Public Sub Exit_AsksToSaveAChangedProject()
@@ -297,14 +310,18 @@ Public Class FileOptionsTests
         End Using
     End Sub
 
-    ' Options > Address mapping refuses to close on a mapping that is not a permutation (one
-    ' channel raised); with the other channel lowered the two are swapped and it closes.
+    ' Options > Address mapping undoes an emptied channel and refuses to close on a mapping that
+    ' is not a permutation (one channel raised); with the other channel lowered the two are
+    ' swapped and it closes.
     <Fact>
     Public Sub AddressMapping_TakesOnlyAPermutation()
         Dim table As MappingTable = Nothing
         Answering(AddressOf main.MenuItemAddressMapping.PerformClick,
                   Sub(shown)
                       table = CType(shown, MappingTable)
+                      Dim emptied As New LabelEditEventArgs(2, "")
+                      Raise(table.ListViewMapping, "OnAfterLabelEdit", emptied)
+                      Assert.True(emptied.CancelEdit)
                       table.ListViewMapping.Items(0).Selected = True
                       table.ButtonUp.PerformClick()
                       table.BeginInvoke(New Action(AddressOf table.ButtonClose.PerformClick))
@@ -322,7 +339,8 @@ Public Class FileOptionsTests
         Assert.True(table.IsDisposed)
     End Sub
 
-    ' Options > Toolbar hides and shows the toolbar; Zoom in, out and normal size the lamps.
+    ' Options > Toolbar hides and shows the toolbar; Zoom in, out and normal size the lamps; the
+    ' simulation window follows up to the largest size.
     <Fact>
     Public Sub ToolbarAndZoom_ChangeTheView()
         main.MenuItemToolbar.PerformClick()
@@ -338,6 +356,10 @@ Public Class FileOptionsTests
         Assert.Equal({20, 35}, {lamp.Width, lamp.Left})
         main.MenuItemNormalSize.PerformClick()
         Assert.Equal({25, 40}, {lamp.Width, lamp.Left})
+        Do While main.MenuItemZoomIn.Enabled
+            main.MenuItemZoomIn.PerformClick()
+        Loop
+        Assert.Equal(100 * DeviceMatrixLength + 42, SimulationWidth)
     End Sub
 
     ' Options > Channel settings: 180 RGB lamps would need 540 channels and are refused; all mono
@@ -411,6 +433,10 @@ Public Class FileOptionsTests
         ActualSequence.FadeingTime.Millis = 250
         Dim lamp2 = Simulated(1)(0)
         Assert.Contains(lamp2, Function(level) level > 0 And level < 200)
+        ' A sequence with no fade time (as a download can bring) jumps to each step.
+        ActualSequence.FadeingTime.Millis = 0
+        ActualSequence.FadeingTime.Seconds = 0
+        Assert.Contains(200, Simulated(1)(0))
 
         CueListArray(4).Copy(ActualCuelist)
         CueListArray(4)(0) = 3

@@ -205,6 +205,19 @@ Public Class FileOptionsTests
         Assert.Equal("supercue", main.ListViewSuperCue.Items(1).SubItems(1).Text)
     End Sub
 
+    ' A cue file of another version is refused and closed again, so it can be written over.
+    <Fact>
+    Public Sub LoadOfAWrongFile_RefusesAndClosesIt()
+        Dim wrong = Path.Combine(folder, "wrong.cue")
+        File.WriteAllBytes(wrong, BitConverter.GetBytes(3))
+        main.MenuItemCue.PerformClick()
+        Answering(AddressOf main.MenuItemLoadCue.PerformClick, Choose("wrong.cue"), Box(DialogResult.OK))
+
+        Assert.Equal(Text("MainDialogStrings", "WrongFile"), texts.Single())
+        Using New FileStream(wrong, FileMode.Create)
+        End Using
+    End Sub
+
     ' File > Exit asks about a changed project: Cancel keeps the window; Yes saves it, then closes.
     <Fact>
     Public Sub Exit_AsksAboutAChangedProject()
@@ -273,7 +286,8 @@ Public Class FileOptionsTests
         Assert.Equal({3, 57600}, {Port, BaudRate})
     End Sub
 
-    ' Options > Address mapping, table 2 chosen: its first two channels swapped, table 1 kept.
+    ' Options > Address mapping, table 2 chosen: its first two channels swapped, table 1 kept,
+    ' also when table 2 is clicked again.
     <Fact>
     Public Sub AddressMapping_EditsTheTableChosen()
         Answering(AddressOf main.MenuItemAddressMapping.PerformClick,
@@ -286,6 +300,7 @@ Public Class FileOptionsTests
                       table.ListViewMapping.Items(0).Selected = False
                       table.ListViewMapping.Items(1).Selected = True
                       table.ButtonDown.PerformClick()
+                      table.RadioButtonFile2.PerformClick()
                       table.ButtonClose.PerformClick()
                   End Sub)
 
@@ -293,7 +308,8 @@ Public Class FileOptionsTests
         Assert.Equal({0, 1, 2}, MappingFile_1.Take(3))
     End Sub
 
-    ' A typed channel must lie in 1 to 96; a table that leaves out a channel does not close.
+    ' A typed channel must lie in 1 to 96, an emptied one is undone; a table that leaves out a
+    ' channel does not close.
     <Fact>
     Public Sub AddressMapping_RefusesChannelsOutOfRangeAndMissing()
         Dim typed As LabelEditEventArgs = Nothing
@@ -309,6 +325,8 @@ Public Class FileOptionsTests
                           Assert.True(typed.CancelEdit)
                           edit("96")
                           Assert.False(typed.CancelEdit)
+                          edit("")
+                          Assert.True(typed.CancelEdit)
                           Answering(AddressOf table.ButtonClose.PerformClick, Box(DialogResult.OK))
                           Assert.False(table.IsDisposed)
                       Finally
@@ -321,7 +339,7 @@ Public Class FileOptionsTests
     End Sub
 
     ' Options > Toolbar hides and shows the toolbar; Zoom in, out and normal size the lamps, in
-    ' steps of 5 between 10 and 95.
+    ' steps of 5 between 10 and 95; the simulation window follows up to either end.
     <Fact>
     Public Sub ToolbarAndZoom_ChangeTheView()
         main.MenuItemToolbar.PerformClick()
@@ -338,10 +356,12 @@ Public Class FileOptionsTests
             main.MenuItemZoomOut.PerformClick()
         Loop
         Assert.Equal({10, 25}, {lamp.Width, lamp.Left})
+        Assert.Equal(15 * DeviceMatrixLength + 42, SimulationWidth)
         Do While main.MenuItemZoomIn.Enabled
             main.MenuItemZoomIn.PerformClick()
         Loop
         Assert.Equal({95, 110}, {lamp.Width, lamp.Left})
+        Assert.Equal(100 * DeviceMatrixLength + 42, SimulationWidth)
     End Sub
 
     ' Options > Channel settings: 44 RGB lamps would need 132 of the 48 channels and are refused;
