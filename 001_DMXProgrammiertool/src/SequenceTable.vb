@@ -99,7 +99,8 @@ Public Class SequenceTable
     ''' zero-based.
     ''' </summary>
     Private Sub ListViewsequenceTable_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs)
-        If e.Label = Nothing Then Exit Sub
+        If e.Label Is Nothing Then Exit Sub
+        If e.Label.Length = 0 Then e.CancelEdit = True : Exit Sub
         If Not (e.Label Like "*[!0-9]*") AndAlso (e.Label >= 1 And e.Label <= 512) Then
             ActualSequence.Table(e.Item) = e.Label - 1
             Valuechanged.Sequence = True

@@ -351,8 +351,8 @@ Public Class EditorTests
     End Sub
 
     ' Expert mode's table dialog: Up and Down move the chosen channels' targets (wrapping), an
-    ' edited target from 1 to 512 is taken and another refused, Reset gives the identity and Import
-    ' the table of the shifts.
+    ' edited target from 1 to 512 is taken, another refused and an emptied one undone, Reset gives
+    ' the identity and Import the table of the shifts.
     <Fact>
     Public Sub SequenceTable_UpDownEditResetImport()
         ActualSequence = New Sequence
@@ -378,6 +378,9 @@ Public Class EditorTests
             Dim refused As New LabelEditEventArgs(6, "x7")
             Assert.Single(Messages(Sub() Raise(table.ListViewTable, "OnAfterLabelEdit", refused)))
             Assert.True(refused.CancelEdit)
+            Dim emptied As New LabelEditEventArgs(6, "")
+            Raise(table.ListViewTable, "OnAfterLabelEdit", emptied)
+            Assert.True(emptied.CancelEdit)
             Assert.Equal({299, 6}, {CInt(ActualSequence.Table(5)), CInt(ActualSequence.Table(6))})
 
             table.ButtonReset.PerformClick()
