@@ -369,7 +369,7 @@ Partial Public Class MainDialog
         'Wenn Änderungen noch nicht gespeichert: Save-Dialog
         If (Valuechanged.All = True) Then
             Result = MessageBox.Show(Language.GetString("Exit"), Language.GetString("Titel"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
-            If Result = MsgBoxResult.No Then
+            If Result = MsgBoxResult.Yes Then
                 MenuItemSave_Click(Nothing, Nothing)
             ElseIf Result = MsgBoxResult.Cancel Then
                 ' Cancel keeps the window open and the project unchanged.
@@ -453,7 +453,7 @@ Partial Public Class MainDialog
 
         ' On anything but OK the current project and its device boxes stay untouched. The dialog
         ' is disposed on both paths.
-        If Result <> MsgBoxResult.Ok Then Dialog.Dispose() : Exit Sub
+        If Result <> MsgBoxResult.Ok Then Dialog.Dispose() : ResumeLayout() : Exit Sub
 
         Dialog.Dispose()
 

@@ -10,6 +10,8 @@ Public Class MappingTable
     ''' value plus one.
     ''' </summary>
     Private Mapping(95) As Integer
+    ' True while Mapping holds the table of file 1 (loaded from file 1 at start)
+    Private MappingShowsFile1 As Boolean = True
 
 #End Region
 
@@ -64,9 +66,10 @@ Public Class MappingTable
         Dim CodeConverter As New System.Text.ASCIIEncoding
         Dim ASCIIBytes As Byte()
 
-        ' In VB, comparing a string with Nothing is also true for an empty string. A cancelled or
-        ' empty edit therefore leaves Mapping unchanged.
-        If e.Label = Nothing Then Return
+        ' A cancelled edit leaves Mapping unchanged; an empty one is cancelled, so the item keeps
+        ' its number.
+        If e.Label Is Nothing Then Return
+        If e.Label.Length = 0 Then e.CancelEdit = True : Return
         ' jedes Zeichen des Labels als Array überprüfen
         Dim CharArray As Char() = e.Label.ToCharArray
         For X As Integer = 0 To CharArray.Length - 1
@@ -200,6 +203,8 @@ Public Class MappingTable
     ''' the edits.
     ''' </summary>
     Private Sub RadioButtonsMappfile_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonFile1.Click, RadioButtonFile2.Click
+        ' die bereits angezeigte Datei wurde erneut angeklickt, nichts zu tun
+        If (sender Is RadioButtonFile1) = MappingShowsFile1 Then Return
         ' abchecken of die Jeweiligen Werte Zulässig sind
         For X As Integer = 0 To 95
             If Converts.Search(X, Mapping) = -1 Then
@@ -215,6 +220,7 @@ Public Class MappingTable
             End If
         Next
         ' das Mapping aktualisieren
+        MappingShowsFile1 = RadioButtonFile1.Checked
         If RadioButtonFile1.Checked = True Then
             Mapping.CopyTo(GlobalVariables.MappingFile_2, 0)
             GlobalVariables.MappingFile_1.CopyTo(Mapping, 0)

@@ -86,6 +86,8 @@ Public Class Simulation
     End Sub
 
     Private Sub ButtonGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGo.Click
+        ' Go stays disabled until a single-run list or supercue ends and enables it again.
+        Me.ButtonGo.Enabled = False
         Select GlobalVariables.SimulationType
 
             Case GlobalVariables.Types.Cuelist
@@ -110,8 +112,6 @@ Public Class Simulation
                 GetNextSuperCueStep()
 
         End Select
-        ' Go stays disabled until a single-run list or supercue ends and enables it again.
-        Me.ButtonGo.Enabled = False
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
@@ -248,8 +248,8 @@ Public Class Simulation
     ''' finished. The step counter lives in FadingTimesteps.
     ''' </summary>
     Private Function FadeCue(ByVal StartCue As Cue, ByVal StopCue As Cue, ByVal FadingTime As Integer) As Boolean
-        ' Any exception ends the call with the default result False. FadingCuelist and
-        ' FadingSequence act only on True, so the fade timer keeps running.
+        ' Any exception ends the call with the result False. The error is shown, the fade timer
+        ' is stopped and Go is enabled again.
         Try
             Dim i As Integer
             Dim j As Integer
@@ -299,6 +299,11 @@ Public Class Simulation
             End If
 
         Catch ex As Exception
+            FadingTimesteps = 1
+            Me.TimerFade.Enabled = False
+            Me.ButtonGo.Enabled = True
+            MessageBox.Show(ex.Message)
+            Return False
         End Try
     End Function
 
@@ -307,7 +312,7 @@ Public Class Simulation
         Static Counter As Integer = 0
 
         ' An empty list returns without starting the fade timer.
-        If SimulationCuelist.Steps = 0 Then Exit Sub
+        If SimulationCuelist.Steps = 0 Then Me.ButtonGo.Enabled = True : Exit Sub
 
         If Counter = SimulationCuelist.Steps Then
             Counter = 0
@@ -369,7 +374,7 @@ Public Class Simulation
         Static Counter As Integer = 0
         Dim j As Integer
 
-        If SimulationSequence.ShiftSteps = 0 Then Exit Sub
+        If SimulationSequence.ShiftSteps = 0 Then Me.ButtonGo.Enabled = True : Exit Sub
 
         If Counter = SimulationSequence.ShiftSteps Then
             Counter = 0
@@ -443,7 +448,7 @@ Public Class Simulation
         Static RoundCounter As Integer = 0
         Static SequenceCounter As Integer = 0
 
-        If SimulationSupercue.Steps = 0 Then Exit Sub
+        If SimulationSupercue.Steps = 0 Then Me.ButtonGo.Enabled = True : Exit Sub
 
         ' After the last entry the rounds start again, unless SingleFlag stops playback here.
         If RoundCounter = SimulationSupercue.Steps Then
