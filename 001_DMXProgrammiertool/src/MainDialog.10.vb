@@ -310,7 +310,7 @@ Partial Public Class MainDialog
         Change_Settings()
     End Function
 
-    Private Sub Panel2_Keys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PanelDevice.KeyDown, PanelDevice.KeyUp
+    Private Sub PanelDevice_Keys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PanelDevice.KeyDown, PanelDevice.KeyUp
         ' Updated on both KeyDown and KeyUp, so releasing Ctrl clears the flag. The keys only
         ' arrive while PanelDevice has focus, which Device_Click gives it.
         CtrlKey = e.Control

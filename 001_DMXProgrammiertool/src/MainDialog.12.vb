@@ -9,14 +9,14 @@ Partial Public Class MainDialog
 
     ' ******************************* Upload / Download RS232 Handling ************************************
 
-    Private Sub UploadingDone() Handles DLThreat.ULDone
-        ' Raised on the worker thread (StartThreat): the form is reached on its own thread.
+    Private Sub UploadingDone() Handles DLThread.ULDone
+        ' Raised on the worker thread (StartThread): the form is reached on its own thread.
         If InvokeRequired Then Invoke(New MethodInvoker(AddressOf UploadingDone)) : Return
-        If DLThreat.Type = RS232Communication.Control.RemoteCue _
-        Or DLThreat.Type = RS232Communication.Control.RemoteCuelist _
-        Or DLThreat.Type = RS232Communication.Control.RemoteSequence _
-        Or DLThreat.Type = RS232Communication.Control.RemoteSuperCue _
-        Or DLThreat.Type = RS232Communication.Control.RemoteConfig Then
+        If DLThread.Type = RS232Communication.Control.RemoteCue _
+        Or DLThread.Type = RS232Communication.Control.RemoteCuelist _
+        Or DLThread.Type = RS232Communication.Control.RemoteSequence _
+        Or DLThread.Type = RS232Communication.Control.RemoteSuperCue _
+        Or DLThread.Type = RS232Communication.Control.RemoteConfig Then
             System.Threading.Thread.Sleep(2000) ' Wait for timers to end
             StopWait()
         Else
@@ -25,7 +25,7 @@ Partial Public Class MainDialog
         End If
     End Sub
 
-    Private Sub ErrorOccured() Handles DLThreat.ErrorOccured
+    Private Sub ErrorOccured() Handles DLThread.ErrorOccured
         If InvokeRequired Then Invoke(New MethodInvoker(AddressOf ErrorOccured)) : Return
         MessageBox.Show(Language.GetString("ErrorDL"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         StopWait()

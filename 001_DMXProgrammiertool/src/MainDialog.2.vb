@@ -40,7 +40,7 @@ Partial Public Class MainDialog
 	Sub New()
 		MyBase.New()
 		' The serial link object exists before any handler can start a transfer.
-		DLThreat = New RS232Communication()
+		DLThread = New RS232Communication()
 
 		'Dieser Aufruf ist für den Windows Form-Designer erforderlich.
 		InitializeComponent()

@@ -8,7 +8,7 @@ Imports System.Configuration.ConfigurationSettings
 Partial Public Class MainDialog
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents DLThreat As RS232Communication
+    Private WithEvents DLThread As RS232Communication
 
 
 #Region "Load - and Closing- Event"
@@ -342,7 +342,7 @@ Partial Public Class MainDialog
 
     End Sub
 
-    Private Sub MainFormular_Close(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
+    Private Sub MainFormular_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
 
         ' When CancelEvent is set, the save prompt is skipped and the form closes without asking.
         If CancelEvent Then

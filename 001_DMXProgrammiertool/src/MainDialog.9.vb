@@ -589,18 +589,18 @@ Partial Public Class MainDialog
     Private Sub MenuItemRemoteControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemRemoteControl.Click
         ' The pushed toolbar button names the open editor; without one there is nothing to play.
         If ToolBarButtonCue.Pushed Then
-            DLThreat.Type = RS232Communication.Control.RemoteCue
+            DLThread.Type = RS232Communication.Control.RemoteCue
         ElseIf ToolBarButtonCueList.Pushed Then
-            DLThreat.Type = RS232Communication.Control.RemoteCuelist
+            DLThread.Type = RS232Communication.Control.RemoteCuelist
         ElseIf ToolBarButtonSequence.Pushed Then
-            DLThreat.Type = RS232Communication.Control.RemoteSequence
+            DLThread.Type = RS232Communication.Control.RemoteSequence
         ElseIf ToolBarButtonSuperCue.Pushed Then
-            DLThreat.Type = RS232Communication.Control.RemoteSuperCue
+            DLThread.Type = RS232Communication.Control.RemoteSuperCue
         Else
             Return
         End If
         ' UploadingDone or ErrorOccured ends the wait.
-        StartThreat(AddressOf DLThreat.Upload)
+        StartThread(AddressOf DLThread.Upload)
     End Sub
 
 #End Region

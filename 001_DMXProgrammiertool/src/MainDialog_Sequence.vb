@@ -80,7 +80,7 @@ Partial Public Class MainDialog
     ''' raise the data-loss prompt. Leaving expert mode needs confirmation. On No the box is set
     ''' back to checked and the group states stay as they were.
     ''' </summary>
-    Private Sub CheckBoxExpert_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxExpert.Click
+    Private Sub CheckBoxExpert_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxExpert.Click
         If CheckBoxExpert.Checked Then
             GroupBoxProfMode.Enabled = True
             GroupBoxEasyMode.Enabled = False

@@ -69,11 +69,10 @@ Partial Public Class MainDialog
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles SelectedIndexChanged. SCStart and SCStop are the first and
-    ''' last selected indices, and the edit handlers apply to every row between them. This matches
-    ''' the selection because Ctrl multi-select is blocked.
+    ''' SCStart and SCStop are the first and last selected indices, and the edit handlers apply to
+    ''' every row between them. This matches the selection because Ctrl multi-select is blocked.
     ''' </summary>
-    Private Sub ListViewSuperCueSteps_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewSuperCueSteps.SelectedIndexChanged
+    Private Sub ListViewSuperCueSteps_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewSuperCueSteps.SelectedIndexChanged
         ' Mono hands a click that closes a menu to the list even while its panel is hidden.
         If Not ListViewSuperCueSteps.Visible Then Exit Sub
         'Cut, Copy and Paste
@@ -114,10 +113,7 @@ Partial Public Class MainDialog
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handles Enter.
-    ''' </summary>
-    Private Sub ListViewSuperCueSteps_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewSuperCueSteps.Enter
+    Private Sub ListViewSuperCueSteps_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewSuperCueSteps.Enter
         'Cut, Copy and Paste
         SetCopyPaste()
     End Sub
@@ -126,7 +122,7 @@ Partial Public Class MainDialog
     ''' Handles Click, so setting Checked in code does not rewrite step types. The chosen type goes
     ''' to every step from SCStart to SCStop, and their Value stays as it was.
     ''' </summary>
-    Private Sub RadioButtonsSuperCue_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonCueList.Click, RadioButtonSequence.Click
+    Private Sub RadioButtonsSuperCue_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonCueList.Click, RadioButtonSequence.Click
 
         If RadioButtonCueList.Checked Then
 

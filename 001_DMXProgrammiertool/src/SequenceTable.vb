@@ -10,7 +10,7 @@ Public Class SequenceTable
         AddHandler ButtonReset.Click, AddressOf ButtonReset_Click
         AddHandler ButtonDown.Click, AddressOf ButtonDown_Click
         AddHandler ButtonUp.Click, AddressOf ButtonUp_Click
-        AddHandler ListViewTable.AfterLabelEdit, AddressOf ListViewsequenceTable_SelectedIndexChanged
+        AddHandler ListViewTable.AfterLabelEdit, AddressOf ListViewTable_AfterLabelEdit
     End Sub
 
     Private Sub SequenceTable_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -95,10 +95,9 @@ Public Class SequenceTable
     End Sub
 
     ''' <summary>
-    ''' Handles AfterLabelEdit despite its name. Only digits from 1 to 512 are taken, stored
-    ''' zero-based.
+    ''' Only digits from 1 to 512 are taken, stored zero-based.
     ''' </summary>
-    Private Sub ListViewsequenceTable_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs)
+    Private Sub ListViewTable_AfterLabelEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs)
         If e.Label Is Nothing Then Exit Sub
         If e.Label.Length = 0 Then e.CancelEdit = True : Exit Sub
         If Not (e.Label Like "*[!0-9]*") AndAlso (e.Label >= 1 And e.Label <= 512) Then

@@ -242,7 +242,7 @@ Partial Public Class CLTimeSettings
     ''' The handler is bound to Click, not CheckedChanged, so setting Checked in code does not run
     ''' it.
     ''' </summary>
-    Private Sub RadioButtonLeft_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonLeft.Click
+    Private Sub RadioButtonLeft_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonLeft.Click
 
         If RadioButtonLeft.Checked = True Then
 
@@ -277,7 +277,7 @@ Partial Public Class CLTimeSettings
 
     End Sub
 
-    Private Sub RadioButtonMiddle_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonMiddle.Click
+    Private Sub RadioButtonMiddle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonMiddle.Click
 
         If RadioButtonMiddle.Checked = True Then
 
@@ -305,7 +305,7 @@ Partial Public Class CLTimeSettings
 
     End Sub
 
-    Private Sub RadioButtonRight_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonRight.Click
+    Private Sub RadioButtonRight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonRight.Click
 
         If RadioButtonRight.Checked = True Then
 

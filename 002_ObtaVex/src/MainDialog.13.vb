@@ -18,7 +18,7 @@ Partial Public Class MainDialog
 
 #Region "Globale Variablen"
 
-    Private WithEvents DLThreat As RS232Communication
+    Private WithEvents DLThread As RS232Communication
 
 #End Region
 
@@ -62,14 +62,14 @@ Partial Public Class MainDialog
             FolderName = InitFolder
         End Try
 
-        Dim Prarameters(1) As String
+        Dim Parameters(1) As String
         Dim bAllValid As Boolean
 
         ' Element 0 is the program path, so index 1 is the first argument. Only that argument is
         ' used.
-        Prarameters = System.Environment.GetCommandLineArgs()
-        If Prarameters.Length > 1 Then
-            bAllValid = OpenFile(Prarameters(1))
+        Parameters = System.Environment.GetCommandLineArgs()
+        If Parameters.Length > 1 Then
+            bAllValid = OpenFile(Parameters(1))
             ' A project that opened completely replaces the blank start. Otherwise a blank project
             ' is built.
             If bAllValid Then Exit Sub
@@ -363,7 +363,7 @@ Partial Public Class MainDialog
 
 #Region "MainDialog_Close"
 
-    Private Sub MainFormular_Close(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub MainFormular_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' CancelEvent set to True skips the unsaved-changes prompt.
         If CancelEvent = True Then Exit Sub
         'Wenn Änderungen noch nicht gespeichert: Save-Dialog

@@ -542,7 +542,7 @@ Partial Public Class MainDialog
     End Function
 
 
-    Private Sub Panel2_Keys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) _
+    Private Sub PanelDevice_Keys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) _
             Handles PanelDevice.KeyDown, PanelDevice.KeyUp
         ' This runs on both KeyDown and KeyUp, so CtrlKey follows the key's current state.
         CtrlKey = e.Control
@@ -565,7 +565,7 @@ Partial Public Class MainDialog
             ' Download and control menus stay disabled while the sequencer is online.
             DownloadMenu.Enabled = False
             MenuItemControl.Enabled = False
-            DLThreat.ConnectVario_Sequencer()
+            DLThread.ConnectVario_Sequencer()
             ' TimerDMX runs only while online: a failed connect has unticked the box already
             ' (ErrorOccured).
             If CheckBoxCueOnline.Checked = True Then
@@ -577,7 +577,7 @@ Partial Public Class MainDialog
             DownloadMenu.Enabled = True
             MenuItemControl.Enabled = True
             ' The timer stops after the link is closed.
-            DLThreat.Close_Vario_Sequencer()
+            DLThread.Close_Vario_Sequencer()
             TimerDMX.Stop()
             TimerDMX.Enabled = False
         End If
@@ -588,8 +588,8 @@ Partial Public Class MainDialog
     ''' </summary>
     Private Sub TimerDMX_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerDMX.Tick
         ' Without Preview the frame would be read from RemoteConfigFile.
-        DLThreat.Preview = True
-        DLThreat.Vario_DMX_Data()
+        DLThread.Preview = True
+        DLThread.Vario_DMX_Data()
     End Sub
 
     Private Sub Panel2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) _

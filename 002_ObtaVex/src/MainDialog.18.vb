@@ -220,10 +220,7 @@ Partial Public Class MainDialog
         ' check box and repeats handlers, and each of them marks the supercue as changed.
         Valuechanged.SuperCue = False
     End Sub
-    ''' <summary>
-    ''' Despite its name, this handles SelectedIndexChanged. The one below handles Enter.
-    ''' </summary>
-    Private Sub ListViewSuperCueSteps_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewSuperCueSteps.SelectedIndexChanged
+    Private Sub ListViewSuperCueSteps_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewSuperCueSteps.SelectedIndexChanged
         ' Mono hands a click that closes a menu to the list even while its panel is hidden.
         If Not ListViewSuperCueSteps.Visible Then Exit Sub
         SetCopyPaste()
@@ -256,14 +253,14 @@ Partial Public Class MainDialog
             NumericUpDownRepeats.Value = ActualSuperCue.Repeats(SCStart)
         End If
     End Sub
-    Private Sub ListViewSuperCueSteps_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewSuperCueSteps.Enter
+    Private Sub ListViewSuperCueSteps_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewSuperCueSteps.Enter
         SetCopyPaste()
 
     End Sub
     ''' <summary>
     ''' Handles Click rather than CheckedChanged, and retypes every step in the selected range.
     ''' </summary>
-    Private Sub RadioButtonsSuperCue_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonCueList.Click, RadioButtonSequence.Click
+    Private Sub RadioButtonsSuperCue_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonCueList.Click, RadioButtonSequence.Click
 
         If RadioButtonCueList.Checked = True Then
             ComboBoxCueList.Enabled = True
@@ -403,12 +400,12 @@ Partial Public Class MainDialog
     End Sub
 
 
-    Private Sub DownloadingDone() Handles DLThreat.DLDone
-        ' Raised on the worker thread (StartThreat): the form is reached on its own thread.
+    Private Sub DownloadingDone() Handles DLThread.DLDone
+        ' Raised on the worker thread (StartThread): the form is reached on its own thread.
         If InvokeRequired Then Invoke(New MethodInvoker(AddressOf DownloadingDone)) : Exit Sub
         ' After reading the time or the mapping the lists are not rebuilt. Every other transfer
         ' type reinitialises them.
-        If DLThreat.Type <> RS232Communication.Control.ReadTime And DLThreat.Type <> RS232Communication.Control.ReadMapping Then
+        If DLThread.Type <> RS232Communication.Control.ReadTime And DLThread.Type <> RS232Communication.Control.ReadMapping Then
             InitLists()
         End If
         MessageBox.Show(Language.GetString("FinishDL"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -416,7 +413,7 @@ Partial Public Class MainDialog
         StopWait()
     End Sub
 
-    Private Sub ProgressbarValues(ByVal MaxSteps As Integer, ByVal Value As Integer, ByVal Text As String) Handles DLThreat.ProgressbarAdd
+    Private Sub ProgressbarValues(ByVal MaxSteps As Integer, ByVal Value As Integer, ByVal Text As String) Handles DLThread.ProgressbarAdd
         If InvokeRequired Then Invoke(New RS232Communication.ProgressbarAddEventHandler(AddressOf ProgressbarValues), MaxSteps, Value, Text) : Exit Sub
         ' Maximum is set before Value, since a Value above the current Maximum throws
         ' ArgumentOutOfRangeException, for example Value 40 while Maximum is still 20.
@@ -426,10 +423,10 @@ Partial Public Class MainDialog
     End Sub
 
     ''' <summary>
-    ''' Runs one transfer of DLThreat on a worker thread, so the window repaints meanwhile. Its
+    ''' Runs one transfer of DLThread on a worker thread, so the window repaints meanwhile. Its
     ''' events (DLDone, ULDone, ErrorOccured) end the wait.
     ''' </summary>
-    Private Sub StartThreat(ByVal Transfer As System.Threading.ThreadStart)
+    Private Sub StartThread(ByVal Transfer As System.Threading.ThreadStart)
         StartWait()
         Dim Worker As New System.Threading.Thread(Transfer)
         Worker.IsBackground = True
@@ -455,30 +452,30 @@ Partial Public Class MainDialog
     Private Sub MenuItemDLAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDLAll.Click
         If AskBeforeDownload() = False Then Exit Sub
         ' DownloadAll does not read Type, but DownloadingDone does: ReadCue rebuilds the lists.
-        DLThreat.Type = RS232Communication.Control.ReadCue
-        StartThreat(AddressOf DLThreat.DownloadAll)
+        DLThread.Type = RS232Communication.Control.ReadCue
+        StartThread(AddressOf DLThread.DownloadAll)
     End Sub
 
     Private Sub MenuItemDL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDLCues.Click, MenuItemDLCuelists.Click, MenuItemDLSequences.Click, MenuItemDLSupercues.Click, MenuItemDLMapping.Click
         If AskBeforeDownload() = False Then Exit Sub
         If sender Is MenuItemDLCues Then
-            DLThreat.Type = RS232Communication.Control.ReadCue
+            DLThread.Type = RS232Communication.Control.ReadCue
         ElseIf sender Is MenuItemDLCuelists Then
-            DLThreat.Type = RS232Communication.Control.ReadCueList
+            DLThread.Type = RS232Communication.Control.ReadCueList
         ElseIf sender Is MenuItemDLSequences Then
-            DLThreat.Type = RS232Communication.Control.ReadSequence
+            DLThread.Type = RS232Communication.Control.ReadSequence
         ElseIf sender Is MenuItemDLSupercues Then
-            DLThreat.Type = RS232Communication.Control.ReadSuperCue
+            DLThread.Type = RS232Communication.Control.ReadSuperCue
         Else
-            DLThreat.Type = RS232Communication.Control.ReadMapping
+            DLThread.Type = RS232Communication.Control.ReadMapping
         End If
-        StartThreat(AddressOf DLThreat.Download)
+        StartThread(AddressOf DLThread.Download)
     End Sub
 
     Private Sub MenuItemULAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemULAll.Click, MenuItemULActive.Click
         ' Upload Active skips the elements whose Active is False.
-        DLThreat.Actives = sender Is MenuItemULActive
-        StartThreat(AddressOf DLThreat.UploadAll)
+        DLThread.Actives = sender Is MenuItemULActive
+        StartThread(AddressOf DLThread.UploadAll)
     End Sub
 
     ''' <summary>
@@ -490,21 +487,21 @@ Partial Public Class MainDialog
             MenuItemULActualSupercue.Click, MenuItemULAllSupercues.Click, MenuItemULMapping.Click
         ToolBar.Focus()
         If CancelEvent = True Then Exit Sub
-        DLThreat.SingleElement = sender Is MenuItemULActualCue Or sender Is MenuItemULActualCuelist Or sender Is MenuItemULActualSequence Or sender Is MenuItemULActualSupercue
+        DLThread.SingleElement = sender Is MenuItemULActualCue Or sender Is MenuItemULActualCuelist Or sender Is MenuItemULActualSequence Or sender Is MenuItemULActualSupercue
         If sender Is MenuItemULActualCue Or sender Is MenuItemULAllCues Then
-            DLThreat.Type = RS232Communication.Control.WriteCue
+            DLThread.Type = RS232Communication.Control.WriteCue
         ElseIf sender Is MenuItemULActualCuelist Or sender Is MenuItemULAllCuelists Then
-            If DLThreat.SingleElement AndAlso CheckCuelistValues() = False Then Exit Sub
-            DLThreat.Type = RS232Communication.Control.WriteCueList
+            If DLThread.SingleElement AndAlso CheckCuelistValues() = False Then Exit Sub
+            DLThread.Type = RS232Communication.Control.WriteCueList
         ElseIf sender Is MenuItemULActualSequence Or sender Is MenuItemULAllSequences Then
-            DLThreat.Type = RS232Communication.Control.WriteSequence
+            DLThread.Type = RS232Communication.Control.WriteSequence
         ElseIf sender Is MenuItemULActualSupercue Or sender Is MenuItemULAllSupercues Then
-            If DLThreat.SingleElement AndAlso CheckSupercueValues() = False Then Exit Sub
-            DLThreat.Type = RS232Communication.Control.WriteSuperCue
+            If DLThread.SingleElement AndAlso CheckSupercueValues() = False Then Exit Sub
+            DLThread.Type = RS232Communication.Control.WriteSuperCue
         Else
-            DLThreat.Type = RS232Communication.Control.WriteMapping
+            DLThread.Type = RS232Communication.Control.WriteMapping
         End If
-        StartThreat(AddressOf DLThreat.Upload)
+        StartThread(AddressOf DLThread.Upload)
     End Sub
 #End Region
 End Class

@@ -24,8 +24,8 @@ Partial Public Class MainDialog
 
     ' Performes things which have to be done when transfering is finished
     Private Sub UploadingDone() _
-     Handles DLThreat.ULDone
-        ' Raised on the worker thread (StartThreat): the form is reached on its own thread.
+     Handles DLThread.ULDone
+        ' Raised on the worker thread (StartThread): the form is reached on its own thread.
         If InvokeRequired Then Invoke(New MethodInvoker(AddressOf UploadingDone)) : Exit Sub
 
         MessageBox.Show(Language.GetString("FinishUL"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -34,7 +34,7 @@ Partial Public Class MainDialog
 
     ' Performes things which have to be done when an error in transfering occures
     Private Sub ErrorOccured() _
-     Handles DLThreat.ErrorOccured
+     Handles DLThread.ErrorOccured
         If InvokeRequired Then Invoke(New MethodInvoker(AddressOf ErrorOccured)) : Exit Sub
 
         MessageBox.Show(Language.GetString("ErrorDL"), Language.GetString("Titel"), MessageBoxButtons.OK, MessageBoxIcon.Error)

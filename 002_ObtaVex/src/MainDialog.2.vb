@@ -17,7 +17,7 @@ Partial Public Class MainDialog
     Public Sub New()
         ' These fields are set before InitializeComponent, so any handler raised while the
         ' designer code sets control values already finds them set.
-        DLThreat = New RS232Communication()
+        DLThread = New RS232Communication()
         ' Unlike the other copy buffers, which start as empty objects, this one starts as Nothing
         ' and must be checked before use.
         CopyColor = Nothing

@@ -61,7 +61,7 @@ Public Class MappingTable
 
 #Region " Labelbearbeitung für das Editieren der Channelnummer "
 
-    Private Sub ListViewMapping_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles ListViewMapping.AfterLabelEdit
+    Private Sub ListViewMapping_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles ListViewMapping.AfterLabelEdit
         ' abchecken falls nichts eingegeben wurde, minimum move !!!
         Dim CodeConverter As New System.Text.ASCIIEncoding
         Dim ASCIIBytes As Byte()
@@ -202,7 +202,7 @@ Public Class MappingTable
     ''' the file being left before the chosen file is loaded. Reversing the two copies would lose
     ''' the edits.
     ''' </summary>
-    Private Sub RadioButtonsMappfile_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonFile1.Click, RadioButtonFile2.Click
+    Private Sub RadioButtonsMappfile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonFile1.Click, RadioButtonFile2.Click
         ' die bereits angezeigte Datei wurde erneut angeklickt, nichts zu tun
         If (sender Is RadioButtonFile1) = MappingShowsFile1 Then Return
         ' abchecken of die Jeweiligen Werte Zulässig sind

@@ -234,7 +234,7 @@ Partial Public Class SQTimeSettings
     ''' The twins of CLTimeSettings' radio handlers: the checked step becomes the main time and its
     ''' factor set is loaded. Bound to Click, so setting Checked in code does not run them.
     ''' </summary>
-    Private Sub RadioButtonLeft_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonLeft.Click
+    Private Sub RadioButtonLeft_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonLeft.Click
 
         If RadioButtonLeft.Checked = True Then
 
@@ -261,7 +261,7 @@ Partial Public Class SQTimeSettings
 
     End Sub
 
-    Private Sub RadioButtonMiddle_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonMiddle.Click
+    Private Sub RadioButtonMiddle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonMiddle.Click
 
         If RadioButtonMiddle.Checked = True Then
 
@@ -288,7 +288,7 @@ Partial Public Class SQTimeSettings
 
     End Sub
 
-    Private Sub RadioButtonRight_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonRight.Click
+    Private Sub RadioButtonRight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonRight.Click
 
         If RadioButtonRight.Checked = True Then
 

@@ -26,7 +26,7 @@ Public Class CableTests
         Next
     End Sub
 
-    ' Runs the transfer as MainDialog's StartThreat does; the event that ended it.
+    ' Runs the transfer as MainDialog's StartThread does; the event that ended it.
     Private Function Transfer(ByVal type As RS232Communication.Control, ByVal entry As Threading.ThreadStart) As String
         ended = Nothing
         link.Type = type

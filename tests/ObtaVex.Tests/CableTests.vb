@@ -29,7 +29,7 @@ Public Class CableTests
         NewProject()
     End Sub
 
-    ' Runs Entry as MainDialog's StartThreat does; the event that ended it.
+    ' Runs Entry as MainDialog's StartThread does; the event that ended it.
     Private Function Run(ByVal entry As Threading.ThreadStart) As String
         ended = Nothing
         cable.Run(entry, 60)

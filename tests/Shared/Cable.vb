@@ -66,7 +66,7 @@ Public Class Cable
                       End Function)
     End Function
 
-    ' Runs Entry on a worker thread as MainDialog's StartThreat does, until it ends.
+    ' Runs Entry on a worker thread as MainDialog's StartThread does, until it ends.
     Public Sub Run(ByVal entry As Threading.ThreadStart, ByVal seconds As Integer)
         Dim worker As New Threading.Thread(entry)
         worker.IsBackground = True

@@ -8,11 +8,11 @@ Partial Public Class MainDialog
     ''' <summary>
     ''' Lists are reinitialised after every download type except ReadTime and ReadMapping.
     ''' </summary>
-    Private Sub DownloadingDone() Handles DLThreat.DLDone
-        ' Raised on the worker thread (StartThreat): the form is reached on its own thread.
+    Private Sub DownloadingDone() Handles DLThread.DLDone
+        ' Raised on the worker thread (StartThread): the form is reached on its own thread.
         If InvokeRequired Then Invoke(New MethodInvoker(AddressOf DownloadingDone)) : Return
         'Manage what happens if the threat is ready...
-        If Not (DLThreat.Type = RS232Communication.Control.ReadTime Or DLThreat.Type = RS232Communication.Control.ReadMapping) Then
+        If Not (DLThread.Type = RS232Communication.Control.ReadTime Or DLThread.Type = RS232Communication.Control.ReadMapping) Then
             InitLists()
         End If
 
@@ -21,7 +21,7 @@ Partial Public Class MainDialog
         StopWait()
     End Sub
 
-    Private Sub ProgressbarValues(ByVal MaxSteps As Integer, ByVal Value As Integer, ByVal Text As String) Handles DLThreat.ProgressbarAdd
+    Private Sub ProgressbarValues(ByVal MaxSteps As Integer, ByVal Value As Integer, ByVal Text As String) Handles DLThread.ProgressbarAdd
         If InvokeRequired Then Invoke(New RS232Communication.ProgressbarAddEventHandler(AddressOf ProgressbarValues), MaxSteps, Value, Text) : Return
         ' Maximum is set first because a Value above Maximum throws.
         ProgressBarSave.Maximum = MaxSteps
@@ -30,10 +30,10 @@ Partial Public Class MainDialog
     End Sub
 
     ''' <summary>
-    ''' Runs one transfer of DLThreat on a worker thread, so the window repaints meanwhile. Its
+    ''' Runs one transfer of DLThread on a worker thread, so the window repaints meanwhile. Its
     ''' events (DLDone, ULDone, ErrorOccured) end the wait.
     ''' </summary>
-    Private Sub StartThreat(ByVal Transfer As Threading.ThreadStart)
+    Private Sub StartThread(ByVal Transfer As Threading.ThreadStart)
         StartWait()
         Dim Worker As New Threading.Thread(Transfer)
         Worker.IsBackground = True
@@ -59,24 +59,24 @@ Partial Public Class MainDialog
     Private Sub MenuItemDLAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDLAll.Click
         If Not AskBeforeDownload() Then Return
         ' DownloadAll does not read Type, but DownloadingDone does: ReadCue rebuilds the lists.
-        DLThreat.Type = RS232Communication.Control.ReadCue
-        StartThreat(AddressOf DLThreat.DownloadAll)
+        DLThread.Type = RS232Communication.Control.ReadCue
+        StartThread(AddressOf DLThread.DownloadAll)
     End Sub
 
     Private Sub MenuItemDL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDLCues.Click, MenuItemDLCuelists.Click, MenuItemDLSequences.Click, MenuItemDLSupercues.Click, MenuItemDLMapping.Click
         If Not AskBeforeDownload() Then Return
         If sender Is MenuItemDLCues Then
-            DLThreat.Type = RS232Communication.Control.ReadCue
+            DLThread.Type = RS232Communication.Control.ReadCue
         ElseIf sender Is MenuItemDLCuelists Then
-            DLThreat.Type = RS232Communication.Control.ReadCueList
+            DLThread.Type = RS232Communication.Control.ReadCueList
         ElseIf sender Is MenuItemDLSequences Then
-            DLThreat.Type = RS232Communication.Control.ReadSequence
+            DLThread.Type = RS232Communication.Control.ReadSequence
         ElseIf sender Is MenuItemDLSupercues Then
-            DLThreat.Type = RS232Communication.Control.ReadSuperCue
+            DLThread.Type = RS232Communication.Control.ReadSuperCue
         Else
-            DLThreat.Type = RS232Communication.Control.ReadMapping
+            DLThread.Type = RS232Communication.Control.ReadMapping
         End If
-        StartThreat(AddressOf DLThreat.Download)
+        StartThread(AddressOf DLThread.Download)
     End Sub
 
 #End Region
@@ -85,9 +85,9 @@ Partial Public Class MainDialog
 
     Private Sub MenuItemULAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemULAll.Click, MenuItemULActive.Click
         ' UploadAll does not read Type, but UploadingDone does: a write code shows "finished".
-        DLThreat.Type = RS232Communication.Control.WriteCue
-        DLThreat.Actives = sender Is MenuItemULActive
-        StartThreat(AddressOf DLThreat.UploadAll)
+        DLThread.Type = RS232Communication.Control.WriteCue
+        DLThread.Actives = sender Is MenuItemULActive
+        StartThread(AddressOf DLThread.UploadAll)
     End Sub
 
     ''' <summary>
@@ -99,29 +99,29 @@ Partial Public Class MainDialog
             MenuItemULActualSupercue.Click, MenuItemULAllSupercues.Click, MenuItemULMapping.Click
         ToolBar.Focus()
         If CancelEvent = True Then Return
-        DLThreat.SingleElement = sender Is MenuItemULActualCue Or sender Is MenuItemULActualCuelist Or sender Is MenuItemULActualSequence Or sender Is MenuItemULActualSupercue
+        DLThread.SingleElement = sender Is MenuItemULActualCue Or sender Is MenuItemULActualCuelist Or sender Is MenuItemULActualSequence Or sender Is MenuItemULActualSupercue
         If sender Is MenuItemULActualCue Or sender Is MenuItemULAllCues Then
-            DLThreat.Type = RS232Communication.Control.WriteCue
+            DLThread.Type = RS232Communication.Control.WriteCue
         ElseIf sender Is MenuItemULActualCuelist Or sender Is MenuItemULAllCuelists Then
-            If DLThreat.SingleElement AndAlso Not CheckCuelistValues() Then Return
-            DLThreat.Type = RS232Communication.Control.WriteCueList
+            If DLThread.SingleElement AndAlso Not CheckCuelistValues() Then Return
+            DLThread.Type = RS232Communication.Control.WriteCueList
         ElseIf sender Is MenuItemULActualSequence Or sender Is MenuItemULAllSequences Then
-            If DLThreat.SingleElement And ActualSequence.ProfMode = False Then GetSequenceTable()
-            DLThreat.Type = RS232Communication.Control.WriteSequence
+            If DLThread.SingleElement And ActualSequence.ProfMode = False Then GetSequenceTable()
+            DLThread.Type = RS232Communication.Control.WriteSequence
         ElseIf sender Is MenuItemULActualSupercue Or sender Is MenuItemULAllSupercues Then
-            If DLThreat.SingleElement AndAlso Not CheckSupercueValues() Then Return
-            DLThreat.Type = RS232Communication.Control.WriteSuperCue
+            If DLThread.SingleElement AndAlso Not CheckSupercueValues() Then Return
+            DLThread.Type = RS232Communication.Control.WriteSuperCue
         Else
-            DLThreat.Type = RS232Communication.Control.WriteMapping
+            DLThread.Type = RS232Communication.Control.WriteMapping
         End If
-        StartThreat(AddressOf DLThreat.Upload)
+        StartThread(AddressOf DLThread.Upload)
     End Sub
 
     ' Sends the cue being edited live.
     Private Sub ButtonPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPreview.Click
-        DLThreat.Preview = True
-        DLThreat.Type = RS232Communication.Control.RemoteConfig
-        StartThreat(AddressOf DLThreat.Upload)
+        DLThread.Preview = True
+        DLThread.Type = RS232Communication.Control.RemoteConfig
+        StartThread(AddressOf DLThread.Upload)
     End Sub
 
     ' Sends a config file as it is (its first byte becomes Slot_0).
@@ -131,9 +131,9 @@ Partial Public Class MainDialog
         OpenFileDialog.RestoreDirectory = True
         If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Return
         RemoteConfigFile = OpenFileDialog.FileName
-        DLThreat.Preview = False
-        DLThreat.Type = RS232Communication.Control.RemoteConfig
-        StartThreat(AddressOf DLThreat.Upload)
+        DLThread.Preview = False
+        DLThread.Type = RS232Communication.Control.RemoteConfig
+        StartThread(AddressOf DLThread.Upload)
     End Sub
 
 #End Region
