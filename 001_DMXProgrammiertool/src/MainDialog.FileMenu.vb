@@ -192,17 +192,17 @@ Partial Public Class MainDialog
 
                 ''Datei und DataTransfer Objekt erzeugen
                 Using DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
-                Dim DataTransfer As New BinaryFormatter
-                Dim SaveFile As New BinaryWriter(DataPool)
+                    Dim DataTransfer As New BinaryFormatter
+                    Dim SaveFile As New BinaryWriter(DataPool)
 
-                ''Dateiversion speichern
-                SaveFile.Write(Version)
+                    ''Dateiversion speichern
+                    SaveFile.Write(Version)
 
-                ''Daten speichern
-                DataTransfer.Serialize(DataPool, ActualCue)
+                    ''Daten speichern
+                    DataTransfer.Serialize(DataPool, ActualCue)
 
-                ''Datei schließen
-                SaveFile.Close()
+                    ''Datei schließen
+                    SaveFile.Close()
                 End Using
 
             End If
@@ -295,17 +295,17 @@ Partial Public Class MainDialog
 
                 ''Datei und DataTransfer Objekt erzeugen
                 Using DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
-                Dim DataTransfer As New BinaryFormatter
-                Dim SaveFile As New BinaryWriter(DataPool)
+                    Dim DataTransfer As New BinaryFormatter
+                    Dim SaveFile As New BinaryWriter(DataPool)
 
-                ''Dateiversion speichern
-                SaveFile.Write(Version)
+                    ''Dateiversion speichern
+                    SaveFile.Write(Version)
 
-                ''Daten speichern
-                DataTransfer.Serialize(DataPool, ActualCuelist)
+                    ''Daten speichern
+                    DataTransfer.Serialize(DataPool, ActualCuelist)
 
-                ''Datei schließen
-                SaveFile.Close()
+                    ''Datei schließen
+                    SaveFile.Close()
                 End Using
 
             End If
@@ -396,17 +396,17 @@ Partial Public Class MainDialog
 
                 ''Datei und DataTransfer Objekt erzeugen
                 Using DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
-                Dim DataTransfer As New BinaryFormatter
-                Dim SaveFile As New BinaryWriter(DataPool)
+                    Dim DataTransfer As New BinaryFormatter
+                    Dim SaveFile As New BinaryWriter(DataPool)
 
-                ''Dateiversion speichern
-                SaveFile.Write(2)
+                    ''Dateiversion speichern
+                    SaveFile.Write(2)
 
-                ''Daten speichern
-                DataTransfer.Serialize(DataPool, ActualSequence)
+                    ''Daten speichern
+                    DataTransfer.Serialize(DataPool, ActualSequence)
 
-                ''Datei schließen
-                SaveFile.Close()
+                    ''Datei schließen
+                    SaveFile.Close()
                 End Using
 
             End If
@@ -497,17 +497,17 @@ Partial Public Class MainDialog
 
                 ''Datei und DataTransfer Objekt erzeugen
                 Using DataPool As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
-                Dim DataTransfer As New BinaryFormatter
-                Dim SaveFile As New BinaryWriter(DataPool)
+                    Dim DataTransfer As New BinaryFormatter
+                    Dim SaveFile As New BinaryWriter(DataPool)
 
-                ''Dateiversion speichern
-                SaveFile.Write(Version)
+                    ''Dateiversion speichern
+                    SaveFile.Write(Version)
 
-                ''Daten speichern
-                DataTransfer.Serialize(DataPool, ActualSuperCue)
+                    ''Daten speichern
+                    DataTransfer.Serialize(DataPool, ActualSuperCue)
 
-                ''Datei schließen
-                SaveFile.Close()
+                    ''Datei schließen
+                    SaveFile.Close()
                 End Using
 
             End If

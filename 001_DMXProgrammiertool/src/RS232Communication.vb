@@ -322,15 +322,15 @@ Public Class RS232Communication
                     ' file makes ReadByte throw.
                     file_reader = New IO.BinaryReader(file_stream)
                     Try
-                    'Redim and fill with standard format
-                    ReDim buffer(3 + file_stream.Length)
-                    buffer(0) = &H3F
-                    Slot_0 = file_reader.ReadByte : buffer(1) = Slot_0
-                    buffer_number = Converts.IntToBytes(CInt(file_stream.Length - 1))
-                    buffer(2) = buffer_number(0) : buffer(3) = buffer_number(1)
-                    For i = 0 To file_stream.Length - 2
-                        buffer(i + 4) = file_reader.ReadByte
-                    Next
+                        'Redim and fill with standard format
+                        ReDim buffer(3 + file_stream.Length)
+                        buffer(0) = &H3F
+                        Slot_0 = file_reader.ReadByte : buffer(1) = Slot_0
+                        buffer_number = Converts.IntToBytes(CInt(file_stream.Length - 1))
+                        buffer(2) = buffer_number(0) : buffer(3) = buffer_number(1)
+                        For i = 0 To file_stream.Length - 2
+                            buffer(i + 4) = file_reader.ReadByte
+                        Next
                     Finally
                         file_reader.Close()
                     End Try

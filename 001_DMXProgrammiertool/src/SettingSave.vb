@@ -39,17 +39,14 @@ Public Class SettingSave
                 Try
                     Dim xmlSerializer As New XmlSerializer(GetType(SettingSave))
                     Using fs As New FileStream(FileName, FileMode.Open)
-                        Dim Project As SettingSave = DirectCast(xmlSerializer.Deserialize(fs), SettingSave)
-                        fs.Close()
-                        Return Project
+                        Return DirectCast(xmlSerializer.Deserialize(fs), SettingSave)
                     End Using
                 Catch ex As Exception
                     Throw ex
                 End Try
             End If
         End If
-        Dim NewSetting As New SettingSave
-        Return NewSetting
+        Return New SettingSave
     End Function
 
     Public Sub Save(ByVal FileName As String)
@@ -60,7 +57,6 @@ Public Class SettingSave
             End If
             Using fs As New FileStream(FileName, FileMode.Create)
                 xmlSerializer.Serialize(fs, Me)
-                fs.Close()
             End Using
         Catch ex As Exception
             Throw ex

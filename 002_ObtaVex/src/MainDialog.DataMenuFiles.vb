@@ -42,68 +42,68 @@ Partial Public Class MainDialog
 
                 ' ***** Create file and streams *****
                 Using FileStreamSave As New FileStream(SaveFileDialog.FileName, FileMode.Create)
-                Dim WriterSerialize As New BinaryWriter(FileStreamSave)
-                Dim BinarySerialize As New BinaryFormatter()
+                    Dim WriterSerialize As New BinaryWriter(FileStreamSave)
+                    Dim BinarySerialize As New BinaryFormatter()
 
-                ' ***** Save next free element of every object *****
-                Dim CueListIndex, CueIndex, SequenceIndex, SuperCueIndex As Integer
+                    ' ***** Save next free element of every object *****
+                    Dim CueListIndex, CueIndex, SequenceIndex, SuperCueIndex As Integer
 
-                For i = 0 To 63
-                    If CueArray(i).Active = True Then CueIndex += 1
-                    If i <= 7 Then If CueListArray(i).Active = True Then CueListIndex += 1
-                    If i <= 15 Then If SequenceArray(i).Active = True Then SequenceIndex += 1
-                    If i <= 1 Then If SuperCueArray(i).Active = True Then SuperCueIndex += 1
-                Next
+                    For i = 0 To 63
+                        If CueArray(i).Active = True Then CueIndex += 1
+                        If i <= 7 Then If CueListArray(i).Active = True Then CueListIndex += 1
+                        If i <= 15 Then If SequenceArray(i).Active = True Then SequenceIndex += 1
+                        If i <= 1 Then If SuperCueArray(i).Active = True Then SuperCueIndex += 1
+                    Next
 
 
-                ' ***** Write sequence properties *****
-                WriterSerialize.Write(MainFileVersion)
-                WriterSerialize.Write(DeviceMatrixHeight)
-                WriterSerialize.Write(DeviceMatrixLength)
-                WriterSerialize.Write(Channels)
-                WriterSerialize.Write(CueIndex)
-                WriterSerialize.Write(CueListIndex)
-                WriterSerialize.Write(SequenceIndex)
-                WriterSerialize.Write(SuperCueIndex)
-                WriterSerialize.Write(MaxDevices)
-                WriterSerialize.Write(TimeBase)
-                BinarySerialize.Serialize(FileStreamSave, MappingFile_1)
-                BinarySerialize.Serialize(FileStreamSave, MappingFile_2)
-                BinarySerialize.Serialize(FileStreamSave, DeviceRGB)
-                ProgressBarSave.Value = 10
+                    ' ***** Write sequence properties *****
+                    WriterSerialize.Write(MainFileVersion)
+                    WriterSerialize.Write(DeviceMatrixHeight)
+                    WriterSerialize.Write(DeviceMatrixLength)
+                    WriterSerialize.Write(Channels)
+                    WriterSerialize.Write(CueIndex)
+                    WriterSerialize.Write(CueListIndex)
+                    WriterSerialize.Write(SequenceIndex)
+                    WriterSerialize.Write(SuperCueIndex)
+                    WriterSerialize.Write(MaxDevices)
+                    WriterSerialize.Write(TimeBase)
+                    BinarySerialize.Serialize(FileStreamSave, MappingFile_1)
+                    BinarySerialize.Serialize(FileStreamSave, MappingFile_2)
+                    BinarySerialize.Serialize(FileStreamSave, DeviceRGB)
+                    ProgressBarSave.Value = 10
 
-                For i = 0 To 63
-                    If CueArray(i).Active = True Then
-                        CueArray(i).Number = i
-                        BinarySerialize.Serialize(FileStreamSave, CueArray(i))
-                    End If
-                Next
-                ProgressBarSave.Value = 40
+                    For i = 0 To 63
+                        If CueArray(i).Active = True Then
+                            CueArray(i).Number = i
+                            BinarySerialize.Serialize(FileStreamSave, CueArray(i))
+                        End If
+                    Next
+                    ProgressBarSave.Value = 40
 
-                For i = 0 To 7
-                    If CueListArray(i).Active = True Then
-                        CueListArray(i).Number = i
-                        BinarySerialize.Serialize(FileStreamSave, CueListArray(i))
-                    End If
-                Next
-                ProgressBarSave.Value = 70
+                    For i = 0 To 7
+                        If CueListArray(i).Active = True Then
+                            CueListArray(i).Number = i
+                            BinarySerialize.Serialize(FileStreamSave, CueListArray(i))
+                        End If
+                    Next
+                    ProgressBarSave.Value = 70
 
-                For i = 0 To 15
-                    If SequenceArray(i).Active = True Then
-                        SequenceArray(i).Number = i
-                        BinarySerialize.Serialize(FileStreamSave, SequenceArray(i))
-                    End If
-                Next
-                ProgressBarSave.Value = 80
+                    For i = 0 To 15
+                        If SequenceArray(i).Active = True Then
+                            SequenceArray(i).Number = i
+                            BinarySerialize.Serialize(FileStreamSave, SequenceArray(i))
+                        End If
+                    Next
+                    ProgressBarSave.Value = 80
 
-                For i = 0 To 1
-                    If SuperCueArray(i).Active = True Then
-                        SuperCueArray(i).Number = i
-                        BinarySerialize.Serialize(FileStreamSave, SuperCueArray(i))
-                    End If
-                Next
+                    For i = 0 To 1
+                        If SuperCueArray(i).Active = True Then
+                            SuperCueArray(i).Number = i
+                            BinarySerialize.Serialize(FileStreamSave, SuperCueArray(i))
+                        End If
+                    Next
 
-                WriterSerialize.Close()
+                    WriterSerialize.Close()
                 End Using
                 Valuechanged.All = False
             End If
@@ -150,130 +150,130 @@ Partial Public Class MainDialog
                 Text = Language.GetString("Titel") & " - " & FileName
                 FileDate = FileInf.LastWriteTime
                 Using FileStreamOpen As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
-                Dim ReaderSerialize As New BinaryReader(FileStreamOpen)
-                Dim BinarySerialize As New BinaryFormatter()
+                    Dim ReaderSerialize As New BinaryReader(FileStreamOpen)
+                    Dim BinarySerialize As New BinaryFormatter()
 
-                Dim FileVersion As Integer
-                Dim CueListIndex, CueIndex, SequenceIndex, SuperCueIndex As Integer
-                FileVersion = ReaderSerialize.ReadInt32
+                    Dim FileVersion As Integer
+                    Dim CueListIndex, CueIndex, SequenceIndex, SuperCueIndex As Integer
+                    FileVersion = ReaderSerialize.ReadInt32
 
-                Select Case FileVersion
+                    Select Case FileVersion
 
-                    Case 2
+                        Case 2
 
-                        DeviceHeightMax = ReaderSerialize.ReadInt32
-                        DeviceLengthMax = ReaderSerialize.ReadInt32
-                        Channels = ReaderSerialize.ReadInt32
-                        CueIndex = ReaderSerialize.ReadInt32
-                        CueListIndex = ReaderSerialize.ReadInt32
-                        SequenceIndex = ReaderSerialize.ReadInt32
-                        SuperCueIndex = ReaderSerialize.ReadInt32
-                        MaxDevices = ReaderSerialize.ReadInt32
-                        TimeBase = ReaderSerialize.ReadInt32
+                            DeviceHeightMax = ReaderSerialize.ReadInt32
+                            DeviceLengthMax = ReaderSerialize.ReadInt32
+                            Channels = ReaderSerialize.ReadInt32
+                            CueIndex = ReaderSerialize.ReadInt32
+                            CueListIndex = ReaderSerialize.ReadInt32
+                            SequenceIndex = ReaderSerialize.ReadInt32
+                            SuperCueIndex = ReaderSerialize.ReadInt32
+                            MaxDevices = ReaderSerialize.ReadInt32
+                            TimeBase = ReaderSerialize.ReadInt32
 
-                        MappingFile_1 = CType(BinarySerialize.Deserialize(FileStreamOpen), Integer())
-                        MappingFile_2 = CType(BinarySerialize.Deserialize(FileStreamOpen), Integer())
-                        DeviceRGB = CType(BinarySerialize.Deserialize(FileStreamOpen), Boolean())
+                            MappingFile_1 = CType(BinarySerialize.Deserialize(FileStreamOpen), Integer())
+                            MappingFile_2 = CType(BinarySerialize.Deserialize(FileStreamOpen), Integer())
+                            DeviceRGB = CType(BinarySerialize.Deserialize(FileStreamOpen), Boolean())
 
-                        For i = 0 To 63
-                            CueArray(i) = New Cue
-                            If i <= 7 Then CueListArray(i) = New CueList
-                            If i <= 15 Then SequenceArray(i) = New Sequence
-                            If i <= 1 Then SuperCueArray(i) = New SuperCue
-                        Next
+                            For i = 0 To 63
+                                CueArray(i) = New Cue
+                                If i <= 7 Then CueListArray(i) = New CueList
+                                If i <= 15 Then SequenceArray(i) = New Sequence
+                                If i <= 1 Then SuperCueArray(i) = New SuperCue
+                            Next
 
-                        For i = 0 To CueIndex - 1
-                            If CueIndex = 0 Then Exit For
-                            ActualCue.Copy(CType(BinarySerialize.Deserialize(FileStreamOpen), Cue))
-                            CueArray(ActualCue.Number).Copy(ActualCue)
-                        Next
-
-
-                        For i = 0 To CueListIndex - 1
-                            If CueListIndex = 0 Then Exit For
-                            ActualCuelist = CType(BinarySerialize.Deserialize(FileStreamOpen), CueList)
-                            CueListArray(ActualCuelist.Number).Copy(ActualCuelist)
-                        Next
+                            For i = 0 To CueIndex - 1
+                                If CueIndex = 0 Then Exit For
+                                ActualCue.Copy(CType(BinarySerialize.Deserialize(FileStreamOpen), Cue))
+                                CueArray(ActualCue.Number).Copy(ActualCue)
+                            Next
 
 
-                        For i = 0 To SequenceIndex - 1
-                            If SequenceIndex = 0 Then Exit For
-                            ActualSequence = CType(BinarySerialize.Deserialize(FileStreamOpen), Sequence)
-                            SequenceArray(ActualSequence.Number).Copy(ActualSequence)
-                        Next
+                            For i = 0 To CueListIndex - 1
+                                If CueListIndex = 0 Then Exit For
+                                ActualCuelist = CType(BinarySerialize.Deserialize(FileStreamOpen), CueList)
+                                CueListArray(ActualCuelist.Number).Copy(ActualCuelist)
+                            Next
 
 
-                        For i = 0 To SuperCueIndex - 1
-                            If SuperCueIndex = 0 Then Exit For
-                            ActualSuperCue = CType(BinarySerialize.Deserialize(FileStreamOpen), SuperCue)
-                            SuperCueArray(ActualSuperCue.Number).Copy(ActualSuperCue)
-                        Next
+                            For i = 0 To SequenceIndex - 1
+                                If SequenceIndex = 0 Then Exit For
+                                ActualSequence = CType(BinarySerialize.Deserialize(FileStreamOpen), Sequence)
+                                SequenceArray(ActualSequence.Number).Copy(ActualSequence)
+                            Next
 
 
-                    Case 1
-
-                        DeviceHeightMax = ReaderSerialize.ReadInt32
-                        DeviceLengthMax = ReaderSerialize.ReadInt32
-                        Channels = ReaderSerialize.ReadInt32
-                        CueIndex = ReaderSerialize.ReadInt32
-                        CueListIndex = ReaderSerialize.ReadInt32
-                        SequenceIndex = ReaderSerialize.ReadInt32
-                        SuperCueIndex = ReaderSerialize.ReadInt32
-                        MaxDevices = ReaderSerialize.ReadInt32
-                        TimeBase = ReaderSerialize.ReadInt32
-
-                        Dim ConvertMapping_1(95), ConvertMapping_2(95) As Integer
-
-                        ConvertMapping_1 = CType(BinarySerialize.Deserialize(FileStreamOpen), Integer())
-                        ConvertMapping_2 = CType(BinarySerialize.Deserialize(FileStreamOpen), Integer())
-                        For i = 0 To 95
-                            MappingFile_1(i) = Converts.Search(i, ConvertMapping_1)
-                            MappingFile_2(i) = Converts.Search(i, ConvertMapping_2)
-                        Next
-
-                        DeviceRGB = CType(BinarySerialize.Deserialize(FileStreamOpen), Boolean())
-
-                        For i = 0 To 63
-                            CueArray(i) = New Cue
-                            If i <= 7 Then CueListArray(i) = New CueList
-                            If i <= 15 Then SequenceArray(i) = New Sequence
-                            If i <= 1 Then SuperCueArray(i) = New SuperCue
-                        Next
-
-                        For i = 0 To CueIndex - 1
-                            If CueIndex = 0 Then Exit For
-                            ActualCue.Copy(CType(BinarySerialize.Deserialize(FileStreamOpen), Cue))
-                            CueArray(ActualCue.Number).Copy(ActualCue)
-                        Next
+                            For i = 0 To SuperCueIndex - 1
+                                If SuperCueIndex = 0 Then Exit For
+                                ActualSuperCue = CType(BinarySerialize.Deserialize(FileStreamOpen), SuperCue)
+                                SuperCueArray(ActualSuperCue.Number).Copy(ActualSuperCue)
+                            Next
 
 
-                        For i = 0 To CueListIndex - 1
-                            If CueListIndex = 0 Then Exit For
-                            ActualCuelist = CType(BinarySerialize.Deserialize(FileStreamOpen), CueList)
-                            CueListArray(ActualCuelist.Number).Copy(ActualCuelist)
-                        Next
+                        Case 1
+
+                            DeviceHeightMax = ReaderSerialize.ReadInt32
+                            DeviceLengthMax = ReaderSerialize.ReadInt32
+                            Channels = ReaderSerialize.ReadInt32
+                            CueIndex = ReaderSerialize.ReadInt32
+                            CueListIndex = ReaderSerialize.ReadInt32
+                            SequenceIndex = ReaderSerialize.ReadInt32
+                            SuperCueIndex = ReaderSerialize.ReadInt32
+                            MaxDevices = ReaderSerialize.ReadInt32
+                            TimeBase = ReaderSerialize.ReadInt32
+
+                            Dim ConvertMapping_1(95), ConvertMapping_2(95) As Integer
+
+                            ConvertMapping_1 = CType(BinarySerialize.Deserialize(FileStreamOpen), Integer())
+                            ConvertMapping_2 = CType(BinarySerialize.Deserialize(FileStreamOpen), Integer())
+                            For i = 0 To 95
+                                MappingFile_1(i) = Converts.Search(i, ConvertMapping_1)
+                                MappingFile_2(i) = Converts.Search(i, ConvertMapping_2)
+                            Next
+
+                            DeviceRGB = CType(BinarySerialize.Deserialize(FileStreamOpen), Boolean())
+
+                            For i = 0 To 63
+                                CueArray(i) = New Cue
+                                If i <= 7 Then CueListArray(i) = New CueList
+                                If i <= 15 Then SequenceArray(i) = New Sequence
+                                If i <= 1 Then SuperCueArray(i) = New SuperCue
+                            Next
+
+                            For i = 0 To CueIndex - 1
+                                If CueIndex = 0 Then Exit For
+                                ActualCue.Copy(CType(BinarySerialize.Deserialize(FileStreamOpen), Cue))
+                                CueArray(ActualCue.Number).Copy(ActualCue)
+                            Next
 
 
-                        For i = 0 To SequenceIndex - 1
-                            If SequenceIndex = 0 Then Exit For
-                            ActualSequence = CType(BinarySerialize.Deserialize(FileStreamOpen), Sequence)
-                            SequenceArray(ActualSequence.Number).Copy(ActualSequence)
-                        Next
+                            For i = 0 To CueListIndex - 1
+                                If CueListIndex = 0 Then Exit For
+                                ActualCuelist = CType(BinarySerialize.Deserialize(FileStreamOpen), CueList)
+                                CueListArray(ActualCuelist.Number).Copy(ActualCuelist)
+                            Next
 
 
-                        For i = 0 To SuperCueIndex - 1
-                            If SuperCueIndex = 0 Then Exit For
-                            ActualSuperCue = CType(BinarySerialize.Deserialize(FileStreamOpen), SuperCue)
-                            SuperCueArray(ActualSuperCue.Number).Copy(ActualSuperCue)
-                        Next
+                            For i = 0 To SequenceIndex - 1
+                                If SequenceIndex = 0 Then Exit For
+                                ActualSequence = CType(BinarySerialize.Deserialize(FileStreamOpen), Sequence)
+                                SequenceArray(ActualSequence.Number).Copy(ActualSequence)
+                            Next
 
 
-                    Case Else
-                        Throw New Exception
+                            For i = 0 To SuperCueIndex - 1
+                                If SuperCueIndex = 0 Then Exit For
+                                ActualSuperCue = CType(BinarySerialize.Deserialize(FileStreamOpen), SuperCue)
+                                SuperCueArray(ActualSuperCue.Number).Copy(ActualSuperCue)
+                            Next
 
-                End Select
 
-                ReaderSerialize.Close()
+                        Case Else
+                            Throw New Exception
+
+                    End Select
+
+                    ReaderSerialize.Close()
                 End Using
 
                 ' ****** Clear device picture boxes *****
@@ -315,13 +315,13 @@ Partial Public Class MainDialog
             SaveFileDialog.RestoreDirectory = True
             If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Using FileStreamSaveCue As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
-                Dim BinarySerialize As New BinaryFormatter()
-                Dim WriterSerialize As New BinaryWriter(FileStreamSaveCue)
+                    Dim BinarySerialize As New BinaryFormatter()
+                    Dim WriterSerialize As New BinaryWriter(FileStreamSaveCue)
 
-                WriterSerialize.Write(2)
+                    WriterSerialize.Write(2)
 
-                BinarySerialize.Serialize(FileStreamSaveCue, ActualCue)
-                WriterSerialize.Close()
+                    BinarySerialize.Serialize(FileStreamSaveCue, ActualCue)
+                    WriterSerialize.Close()
                 End Using
             End If
         Catch ex As Exception
@@ -348,13 +348,13 @@ Partial Public Class MainDialog
             OpenFileDialog.RestoreDirectory = True
             If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Using FileStreamLoadCue As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
-                Dim ReaderSerialize As New BinaryReader(FileStreamLoadCue)
-                Dim BinarySerialize As New BinaryFormatter()
+                    Dim ReaderSerialize As New BinaryReader(FileStreamLoadCue)
+                    Dim BinarySerialize As New BinaryFormatter()
 
-                If ReaderSerialize.ReadInt32() <> 2 Then Throw New Exception
+                    If ReaderSerialize.ReadInt32() <> 2 Then Throw New Exception
 
-                ActualCue.Copy(CType(BinarySerialize.Deserialize(FileStreamLoadCue), Cue))
-                ReaderSerialize.Close()
+                    ActualCue.Copy(CType(BinarySerialize.Deserialize(FileStreamLoadCue), Cue))
+                    ReaderSerialize.Close()
                 End Using
 
                 ActualCue.Active = True
@@ -378,13 +378,13 @@ Partial Public Class MainDialog
             SaveFileDialog.RestoreDirectory = True
             If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Using FileStreamSaveCueList As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
-                Dim BinarySerialize As New BinaryFormatter()
-                Dim WriterSerialize As New BinaryWriter(FileStreamSaveCueList)
+                    Dim BinarySerialize As New BinaryFormatter()
+                    Dim WriterSerialize As New BinaryWriter(FileStreamSaveCueList)
 
-                WriterSerialize.Write(1)
+                    WriterSerialize.Write(1)
 
-                BinarySerialize.Serialize(FileStreamSaveCueList, ActualCuelist)
-                WriterSerialize.Close()
+                    BinarySerialize.Serialize(FileStreamSaveCueList, ActualCuelist)
+                    WriterSerialize.Close()
                 End Using
             End If
         Catch ex As Exception
@@ -411,13 +411,13 @@ Partial Public Class MainDialog
             OpenFileDialog.RestoreDirectory = True
             If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Using FileStreamLoadCueList As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
-                Dim ReaderSerialize As New BinaryReader(FileStreamLoadCueList)
-                Dim BinarySerialize As New BinaryFormatter()
+                    Dim ReaderSerialize As New BinaryReader(FileStreamLoadCueList)
+                    Dim BinarySerialize As New BinaryFormatter()
 
-                If ReaderSerialize.ReadInt32() <> 1 Then Throw New Exception
+                    If ReaderSerialize.ReadInt32() <> 1 Then Throw New Exception
 
-                ActualCuelist.Copy(CType(BinarySerialize.Deserialize(FileStreamLoadCueList), CueList))
-                ReaderSerialize.Close()
+                    ActualCuelist.Copy(CType(BinarySerialize.Deserialize(FileStreamLoadCueList), CueList))
+                    ReaderSerialize.Close()
                 End Using
                 ActualCuelist.Active = True
                 CueListArray(CueListNumber).Copy(ActualCuelist)
@@ -440,13 +440,13 @@ Partial Public Class MainDialog
             SaveFileDialog.RestoreDirectory = True
             If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Using FileStreamSaveSequence As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
-                Dim BinarySerialize As New BinaryFormatter()
-                Dim WriterSerialize As New BinaryWriter(FileStreamSaveSequence)
+                    Dim BinarySerialize As New BinaryFormatter()
+                    Dim WriterSerialize As New BinaryWriter(FileStreamSaveSequence)
 
-                WriterSerialize.Write(1)
+                    WriterSerialize.Write(1)
 
-                BinarySerialize.Serialize(FileStreamSaveSequence, ActualSequence)
-                WriterSerialize.Close()
+                    BinarySerialize.Serialize(FileStreamSaveSequence, ActualSequence)
+                    WriterSerialize.Close()
                 End Using
             End If
         Catch ex As Exception
@@ -473,13 +473,13 @@ Partial Public Class MainDialog
             OpenFileDialog.RestoreDirectory = True
             If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Using FileStreamLoadSequence As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
-                Dim ReaderSerialize As New BinaryReader(FileStreamLoadSequence)
-                Dim BinarySerialize As New BinaryFormatter()
+                    Dim ReaderSerialize As New BinaryReader(FileStreamLoadSequence)
+                    Dim BinarySerialize As New BinaryFormatter()
 
-                If ReaderSerialize.ReadInt32() <> 1 Then Throw New Exception
+                    If ReaderSerialize.ReadInt32() <> 1 Then Throw New Exception
 
-                ActualSequence.Copy(CType(BinarySerialize.Deserialize(FileStreamLoadSequence), Sequence))
-                ReaderSerialize.Close()
+                    ActualSequence.Copy(CType(BinarySerialize.Deserialize(FileStreamLoadSequence), Sequence))
+                    ReaderSerialize.Close()
                 End Using
                 ActualSequence.Active = True
                 SequenceArray(SequenceNumber).Copy(ActualSequence)

@@ -25,12 +25,12 @@ Partial Public Class MainDialog
             If SaveFileDialog.ShowDialog() = DialogResult.OK Then
 
                 Using outstream As New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
-                Dim formatter As New BinaryFormatter
+                    Dim formatter As New BinaryFormatter
 
-                Dim check As New BinaryWriter(outstream)
-                check.Write(1)
-                formatter.Serialize(outstream, ActualSuperCue)
-                check.Close()
+                    Dim check As New BinaryWriter(outstream)
+                    check.Write(1)
+                    formatter.Serialize(outstream, ActualSuperCue)
+                    check.Close()
                 End Using
 
             End If
@@ -67,12 +67,12 @@ Partial Public Class MainDialog
             If OpenFileDialog.ShowDialog() = DialogResult.OK Then
 
                 Using instream As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
-                Dim reader As New BinaryReader(instream)
-                Dim formatter As New BinaryFormatter
+                    Dim reader As New BinaryReader(instream)
+                    Dim formatter As New BinaryFormatter
 
-                If reader.ReadInt32() <> 1 Then Throw New Exception()
-                ActualSuperCue.Copy(formatter.Deserialize(instream))
-                reader.Close()
+                    If reader.ReadInt32() <> 1 Then Throw New Exception()
+                    ActualSuperCue.Copy(formatter.Deserialize(instream))
+                    reader.Close()
                 End Using
 
                 ActualizeSupercue()

@@ -447,25 +447,25 @@ Partial Public Class RS232Communication
                     ' the same size as the preview. An empty file makes ReadByte throw before
                     ' anything is sent.
                     Using f As New FileStream(RemoteConfigFile, FileMode.Open, FileAccess.Read)
-                    Dim reader As BinaryReader = New BinaryReader(f)
+                        Dim reader As BinaryReader = New BinaryReader(f)
 
-                    ' Length + 4 bytes: four header bytes at 0-3, Length - 1 payload bytes from
-                    ' index 4, and the check byte last.
-                    ReDim RValue(CInt(3 + f.Length))
+                        ' Length + 4 bytes: four header bytes at 0-3, Length - 1 payload bytes from
+                        ' index 4, and the check byte last.
+                        ReDim RValue(CInt(3 + f.Length))
 
-                    RValue(0) = Control.RemoteConfig
+                        RValue(0) = Control.RemoteConfig
 
-                    'Play Slot 1
-                    Slot_0 = reader.ReadByte
-                    RValue(1) = Slot_0
+                        'Play Slot 1
+                        Slot_0 = reader.ReadByte
+                        RValue(1) = Slot_0
 
-                    value1 = Converts.IntToBytes(CInt(f.Length - 1))
-                    RValue(2) = value1(0)
-                    RValue(3) = value1(1)
+                        value1 = Converts.IntToBytes(CInt(f.Length - 1))
+                        RValue(2) = value1(0)
+                        RValue(3) = value1(1)
 
-                    For i = 0 To CInt(f.Length - 2)
-                        RValue(i + 4) = reader.ReadByte
-                    Next
+                        For i = 0 To CInt(f.Length - 2)
+                            RValue(i + 4) = reader.ReadByte
+                        Next
                     End Using
 
                 End If
