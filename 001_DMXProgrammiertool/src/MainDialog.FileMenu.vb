@@ -243,7 +243,7 @@ Partial Public Class MainDialog
                 ''Datei und Datatransfer Objekt erstellen
                 DataPool = New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim LoadFile As New BinaryReader(DataPool)
-                Dim DataTransfer As New BinaryFormatter
+                Dim DataTransfer As New BinaryFormatter With {.Binder = New FileTypesBinder}
 
                 ''Datei einlesen
                 If LoadFile.ReadInt32() <> 2 Then
@@ -345,7 +345,7 @@ Partial Public Class MainDialog
                 ''Datei und Datatransfer Objekt erstellen
                 DataPool = New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim LoadFile As New BinaryReader(DataPool)
-                Dim DataTransfer As New BinaryFormatter
+                Dim DataTransfer As New BinaryFormatter With {.Binder = New FileTypesBinder}
 
                 ''Datei einlesen
                 If LoadFile.ReadInt32() <> 2 Then
@@ -446,7 +446,7 @@ Partial Public Class MainDialog
                 ''Datei und Datatransfer Objekt erstellen
                 DataPool = New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim LoadFile As New BinaryReader(DataPool)
-                Dim DataTransfer As New BinaryFormatter
+                Dim DataTransfer As New BinaryFormatter With {.Binder = New FileTypesBinder}
 
                 ''Datei einlesen
                 If LoadFile.ReadInt32() <> 2 Then
@@ -547,7 +547,7 @@ Partial Public Class MainDialog
                 ''Datei und Datatransfer Objekt erstellen
                 DataPool = New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim LoadFile As New BinaryReader(DataPool)
-                Dim DataTransfer As New BinaryFormatter
+                Dim DataTransfer As New BinaryFormatter With {.Binder = New FileTypesBinder}
 
                 ''Datei einlesen
                 If LoadFile.ReadInt32() <> 2 Then

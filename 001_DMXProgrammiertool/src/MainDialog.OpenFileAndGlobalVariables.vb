@@ -143,7 +143,7 @@ Partial Public Class MainDialog
             GlobalVariables.FileDate = File.LastWriteTime
             BinaryFile = New System.IO.FileStream(Name, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             OpenReader = New System.IO.BinaryReader(BinaryFile)
-            BinaryConvert = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+            BinaryConvert = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter() With {.Binder = New FileTypesBinder}
             ' **************** Read Version *************
             Version = OpenReader.ReadInt32
             Select Case Version

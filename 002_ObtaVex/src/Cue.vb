@@ -82,3 +82,19 @@
         End Set
     End Property
 End Class
+
+''' <summary>
+''' Lets the binary formatter build only this program's own classes, so an opened file that names
+''' any other type is refused. Plain values and their arrays are read without a binder.
+''' </summary>
+Friend Class FileTypesBinder
+    Inherits System.Runtime.Serialization.SerializationBinder
+
+    Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+        Dim Own As System.Reflection.Assembly = GetType(Cue).Assembly
+        Dim Found As Type = Nothing
+        If New System.Reflection.AssemblyName(assemblyName).Name = Own.GetName().Name Then Found = Own.GetType(typeName)
+        If Found Is Nothing Then Throw New System.Runtime.Serialization.SerializationException(typeName)
+        Return Found
+    End Function
+End Class

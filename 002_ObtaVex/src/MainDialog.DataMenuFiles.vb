@@ -151,7 +151,7 @@ Partial Public Class MainDialog
                 FileDate = FileInf.LastWriteTime
                 Using FileStreamOpen As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                     Dim ReaderSerialize As New BinaryReader(FileStreamOpen)
-                    Dim BinarySerialize As New BinaryFormatter()
+                    Dim BinarySerialize As New BinaryFormatter() With {.Binder = New FileTypesBinder}
 
                     Dim FileVersion As Integer
                     Dim CueListIndex, CueIndex, SequenceIndex, SuperCueIndex As Integer
@@ -349,7 +349,7 @@ Partial Public Class MainDialog
             If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Using FileStreamLoadCue As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                     Dim ReaderSerialize As New BinaryReader(FileStreamLoadCue)
-                    Dim BinarySerialize As New BinaryFormatter()
+                    Dim BinarySerialize As New BinaryFormatter() With {.Binder = New FileTypesBinder}
 
                     If ReaderSerialize.ReadInt32() <> 2 Then Throw New Exception
 
@@ -412,7 +412,7 @@ Partial Public Class MainDialog
             If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Using FileStreamLoadCueList As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                     Dim ReaderSerialize As New BinaryReader(FileStreamLoadCueList)
-                    Dim BinarySerialize As New BinaryFormatter()
+                    Dim BinarySerialize As New BinaryFormatter() With {.Binder = New FileTypesBinder}
 
                     If ReaderSerialize.ReadInt32() <> 1 Then Throw New Exception
 
@@ -474,7 +474,7 @@ Partial Public Class MainDialog
             If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Using FileStreamLoadSequence As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                     Dim ReaderSerialize As New BinaryReader(FileStreamLoadSequence)
-                    Dim BinarySerialize As New BinaryFormatter()
+                    Dim BinarySerialize As New BinaryFormatter() With {.Binder = New FileTypesBinder}
 
                     If ReaderSerialize.ReadInt32() <> 1 Then Throw New Exception
 

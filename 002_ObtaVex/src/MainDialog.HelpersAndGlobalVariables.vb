@@ -147,7 +147,7 @@ Partial Public Class MainDialog
             'Load Data from hard disk and display on the started surface
             TempFileStream = New FileStream(Name, FileMode.Open, FileAccess.Read)
             Dim TempBinaryReader As New BinaryReader(TempFileStream)
-            Dim bf As New BinaryFormatter
+            Dim bf As New BinaryFormatter With {.Binder = New FileTypesBinder}
             Dim OldDeviceMatrixHeight As Integer 'Nur Wegen Abwärtskompatibilität
             Dim OldDeviceMatrixLength As Integer 'Nur Wegen Abwärtskompatibilität
             Dim Loadcue As Integer

@@ -68,7 +68,7 @@ Partial Public Class MainDialog
 
                 Using instream As New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                     Dim reader As New BinaryReader(instream)
-                    Dim formatter As New BinaryFormatter
+                    Dim formatter As New BinaryFormatter With {.Binder = New FileTypesBinder}
 
                     If reader.ReadInt32() <> 1 Then Throw New Exception()
                     ActualSuperCue.Copy(formatter.Deserialize(instream))

@@ -205,7 +205,8 @@ Public Class FileOptionsTests
         Assert.Equal("supercue", main.ListViewSuperCue.Items(1).SubItems(1).Text)
     End Sub
 
-    ' A cue file of another version is refused and closed again, so it can be written over.
+    ' A cue file of another version is refused and closed again, so it can be written over; one
+    ' that holds another program's object is refused without making that object.
     <Fact>
     Public Sub LoadOfAWrongFile_RefusesAndClosesIt()
         Dim wrong = Path.Combine(folder, "wrong.cue")
@@ -214,8 +215,13 @@ Public Class FileOptionsTests
         Answering(AddressOf main.MenuItemLoadCue.PerformClick, Choose("wrong.cue"), Box(DialogResult.OK))
 
         Assert.Equal(Text("MainDialogStrings", "WrongFile"), texts.Single())
-        Using New FileStream(wrong, FileMode.Create)
+        Using stream As New FileStream(wrong, FileMode.Create)
+            stream.Write(BitConverter.GetBytes(2), 0, 4)
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(stream, New Foreign)
         End Using
+        Answering(AddressOf main.MenuItemLoadCue.PerformClick, Choose("wrong.cue"), Box(DialogResult.OK))
+        Assert.Equal(2, texts.Count)
+        Assert.False(Foreign.Built)
     End Sub
 
     ' File > Exit asks about a changed project: Cancel keeps the window; Yes saves it, then closes.

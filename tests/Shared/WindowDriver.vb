@@ -8,6 +8,17 @@ Imports System.Reflection
 Public Class WindowsCollection
 End Class
 
+' Another program's object in a file handed to a window; Built tells whether a read made one.
+<Serializable>
+Public Class Foreign
+    Public Shared Built As Boolean
+
+    <Runtime.Serialization.OnDeserialized>
+    Private Sub Deserialized(ByVal context As Runtime.Serialization.StreamingContext)
+        Built = True
+    End Sub
+End Class
+
 Friend Module WindowDriver
 
     ' Raises a control's own event (OnClick, OnMouseDown, OnValidating ...) as a user's action does.
