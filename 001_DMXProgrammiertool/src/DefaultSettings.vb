@@ -32,10 +32,14 @@ Partial Public Class DefaultSettings
     End Sub
 
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
-        ' CInt throws on empty or non-numeric text. Baud rate is stored before the port is parsed,
-        ' so a bad port leaves a half-applied change.
-        GlobalVariables.BaudRate = CInt(ComboBoxBaudRate.Text)
-        GlobalVariables.Port = CInt(ComboBoxPort.Text)
+        ' Empty or non-numeric text in either box keeps the dialog open and changes nothing.
+        Dim Port, BaudRate As Integer
+        If Not Integer.TryParse(ComboBoxPort.Text, Port) OrElse Not Integer.TryParse(ComboBoxBaudRate.Text, BaudRate) Then
+            DialogResult = DialogResult.None
+            Exit Sub
+        End If
+        GlobalVariables.BaudRate = BaudRate
+        GlobalVariables.Port = Port
         GlobalVariables.FileName = TextBoxFileName.Text
         Dim i As Integer
         Dim CharAscii As Char() = GlobalVariables.FileName.ToCharArray

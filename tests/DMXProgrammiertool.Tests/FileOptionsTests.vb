@@ -273,7 +273,7 @@ Public Class FileOptionsTests
     End Sub
 
     ' Options > Settings turns the faders to percent and the warnings off; Transfer > RS232
-    ' settings opens on its own tab and takes port and baud rate.
+    ' settings opens on its own tab and takes port and baud rate, but none while the port is empty.
     <Fact>
     Public Sub SettingsAndRS232_TakeTheirValues()
         Answering(AddressOf main.MenuItemSettings.PerformClick,
@@ -291,6 +291,11 @@ Public Class FileOptionsTests
                   Sub(shown)
                       Dim settings = CType(shown, DefaultSettings)
                       tab = settings.TabControl1.SelectedTab
+                      Dim before = {Port, BaudRate}
+                      settings.ComboBoxBaudRate.Text = "19200"
+                      settings.ComboBoxPort.Text = ""
+                      settings.ButtonOK.PerformClick()
+                      Assert.Equal(before, {Port, BaudRate})
                       settings.ComboBoxPort.SelectedIndex = 1
                       settings.ComboBoxBaudRate.SelectedIndex = settings.ComboBoxBaudRate.Items.IndexOf("57600")
                       settings.ButtonOK.PerformClick()
