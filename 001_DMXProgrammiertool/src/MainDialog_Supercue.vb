@@ -39,10 +39,9 @@ Partial Public Class MainDialog
                     Exit Sub
                 End If
             ElseIf Result = MsgBoxResult.Cancel Then
-                ' Cancel clears the changed flag, so the next row change loads without asking and
-                ' the kept edits are dropped then.
+                ' SuperCueNumber still holds the previous row, so Cancel reselects it and keeps
+                ' the pending edits.
                 ListViewSuperCue.Items(SuperCueNumber).Selected = True
-                Valuechanged.SuperCue = False
                 Exit Sub
             End If
         End If

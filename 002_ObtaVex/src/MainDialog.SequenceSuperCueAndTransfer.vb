@@ -130,9 +130,10 @@ Partial Public Class MainDialog
         Dim SqTime As New SQTimeSettings
         SqTime.ShowDialog()
         SqTime.Dispose()
-        ' This also clears Valuechanged.Sequence, so edits made before opening the dialog no
-        ' longer trigger the save prompt.
+        ' ActualizeSequence clears Valuechanged.Sequence, so the flag from before it is put back.
+        Dim Changed As Boolean = Valuechanged.Sequence
         ActualizeSequence()
+        Valuechanged.Sequence = Changed
     End Sub
     Private Sub ActualizeSequence()
         NumericUpDownSeqFadeMin.Value = ActualSequence.FadeingTime.Time(ActualSequence.MainTime - 1).Minutes
@@ -198,10 +199,9 @@ Partial Public Class MainDialog
                 ListViewSuperCue.Items(SuperCueNumber).SubItems(1).Text = TextBoxSuperCue.Text
                 ListViewSuperCue.Items(SuperCueNumber).ForeColor = Color.Black
             ElseIf Result = MsgBoxResult.Cancel Then
+                ' As in the sequence list, Cancel reselects the previous row and keeps the pending
+                ' edits.
                 ListViewSuperCue.Items(SuperCueNumber).Selected = True
-                ' Unlike the sequence list, Cancel clears the changed flag, so the next row change
-                ' loads without asking.
-                Valuechanged.SuperCue = False
                 Exit Sub
             End If
         End If

@@ -433,6 +433,14 @@ Public Class EditorTests
             Assert.Equal({0, 0, 1}, Enumerable.Range(0, 3).Select(Function(i) CInt(kept.BasicType(i))))
             Assert.Equal({0, 0, 4}, Enumerable.Range(0, 3).Select(Function(i) CInt(kept.Repeats(i))))
             Assert.False(SuperCueArray(7).Active)
+
+            ' Cancel to the question keeps the edits, and the next row clicked asks again.
+            form.TextBoxSuperCue.Text = "Kept"
+            Warning = True
+            Assert.Single(Messages(Sub() ClickRow(form.ListViewSuperCue, 4), "Cancel"))
+            Assert.Single(Messages(Sub() ClickRow(form.ListViewSuperCue, 5), "Cancel"))
+            Warning = False
+            Assert.Equal("Kept", form.TextBoxSuperCue.Text)
         End Using
     End Sub
 

@@ -393,7 +393,7 @@ Public Class EditorTests
 
     ' Advanced opens the sequence's time settings: a main time takes its own factor set, Reset the
     ' factors of a new sequence; in expert mode a time page refuses an odd millisecond count and
-    ' keeps a good one.
+    ' keeps a good one. The sequence is still marked changed when the dialog closes.
     <Fact>
     Public Sub SequenceTimeSettings_MainTimeFactorsResetAndValidation()
         Using form = Started()
@@ -420,6 +420,7 @@ Public Class EditorTests
                       End Sub)
 
             Assert.True(refused.Cancel)
+            Assert.True(Valuechanged.Sequence)
             Assert.Equal(9, CInt(ActualSequence.MainTime))
             Assert.Equal({10, 400}, {CDbl(ActualSequence.Factor(0)), CDbl(ActualSequence.Factor(8))})
             Assert.Equal(4, CInt(ActualSequence.HoldingTime.Time(2).Seconds))
@@ -465,6 +466,14 @@ Public Class EditorTests
             Assert.Equal({0, 0, 1}, Enumerable.Range(0, 3).Select(Function(i) CInt(kept.BasicType(i))))
             Assert.Equal({0, 0, 4}, Enumerable.Range(0, 3).Select(Function(i) CInt(kept.Repeats(i))))
             Assert.False(SuperCueArray(0).Active)
+
+            ' Cancel to the question keeps the edits, and the next row clicked asks again.
+            form.TextBoxSuperCue.Text = "Kept"
+            Warning = True
+            Assert.Single(Messages(Sub() ClickRow(form.ListViewSuperCue, 1), "Cancel"))
+            Assert.Single(Messages(Sub() ClickRow(form.ListViewSuperCue, 1), "Cancel"))
+            Warning = False
+            Assert.Equal("Kept", form.TextBoxSuperCue.Text)
         End Using
     End Sub
 
