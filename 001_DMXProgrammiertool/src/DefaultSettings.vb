@@ -32,12 +32,9 @@ Partial Public Class DefaultSettings
     End Sub
 
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
-        ' Empty or non-numeric text in either box keeps the dialog open and changes nothing.
+        ' Empty or non-numeric text in either box changes nothing.
         Dim Port, BaudRate As Integer
-        If Not Integer.TryParse(ComboBoxPort.Text, Port) OrElse Not Integer.TryParse(ComboBoxBaudRate.Text, BaudRate) Then
-            DialogResult = DialogResult.None
-            Exit Sub
-        End If
+        If Not Integer.TryParse(ComboBoxPort.Text, Port) OrElse Not Integer.TryParse(ComboBoxBaudRate.Text, BaudRate) Then Exit Sub
         GlobalVariables.BaudRate = BaudRate
         GlobalVariables.Port = Port
         GlobalVariables.FileName = TextBoxFileName.Text

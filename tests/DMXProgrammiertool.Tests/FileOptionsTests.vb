@@ -286,16 +286,21 @@ Public Class FileOptionsTests
         Assert.False(Absolute Or Warning)
         Assert.Equal(100, main.NumericUpDownMonochrome.Maximum)
 
+        Dim before = {Port, BaudRate}
+        Answering(AddressOf main.MenuItemRS232.PerformClick,
+                  Sub(shown)
+                      Dim settings = CType(shown, DefaultSettings)
+                      settings.ComboBoxBaudRate.Text = "19200"
+                      settings.ComboBoxPort.Text = ""
+                      settings.ButtonOK.PerformClick()
+                  End Sub)
+        Assert.Equal(before, {Port, BaudRate})
+
         Dim tab As TabPage = Nothing
         Answering(AddressOf main.MenuItemRS232.PerformClick,
                   Sub(shown)
                       Dim settings = CType(shown, DefaultSettings)
                       tab = settings.TabControl1.SelectedTab
-                      Dim before = {Port, BaudRate}
-                      settings.ComboBoxBaudRate.Text = "19200"
-                      settings.ComboBoxPort.Text = ""
-                      settings.ButtonOK.PerformClick()
-                      Assert.Equal(before, {Port, BaudRate})
                       settings.ComboBoxPort.SelectedIndex = 1
                       settings.ComboBoxBaudRate.SelectedIndex = settings.ComboBoxBaudRate.Items.IndexOf("57600")
                       settings.ButtonOK.PerformClick()
