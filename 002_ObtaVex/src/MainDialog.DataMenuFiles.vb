@@ -284,6 +284,8 @@ Partial Public Class MainDialog
 
                 DeviceMatrixHeight = DeviceHeightMax
                 DeviceMatrixLength = DeviceLengthMax
+                ' InitLists takes the working copies at these numbers, and ResetFocus selects element 1.
+                CueNumber = 0 : CueListNumber = 0 : SequenceNumber = 0 : SuperCueNumber = 0
 
                 InstallDevice()
 

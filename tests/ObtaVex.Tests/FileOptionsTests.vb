@@ -111,7 +111,8 @@ Public Class FileOptionsTests
     End Sub
 
     ' File > Save writes the project; File > Open brings back its active elements, both mappings,
-    ' grid, channels and RGB lamps, and no lamp of the larger grid shown before stays.
+    ' grid, channels and RGB lamps, and no lamp of the larger grid shown before stays. The editors
+    ' start at element 1 with its working copy.
     <Fact>
     Public Sub SaveThenOpen_BringsTheProjectBack()
         DeviceRGB(1) = True
@@ -131,6 +132,7 @@ Public Class FileOptionsTests
         MappingFile_2(3) = 2
         Answering(AddressOf main.MenuItemSave.PerformClick, Choose("show.lvs"))
         Answering(AddressOf main.MenuItemNew.PerformClick, Matrix(16, 1, 2, mono:=True))
+        CueNumber = 3
 
         Answering(AddressOf main.MenuItemOpenFile.PerformClick, Choose("show.lvs"))
 
@@ -142,6 +144,7 @@ Public Class FileOptionsTests
         Assert.Equal(Drawing.Color.Black, main.ListViewCue.Items(3).ForeColor)
         Assert.Equal(Drawing.Color.Black, main.ListViewSuperCue.Items(1).ForeColor)
         Assert.Equal(Text("MainDialogStrings", "Titel") & " - show.lvs", main.Text)
+        Assert.Equal({0, "free"}, {CueNumber, ActualCue.Name})
     End Sub
 
     ' A project given on the command line opens at start. The test host's first argument ("--port")
